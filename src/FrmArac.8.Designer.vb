@@ -1,0 +1,57 @@
+Partial Class FrmArac
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtaraccinsi As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtplaka As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txttip As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtmodel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtyakitturu As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txthgsno As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtdemirbasno As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtdurum As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtsatalinmatar As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtsatgarantibaslangic As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtsatevrakno As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtsatfax As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtsatcepno As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtsatyetkili As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtsatcarunvan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtsatgarantibitis As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtsatkmbaslangictar As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtsatekmasraf As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtsatbaslangickm As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtsatfiyat As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarLargeButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarLargeButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtrowcount As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmDiagram
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

@@ -1,0 +1,54 @@
+Partial Public Class FrmTanimCalismaSaatleri
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents viewDilimlerCol0 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewDilimlerCol1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewDilimlerCol2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewDilimlerCol3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewDilimlerCol4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewDilimlerCol5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblMolaAd As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtMolaAd As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblMolaBas As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtMolaBas As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents lblMolaBit As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtMolaBit As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents chkMolaDus As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents grdMolalar As DevExpress.XtraGrid.GridControl
+    Friend WithEvents viewMolalar As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents viewMolalarCol0 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewMolalarCol1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewMolalarCol2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewMolalarCol3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewMolalarCol4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents grpSecenekler As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents pnlSecenekler As TableLayoutPanel
+    Friend WithEvents chkOnceNormal As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkErtesiGuneSay As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkGunEkle As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtGunAlani As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents txtGunEsik As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblEsik As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKayitNot As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents BarTools0 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnKaydet As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnYeni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSil As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDisaVer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKapat As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarTools1 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnDilimEkle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDilimGuncelle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDilimYeni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDilimSil As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarTools2 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnMolaEkle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMolaGuncelle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMolaYeni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMolaSil As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+End Class
