@@ -17,5 +17,104 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=IK;User ID=pelvivia;Password=pelvivia")>  _
+        Public Property BaglantiCumlesi() As String
+            Get
+                Return CType(Me("BaglantiCumlesi"),String)
+            End Get
+            Set
+                Me("BaglantiCumlesi") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("IK")>  _
+        Public Property IKName() As String
+            Get
+                Return CType(Me("IKName"),String)
+            End Get
+            Set
+                Me("IKName") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("MASTER")>  _
+        Public Property MasterName() As String
+            Get
+                Return CType(Me("MasterName"),String)
+            End Get
+            Set
+                Me("MasterName") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("SIRKET")>  _
+        Public Property SirketName() As String
+            Get
+                Return CType(Me("SirketName"),String)
+            End Get
+            Set
+                Me("SirketName") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YONETICI")>  _
+        Public Property KulKod() As String
+            Get
+                Return CType(Me("KulKod"),String)
+            End Get
+            Set
+                Me("KulKod") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Layout")>  _
+        Public Property LayoutPath() As String
+            Get
+                Return CType(Me("LayoutPath"),String)
+            End Get
+            Set
+                Me("LayoutPath") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("MasrafBelgeleri")>  _
+        Public Property MasrafPath() As String
+            Get
+                Return CType(Me("MasrafPath"),String)
+            End Get
+            Set
+                Me("MasrafPath") = value
+            End Set
+        End Property
     End Class
+End Namespace
+
+Namespace My
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.PelviVia.Definition.My.MySettings
+            Get
+                Return Global.PelviVia.Definition.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
