@@ -40,7 +40,7 @@ Partial Public Class FrmAylikPuantaj
         Try
             ' The token also goes to Task.Run, so a cancel before the work starts still ends in
             ' OperationCanceledException.
-            ds = Await Task.Run(Function() AylikPuantajIslemleri.PuantajMasrafHesapla(gAy, gYil, iptalToken, gPerid, gDepartman, progress), iptalToken)
+            ds = Await Task.Run(Function() AylikPuantajIslemleri.Hesapla(gYil, gAy, gPerid, gDepartman, iptalToken, progress), iptalToken)
             ' If closing was requested during the run, the result is disposed instead of being
             ' bound.
             If Me.KapanisIstendi Then

@@ -23,7 +23,7 @@ Partial Public Class FrmAylikPuantaj
         ButonlariGuncelle()
         lblDurum.Text = "Aylık puantaj ve tutarlar kaydediliyor..."
         Try
-            Dim ilerleme = New Progress(Of String)(AddressOf IlerlemeBildir)
+            Dim ilerleme = New Progress(Of String)(Sub(metin) If Not Me.IsDisposed AndAlso Hesaplaniyor Then lblDurum.Text = metin)
             ' The token also goes to Task.Run, so a cancel before the task starts still ends in
             ' OperationCanceledException.
             Dim kaydedilen = Await Threading.Tasks.Task.Run(Function() AylikPuantajIslemleri.Kaydet(aktarilacak, token, ilerleme), token)

@@ -4,22 +4,22 @@ Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
-Imports TfonCommon
-Imports TfonCommon.Tfon
-Imports TfonForms
+Imports ObredexCommon
+Imports ObredexCommon.Obredex
+Imports ObredexForms
 Imports System.Data.SqlClient
 Partial Public Class FrmTanimCalismaSaatleri
     Inherits XtraForm
 
-    Private Baglan As New SqlConnection(TfonCommon.Islemler.Command.Connection.ConnectionString)
-    Private Msg As New TfonCommon.Tfon.Editors.Messages(TfonCommon.Islemler.ApplicationName)
-    Private Yetki As New TfonCommon.Tfon.Yetki.Controls(TfonCommon.Islemler.KulInfo.KULYETKIKOD, TfonCommon.Islemler.Command)
+    Private Baglan As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+    Private Msg As New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
+    Private Yetki As New ObredexCommon.Obredex.Yetki.Controls(ObredexCommon.Islemler.KulInfo.KULYETKIKOD, ObredexCommon.Islemler.Command)
 
     Public Sub New()
         InitializeComponent()
         For Each g As DevExpress.XtraGrid.Views.Grid.GridView In New DevExpress.XtraGrid.Views.Grid.GridView() _
             {viewTanimlar, viewDilimler, viewMolalar}
-            Dim d As New TfonCommon.Tfon.Views.Grid(g)
+            Dim d As New ObredexCommon.Obredex.Views.Grid(g)
             d.ListeAyar(40, True)
             g.OptionsBehavior.Editable = False
             ' Only columns defined on the views are shown; fields in the bound table are not added
@@ -32,15 +32,15 @@ Partial Public Class FrmTanimCalismaSaatleri
     End Sub
 
     Private Shared Function IkDb() As String
-        If String.IsNullOrWhiteSpace(TfonCommon.Islemler.IKName) Then _
+        If String.IsNullOrWhiteSpace(ObredexCommon.Islemler.IKName) Then _
             Throw New ArgumentException("İnsan kaynakları veritabanı seçilmemiş.")
         ' The database name goes into the SQL text as a bracketed identifier. Doubling "]" keeps a
         ' name that contains it from closing the brackets early.
-        Return "[" & TfonCommon.Islemler.IKName.Replace("]", "]]") & "]"
+        Return "[" & ObredexCommon.Islemler.IKName.Replace("]", "]]") & "]"
     End Function
 
     Private Shared Function Kullanici() As String
-        Dim ad As String = If(TfonCommon.Islemler.KulKod, "").Trim
+        Dim ad As String = If(ObredexCommon.Islemler.KulKod, "").Trim
         If ad = "" OrElse ad.Length > 50 Then Throw New ArgumentException("Geçerli kullanıcı oturumu bulunamadı.")
         Return ad
     End Function
@@ -215,7 +215,7 @@ Partial Public Class FrmTanimCalismaSaatleri
     End Sub
 
     Private Sub FormYukle(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        If Not Yetki.Personel(TfonCommon.Tfon.Yetki.Personel.FrmTanimCalismaSaat, True) Then
+        If Not Yetki.Personel(ObredexCommon.Obredex.Yetki.Personel.FrmTanimCalismaSaat, True) Then
             ButonlariGuncelle()
             ' Close is posted rather than called, so it runs after Load has returned.
             Me.BeginInvoke(New MethodInvoker(AddressOf Close))
@@ -234,7 +234,7 @@ Partial Public Class FrmTanimCalismaSaatleri
             ' Each lookup editor gets its own copy instead of sharing one table.
             txtGunAlani.Properties.DataSource = AlanListesi.Copy
 
-            Dim yerlesim As New TfonCommon.Tfon.Editors.SaveRestore(TfonCommon.Islemler.LayoutPath, TfonCommon.Islemler.KulKod)
+            Dim yerlesim As New ObredexCommon.Obredex.Editors.SaveRestore(ObredexCommon.Islemler.LayoutPath, ObredexCommon.Islemler.KulKod)
             For Each g As GridView In New GridView() {viewTanimlar, viewDilimler, viewMolalar}
                 yerlesim.EventObject(g, Me.Name)
             Next
@@ -254,7 +254,7 @@ Partial Public Class FrmTanimCalismaSaatleri
     End Sub
 
     Private Sub Listele()
-        If Not Yetki.Personel(TfonCommon.Tfon.Yetki.Personel.FrmTanimCalismaSaat, False) Then _
+        If Not Yetki.Personel(ObredexCommon.Obredex.Yetki.Personel.FrmTanimCalismaSaat, False) Then _
             Throw New UnauthorizedAccessException("Tanım yetkiniz bulunmuyor.")
         Using komut As New SqlCommand("SELECT CSTID,CSTKOD,CSTADI,CSTGIRIS,CSTCIKIS,CSTAKTIF " & _
             "FROM " & IkDb() & "..TIK_CALISMASAAT ORDER BY CSTKOD,CSTID", Baglan)

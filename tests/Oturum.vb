@@ -6,6 +6,7 @@ Friend Module Oturum
         If hazir Then Return
         Dim hata = PelviVia.Definition.Program.Baslat()
         If hata IsNot Nothing Then Throw New InvalidOperationException(hata)
+        Diyalog.Baslat()
         hazir = True
     End Sub
 End Module

@@ -1,0 +1,50 @@
+''' <summary>
+''' Answers the program's modal dialogs (message boxes, questions, pickers) from a timer, as a user would:
+''' each modal form gets the next queued answer, or Cancel when none is queued; what it showed is kept.
+''' </summary>
+Friend Module Diyalog
+    Private ReadOnly cevaplar As New Queue(Of Action(Of Form))
+    Friend ReadOnly Gosterilenler As New List(Of String)
+    Private zamanlayici As Threading.Timer
+    Private bekleyen As Form
+
+    Friend Sub Baslat()
+        If zamanlayici Is Nothing Then zamanlayici = New Threading.Timer(AddressOf Bak, Nothing, 200, 200)
+    End Sub
+
+    ''' <summary>Queues answers for the next modal dialogs, in order; clears what was shown before.</summary>
+    Friend Sub Cevapla(ParamArray sonuclar As DialogResult())
+        Gosterilenler.Clear()
+        For Each s In sonuclar
+            Dim sonuc = s
+            cevaplar.Enqueue(Sub(f) f.DialogResult = sonuc)
+        Next
+    End Sub
+
+    ''' <summary>Queues an action on the next modal dialog (e.g. pick a row of a picker, then close it).</summary>
+    Friend Sub Cevapla(islem As Action(Of Form))
+        cevaplar.Enqueue(islem)
+    End Sub
+
+    Private Sub Bak(durum As Object)
+        Dim f As Form
+        SyncLock cevaplar
+            Try
+                f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+            Catch ex As InvalidOperationException
+                Return
+            End Try
+            If f Is Nothing OrElse f Is bekleyen Then Return
+            bekleyen = f
+        End SyncLock
+        f.BeginInvoke(Sub()
+                          Gosterilenler.Add(Metin(f))
+                          If cevaplar.Count > 0 Then cevaplar.Dequeue()(f) Else f.DialogResult = DialogResult.Cancel
+                          bekleyen = Nothing
+                      End Sub)
+    End Sub
+
+    Private Function Metin(c As Control) As String
+        Return String.Join(" ", {c.Text}.Concat(c.Controls.Cast(Of Control).Select(AddressOf Metin)).Where(Function(x) x <> ""))
+    End Function
+End Module
