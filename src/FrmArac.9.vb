@@ -270,7 +270,7 @@ Partial Public Class FrmArac
     ''' An empty editor gives 1 January 1900. Otherwise the time is dropped, so 14:35 on a day
     ''' becomes midnight of that day.
     ''' </summary>
-    Private Shared Function TarihDegeri(editor As DateEdit) As DateTime
+    Friend Shared Function TarihDegeri(editor As DateEdit) As DateTime
         Dim result As DateTime
         If editor.EditValue Is Nothing OrElse IsDBNull(editor.EditValue) OrElse editor.Text.Trim = "" Then
             result = CDate(#01/01/1900#)
@@ -284,7 +284,7 @@ Partial Public Class FrmArac
     ''' An empty editor gives 0. Text that does not parse in the current culture, or any negative
     ''' value, throws instead.
     ''' </summary>
-    Private Shared Function OndalikDeger(editor As BaseEdit) As Decimal
+    Friend Shared Function OndalikDeger(editor As BaseEdit) As Decimal
         Dim result As Decimal
         If editor.EditValue Is Nothing OrElse IsDBNull(editor.EditValue) OrElse editor.Text.Trim = "" Then
             result = 0D

@@ -58,7 +58,7 @@ Partial Public Class FrmSofor
     End Function
 
     Private Shared Function MaasVeritabaniDegeri(editor As BaseEdit) As String
-        Dim sonuc As String = OndalikDeger(editor).ToString("0.00", CultureInfo.InvariantCulture)
+        Dim sonuc As String = FrmArac.OndalikDeger(editor).ToString("0.00", CultureInfo.InvariantCulture)
         ' Two decimals and invariant culture, e.g. 1234.5 becomes "1234.50"; longer than 20
         ' characters will not fit the column.
         If sonuc.Length > 20 Then
