@@ -23,10 +23,11 @@ Public Class FrmAnaPencere
         Controls.Add(lstEkranlar)
     End Sub
 
-    ''' <summary>Adı verilen ekranı oluşturur.</summary>
+    ''' <summary>Adı verilen ekranı, isteğe bağlı parametreleri varsayılanlarıyla (liste kipinde) oluşturur.</summary>
     Friend Shared Function EkranOlustur(ad As String) As Form
         Dim tip = GetType(FrmAnaPencere).Assembly.GetType("PelviVia.Definition." & ad, True, True)
-        Return CType(Activator.CreateInstance(tip), Form)
+        Dim yapici = tip.GetConstructors().OrderBy(Function(c) c.GetParameters().Length).First()
+        Return CType(yapici.Invoke(yapici.GetParameters().Select(Function(p) p.DefaultValue).ToArray()), Form)
     End Function
 
     Private Sub EkranAc() Handles lstEkranlar.DoubleClick

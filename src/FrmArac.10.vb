@@ -219,7 +219,7 @@ Partial Public Class FrmArac
     ''' Returns dd.MM.yyyy, or "" for Nothing, DBNull, text that does not parse with the current
     ''' culture, and dates not after 1900, which are treated as empty.
     ''' </summary>
-    Private Shared Function TarihYaz(ByVal value As Object) As String
+    Friend Shared Function TarihYaz(ByVal value As Object) As String
         Dim tarih As Date
         If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso Date.TryParse(value.ToString(), tarih) AndAlso tarih > #1/1/1900# Then
             Return tarih.ToString("dd.MM.yyyy")

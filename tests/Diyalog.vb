@@ -45,6 +45,9 @@ Friend Module Diyalog
     End Sub
 
     Private Function Metin(c As Control) As String
-        Return String.Join(" ", {c.Text}.Concat(c.Controls.Cast(Of Control).Select(AddressOf Metin)).Where(Function(x) x <> ""))
+        ' Mono's message box draws its text instead of holding it in a label.
+        Dim kutuMetni = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim metinler = {c.Text, If(kutuMetni?.GetValue(c), "").ToString()}
+        Return String.Join(" ", metinler.Concat(c.Controls.Cast(Of Control).Select(AddressOf Metin)).Where(Function(x) x <> ""))
     End Function
 End Module

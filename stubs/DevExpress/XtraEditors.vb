@@ -326,7 +326,7 @@ Namespace DevExpress.XtraEditors
             TextBox.MaxLength = If(p.MaxLength > 0, p.MaxLength, 32767)
             TextBox.CharacterCasing = p.CharacterCasing
             TextBox.UseSystemPasswordChar = p.UseSystemPasswordChar
-            If p.Appearance.Options.UseBackColor AndAlso Not p.Appearance.BackColor.IsEmpty Then TextBox.BackColor = p.Appearance.BackColor
+            If p.Appearance.Options.UseBackColor AndAlso p.Appearance.BackColor.A = 255 Then TextBox.BackColor = p.Appearance.BackColor
             If p.Appearance.Options.UseForeColor AndAlso Not p.Appearance.ForeColor.IsEmpty Then TextBox.ForeColor = p.Appearance.ForeColor
             If p.Appearance.Options.UseFont AndAlso p.Appearance.Font IsNot Nothing Then TextBox.Font = p.Appearance.Font
             If p.Appearance.Options.UseTextOptions Then TextBox.TextAlign = p.Appearance.TextOptions.ToHorizontalAlignment
@@ -1495,7 +1495,7 @@ Namespace DevExpress.XtraEditors
             If Appearance.Options.UseFont AndAlso Appearance.Font IsNot Nothing Then Font = Appearance.Font
             If Appearance.Options.UseTextOptions OrElse Appearance.TextOptions.HAlignment <> HorzAlignment.Default OrElse Appearance.TextOptions.VAlignment <> VertAlignment.Default Then
                 Dim a = Appearance.TextOptions.ToContentAlignment
-                If Appearance.TextOptions.VAlignment = VertAlignment.Default Then a = CType(CInt(a) And &H7, ContentAlignment) ' top row by default
+                If Appearance.TextOptions.VAlignment = VertAlignment.Default Then a = CType(CInt(a) >> 4, ContentAlignment) ' top row by default
                 TextAlign = a
             End If
             FitHeight()
