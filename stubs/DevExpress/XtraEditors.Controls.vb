@@ -179,7 +179,11 @@ Namespace DevExpress.XtraEditors.Controls
         Inherits Collection(Of EditorButton)
         Public Event CollectionChanged As EventHandler
 
+        ''' <summary>True while only the button a new editor makes by itself is here: the designer's list replaces it.</summary>
+        Friend Property Varsayilan As Boolean
+
         Public Sub AddRange(ByVal buttons As EditorButton())
+            If Varsayilan Then Clear() : Varsayilan = False
             For Each b In buttons
                 Add(b)
             Next

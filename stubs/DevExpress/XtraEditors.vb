@@ -657,6 +657,7 @@ Namespace DevExpress.XtraEditors
         Private Shared Function NewItem() As RepositoryItemDateEdit
             Dim i As New RepositoryItemDateEdit
             i.Buttons.Add(New EditorButton(ButtonPredefines.Combo))
+            i.Buttons.Varsayilan = True
             Return i
         End Function
 
@@ -931,6 +932,7 @@ Namespace DevExpress.XtraEditors
         Private Shared Function NewItem() As RepositoryItemComboBox
             Dim i As New RepositoryItemComboBox
             i.Buttons.Add(New EditorButton(ButtonPredefines.Combo))
+            i.Buttons.Varsayilan = True
             Return i
         End Function
 
@@ -1090,6 +1092,7 @@ Namespace DevExpress.XtraEditors
         Private Shared Function NewItem() As RepositoryItemLookUpEdit
             Dim i As New RepositoryItemLookUpEdit
             i.Buttons.Add(New EditorButton(ButtonPredefines.Combo))
+            i.Buttons.Varsayilan = True
             Return i
         End Function
 

@@ -268,9 +268,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                        RaiseClick(e)
                                        If GridControl IsNot Nothing Then GridControl.RaiseClickFrom(e)
                                    End Sub
+            ' The grid control's DoubleClick comes first, then the view's (as DevExpress raises them).
             AddHandler _dgv.DoubleClick, Sub(s, e)
-                                             RaiseDoubleClick(e)
                                              If GridControl IsNot Nothing Then GridControl.RaiseDoubleClickFrom(e)
+                                             RaiseDoubleClick(e)
                                          End Sub
             AddHandler _dgv.MouseDoubleClick, Sub(s, e) If GridControl IsNot Nothing Then GridControl.RaiseMouseDoubleClickFrom(ToGrid(e))
             AddHandler _dgv.MouseDown, Sub(s, e) If GridControl IsNot Nothing Then GridControl.RaiseMouseDownFrom(ToGrid(e))

@@ -114,7 +114,8 @@ Namespace DevExpress.XtraGrid
             Try
                 Return TryCast(ListBindingHelper.GetList(_dataSource, _dataMember), IList)
             Catch ex As ArgumentException
-                Return Nothing
+                ' A DataMember the source has no list for (a designer leftover) shows the source itself.
+                Return TryCast(ListBindingHelper.GetList(_dataSource), IList)
             End Try
         End Function
 
