@@ -254,7 +254,7 @@ MTGUNCELLEYEN=@pKULKOD,MTGUNCELTAR=GETDATE() WHERE MTID=@pID AND MTDURUM=@pDURUM
                     End If
                     ' The history entry is written in the same transaction, so a rollback removes
                     ' it together with the change.
-                    HareketEkle(komut, kayitId, If(b.Id = 0, MasrafTalepIslem.Olusturuldu, MasrafTalepIslem.Duzenlendi), MasrafTalepDurum.Bekliyor, "", kullaniciKodu)
+                    HareketEkle(komut, kayitId, If(b.Id = 0, MasrafTalepIslem.Olusturma, MasrafTalepIslem.Guncelleme), MasrafTalepDurum.Bekliyor, "", kullaniciKodu)
                     tr.Commit()
                     Return kayitId
                 End Using
@@ -292,7 +292,7 @@ MTGUNCELLEYEN=@pKULKOD,MTGUNCELTAR=GETDATE() WHERE MTID=@pID AND MTDURUM=@pDURUM
                     komut.Parameters.AddWithValue("@pRET", If(onay, "", ret))
                     komut.Parameters.AddWithValue("@pKULKOD", kullaniciKodu)
                     If komut.ExecuteNonQuery() <> 1 Then Throw New DBConcurrencyException("Talep kararı kaydedilemedi.")
-                    HareketEkle(komut, id, If(onay, MasrafTalepIslem.Onaylandi, MasrafTalepIslem.Reddedildi), yeni, If(onay, "", ret), kullaniciKodu)
+                    HareketEkle(komut, id, If(onay, MasrafTalepIslem.Onay, MasrafTalepIslem.Ret), yeni, If(onay, "", ret), kullaniciKodu)
                     tr.Commit()
                 End Using
             End Using

@@ -10,3 +10,23 @@ Friend Module Oturum
         hazir = True
     End Sub
 End Module
+
+''' <summary>Reads and writes the test database directly, to set up rows and read results back.</summary>
+Friend Module Veri
+    ''' <summary>Runs the SQL with @p0, @p1 ... bound to the values; returns the rows it selects.</summary>
+    Friend Function Sorgu(sql As String, ParamArray degerler As Object()) As DataTable
+        ' The program's SqlClient (the stand-in) shares its names with the framework's, so its types are
+        ' reached through the session's command.
+        Dim oturum = ObredexCommon.Islemler.Command
+        Using cn = CType(Activator.CreateInstance(oturum.Connection.GetType(), oturum.Connection.ConnectionString), IDisposable)
+            Dim cmd As Object = Activator.CreateInstance(oturum.GetType(), sql, cn)
+            For i = 0 To degerler.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, degerler(i))
+            Next
+            Dim tablo As New DataTable
+            Dim da As Object = Activator.CreateInstance(oturum.GetType().Assembly.GetType("System.Data.SqlClient.SqlDataAdapter"), cmd)
+            da.Fill(tablo)
+            Return tablo
+        End Using
+    End Function
+End Module
