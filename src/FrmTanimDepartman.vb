@@ -200,9 +200,9 @@ select SCOPE_IDENTITY()"
             End If
             Liste()
             Msg.Mesaj(Msg.Saved, False)
-            Bekle = False
             txtDepAcik.Text = ""
             txtDepKod.Text = ""
+            Bekle = False
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -333,12 +333,13 @@ select SCOPE_IDENTITY()"
             Departman = New Library.ListModeller.Modeller.TANDEPARTMAN
             Departman = View.GetRow(View.FocusedRowHandle)
             SeciliID = Departman.TANDEPID
+            txtId.Text = Departman.TANDEPID
             txtDepKod.Text = Departman.TANDEPKOD
             txtDepAcik.Text = Departman.TANDEPACIK
-            ' The parent combo shows the code of the row whose TANDEPID equals this row's
-            ' TANDEPBAGLIKOD.
-            txtustdepartman.Text = ListDep.Where(Function(x) x.TANDEPID = Departman.TANDEPBAGLIKOD).FirstOrDefault.TANDEPKOD
             ToggleSwitch1.IsOn = Departman.TANDEPTUR
+            ' The parent combo shows the code of the row whose TANDEPID equals this row's
+            ' TANDEPBAGLIKOD. It is set after the toggle, whose change clears it.
+            txtustdepartman.Text = ListDep.Where(Function(x) x.TANDEPID = Departman.TANDEPBAGLIKOD).FirstOrDefault.TANDEPKOD
             Bekle = False
             txtDepKod.Focus()
         Catch ex As Exception
@@ -356,8 +357,8 @@ select SCOPE_IDENTITY()"
             cmd.Parameters.Clear()
             cmd.CommandText = "delete FROM " & Islemler.IKName & "..TIK_TANDEPARTMAN WHERE TANDEPID=@pTANDEPID"
 
-            ' Deletes by txtId, not SeciliID. txtId is filled only by an insert and by
-            ' GridControl1_DoubleClick; the GridView double-click handlers set SeciliID only.
+            ' Deletes by txtId: filled by an insert, by GridControl1_DoubleClick and by
+            ' GridView2_DoubleClick for a sub-department.
             cmd.Parameters.AddWithValue("@pTANDEPID", txtId.Text.Trim)
             cmd.ExecuteNonQuery()
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
