@@ -813,6 +813,11 @@ Namespace DevExpress.XtraBars
     Public Class BarDockControl
         Inherits Panel
 
+        ''' <summary>An empty dock control takes no room (a Panel would be 200 x 100).</summary>
+        Public Sub New()
+            Size = Size.Empty
+        End Sub
+
         Public Property Manager As BarManager
         Public ReadOnly Property Appearance As New AppearanceObject
     End Class
@@ -932,6 +937,17 @@ Namespace DevExpress.XtraBars
 
         Private Sub FormHandleCreated(sender As Object, e As EventArgs)
             Build()
+            OrderDockControls()
+        End Sub
+
+        ''' <summary>Bars lie outside the form's other docked controls, whatever order the Designer added them in:
+        ''' top and bottom across the whole width, left and right between them.</summary>
+        Private Sub OrderDockControls()
+            For Each d In {DockStyle.Left, DockStyle.Right, DockStyle.Bottom, DockStyle.Top}
+                For Each c In DockControls.Where(Function(x) Not TypeOf x Is StandaloneBarDockControl AndAlso x.Dock = d AndAlso x.Parent IsNot Nothing).ToList()
+                    c.SendToBack()
+                Next
+            Next
         End Sub
 
         ''' <summary>A key press on the form fires the first shown, enabled item whose ItemShortcut is that key.</summary>
@@ -1004,6 +1020,7 @@ Namespace DevExpress.XtraBars
                     host.Height = pair.Value.Sum(Function(s) s.PreferredSize.Height)
                 End If
             Next
+            OrderDockControls()
         End Sub
     End Class
 

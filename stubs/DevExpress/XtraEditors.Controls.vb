@@ -190,6 +190,11 @@ Namespace DevExpress.XtraEditors.Controls
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As EditorButton)
+            If Varsayilan Then
+                Varsayilan = False
+                Clear()
+                index = 0
+            End If
             item.Collection = Me
             AddHandler item.Changed, AddressOf ItemChanged
             MyBase.InsertItem(index, item)

@@ -272,6 +272,15 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemPopupBase
         Inherits RepositoryItemButtonEdit
+
+        ''' <summary>Drop-down editors (combo, date, lookup) start with their arrow; the Designer's list replaces it.</summary>
+        Protected Overrides Sub AddDefaultButtons()
+            If TypeOf Me Is RepositoryItemComboBox OrElse TypeOf Me Is RepositoryItemDateEdit OrElse TypeOf Me Is RepositoryItemLookUpEditBase Then
+                Buttons.Add(New EditorButton(ButtonPredefines.Combo))
+                Buttons.Varsayilan = True
+            End If
+        End Sub
+
         Public Property PopupSizeable As Boolean = True
         Public Property ShowDropDown As Boolean = True
         Public Property ImmediatePopup As Boolean

@@ -498,12 +498,22 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
             If _buttonPanel Is Nothing Then Return
-            TextBox.Visible = Properties.TextEditStyle <> TextEditStyles.HideTextEditor
+            TextBox.Visible = Not HidesText()
             BuildButtons()
         End Sub
 
+        ''' <summary>True where HideTextEditor leaves only the buttons (a drop-down editor still shows its text).</summary>
+        Protected Overridable Function HidesText() As Boolean
+            Return Properties.TextEditStyle = TextEditStyles.HideTextEditor
+        End Function
+
+        ''' <summary>The text a button shows.</summary>
+        Protected Overridable Function ButtonText(ByVal b As EditorButton) As String
+            Return b.GetDisplayCaption
+        End Function
+
         Private Sub BuildButtons()
-            Dim textShown = Properties.TextEditStyle <> TextEditStyles.HideTextEditor
+            Dim textShown = Not HidesText()
             Dim key = String.Join("|", Properties.Buttons.Select(Function(b) $"{b.Kind}:{b.GetDisplayCaption}:{b.Visible}:{b.Enabled}:{b.Width}")) & "|" & textShown.ToString
             If key = _builtFor Then Return
             _builtFor = key
@@ -516,7 +526,7 @@ Namespace DevExpress.XtraEditors
             For Each b In Properties.Buttons
                 If Not b.Visible Then Continue For
                 Dim w = If(b.Width > 0, b.Width, If(String.IsNullOrEmpty(b.Caption), 20, TextRenderer.MeasureText(b.Caption, Font).Width + 10))
-                Dim btn As New Button With {.Text = b.GetDisplayCaption, .Width = w, .Dock = DockStyle.Right, .Enabled = b.Enabled, .TabStop = False,
+                Dim btn As New Button With {.Text = ButtonText(b), .Width = w, .Dock = DockStyle.Right, .Enabled = b.Enabled, .TabStop = False,
                                             .FlatStyle = FlatStyle.Flat, .Margin = Padding.Empty, .Padding = Padding.Empty, .Tag = b,
                                             .Font = New Font(Font.FontFamily, 7.0F)}
                 btn.FlatAppearance.BorderSize = 1
@@ -588,8 +598,21 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ''' <summary>Combo/DropDown buttons open the drop-down, and so does a first button with no meaning of its own
+        ''' (a Glyph, or the value -5 the Designer files give their combos' arrows).</summary>
         Protected Shared Function OpensPopup(ByVal button As EditorButton) As Boolean
-            Return button.Kind = ButtonPredefines.Combo OrElse button.Kind = ButtonPredefines.DropDown
+            Return button.Kind = ButtonPredefines.Combo OrElse button.Kind = ButtonPredefines.DropDown OrElse
+                (button.Index = 0 AndAlso (button.Kind = ButtonPredefines.Glyph OrElse button.Kind = ButtonPredefines.Separator))
+        End Function
+
+        Protected Overrides Function HidesText() As Boolean
+            Return False
+        End Function
+
+        Protected Overrides Function ButtonText(ByVal b As EditorButton) As String
+            Dim t = MyBase.ButtonText(b)
+            If t = "" AndAlso OpensPopup(b) AndAlso (b.ImageOptions Is Nothing OrElse b.ImageOptions.Image Is Nothing) Then Return "▼"
+            Return t
         End Function
 
         Public Overrides Sub PerformButtonClick(ByVal button As EditorButton)

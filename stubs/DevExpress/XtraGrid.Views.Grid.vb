@@ -523,6 +523,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim r = _dgv.Rows(0)
                 r.Frozen = True
                 r.DefaultCellStyle.BackColor = Color.FromArgb(255, 255, 240)
+                r.DefaultCellStyle.SelectionBackColor = Color.FromArgb(235, 240, 250)
+                r.DefaultCellStyle.SelectionForeColor = Color.Black
                 For i = 0 To _dgv.Columns.Count - 1
                     If TypeOf _dgv.Columns(i) IsNot DataGridViewTextBoxColumn AndAlso TypeOf r.Cells(i) IsNot DataGridViewTextBoxCell Then r.Cells(i) = New DataGridViewTextBoxCell
                 Next

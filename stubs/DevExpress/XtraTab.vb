@@ -91,6 +91,7 @@ Namespace DevExpress.XtraTab
         Private ReadOnly _allPages As New List(Of XtraTabPage)
         Private _hiding As Boolean
         Private _prev As XtraTabPage
+        Private _pending As XtraTabPage
 
         Public Event SelectedPageChanged As TabPageChangedEventHandler
 
@@ -107,7 +108,14 @@ Namespace DevExpress.XtraTab
                 Return TryCast(SelectedTab, XtraTabPage)
             End Get
             Set(value As XtraTabPage)
-                If value IsNot Nothing AndAlso TabPages.Contains(value) Then SelectedTab = value
+                _pending = Nothing
+                If value Is Nothing Then Return
+                If TabPages.Contains(value) Then
+                    SelectedTab = value
+                    SyncPages()
+                ElseIf value.PageVisible Then
+                    _pending = value
+                End If
             End Set
         End Property
 
@@ -124,6 +132,26 @@ Namespace DevExpress.XtraTab
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            ApplyPending()
+        End Sub
+
+        ''' <summary>Selects a page the Designer chose before adding it.</summary>
+        Private Sub ApplyPending()
+            If _pending IsNot Nothing AndAlso TabPages.Contains(_pending) Then
+                Dim p = _pending
+                _pending = Nothing
+                SelectedTab = p
+            End If
+            SyncPages()
+        End Sub
+
+        ''' <summary>Shows only the selected page (Mono leaves a re-inserted page visible over the selected one).</summary>
+        Private Sub SyncPages()
+            Dim sel = SelectedTab
+            For Each p As TabPage In TabPages
+                If p IsNot sel AndAlso p.Visible Then p.Visible = False
+            Next
+            If sel IsNot Nothing AndAlso Not sel.Visible Then sel.Visible = True
         End Sub
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
@@ -152,6 +180,7 @@ Namespace DevExpress.XtraTab
             For Each p In _allPages.ToList()
                 If Not p.PageVisible Then ApplyPageVisible(p)
             Next
+            ApplyPending()
         End Sub
 
         ''' <summary>Takes a hidden page out of TabPages, or puts a shown one back in its designer order.</summary>
@@ -165,13 +194,16 @@ Namespace DevExpress.XtraTab
                         If p Is page Then Exit For
                         If TabPages.Contains(p) Then index += 1
                     Next
+                    Dim sel = SelectedTab
                     TabPages.Insert(index, page)
+                    If sel IsNot Nothing AndAlso SelectedTab IsNot sel Then SelectedTab = sel
                 Else
                     If TabPages.Contains(page) Then TabPages.Remove(page)
                 End If
             Finally
                 _hiding = False
             End Try
+            ApplyPending()
         End Sub
 
         Friend Sub ApplyImages()
@@ -185,6 +217,7 @@ Namespace DevExpress.XtraTab
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
+            SyncPages()
             Dim page = SelectedTabPage
             If page Is _prev Then Return
             Dim prev = _prev

@@ -80,7 +80,7 @@ Namespace Global.System.Data.SqlClient
                     BilinenMetinler.Add(metin)
                 End SyncLock
                 Return sonuc
-            Catch ex As PostgresException When ex.SqlState = "42P18" AndAlso Not tipli AndAlso (savepoint OrElse tx Is Nothing)
+            Catch ex As PostgresException When (ex.SqlState = "42P18" OrElse ex.SqlState = "42P08") AndAlso Not tipli AndAlso (savepoint OrElse tx Is Nothing)
                 If savepoint Then tx.Npg.Rollback("sqlclient_standin")
                 SyncLock TipliMetinler
                     TipliMetinler.Add(metin)
