@@ -13,16 +13,16 @@ Partial Public Class FrmArac
     ''' Built during field initialisation, before the constructor body, so KulInfo and Command must
     ''' already be set when the form is created.
     ''' </summary>
-    Private ReadOnly Yetki As New Obredex.Yetki.Controls(Islemler.KulInfo.KULYETKIKOD, Islemler.Command)
+    Private ReadOnly YetkiDenetim As New Obredex.Yetki.Controls(Islemler.KulInfo.KULYETKIKOD, Islemler.Command)
 #End Region
 
 #Region "Methods"
     ''' <summary>
-    ''' Shortcut that checks a vehicle permission against this form's Yetki; uyari controls whether
+    ''' Shortcut that checks a vehicle permission against this form's YetkiDenetim; uyari controls whether
     ''' a warning is shown.
     ''' </summary>
     Private Function Yetkili(izin As Obredex.Yetki.Arac, Optional uyari As Boolean = True) As Boolean
-        Return YetkiKontrol(izin, uyari, Yetki)
+        Return YetkiKontrol(izin, uyari, YetkiDenetim)
     End Function
 
     Public Sub New()

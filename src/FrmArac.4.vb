@@ -237,8 +237,8 @@ GROUP BY BAKHARMASRAF ORDER BY BAKHARMASRAF"
                 komut.Parameters.Clear()
                 komut.CommandText = "select RESIMDETAY from " & SirketName & "..RESIMLER WHERE RESIMREFNO=@pFleet1 AND RESIMMODUL=@pFleet2 AND RESIMKONU = @pFleet3 AND RESIMTIP=1 ORDER BY RESIMITEMNO ASC"
                 komut.Parameters.AddWithValue("@pFleet1", id)
-                komut.Parameters.AddWithValue("@pFleet2", Obredex.Enums.Moduller.İK)
-                komut.Parameters.AddWithValue("@pFleet3", Obredex.Enums.AracKonu.Resim)
+                komut.Parameters.AddWithValue("@pFleet2", 120)
+                komut.Parameters.AddWithValue("@pFleet3", CInt(Obredex.Enums.AracKonu.Arac))
                 Dim dtsi As New DataTable
                 Dim dasi As New SqlDataAdapter(komut)
                 ' Without photo permission the table stays empty, so the clear branch runs and no

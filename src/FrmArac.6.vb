@@ -80,7 +80,7 @@ Partial Public Class FrmArac
                     ' module, subject and type values are removed.
                     Command.CommandText = "DELETE FROM " & ObredexCommon.Islemler.SirketName & "..RESIMLER WHERE RESIMREFNO=@Id AND RESIMMODUL=@Modul AND RESIMKONU=@Konu AND RESIMTIP=1"
                     Command.Parameters.AddWithValue("@Modul", 120)
-                    Command.Parameters.AddWithValue("@Konu", 1)
+                    Command.Parameters.AddWithValue("@Konu", CInt(Enums.AracKonu.Arac))
                     Command.ExecuteNonQuery()
                     Command.CommandText = "DELETE FROM " & ObredexCommon.Islemler.IKName & "..TARC_BILGILERI WHERE ARACID=@Id"
                     ' Exactly one vehicle row must be removed. Throwing here leaves the

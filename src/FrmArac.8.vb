@@ -408,8 +408,8 @@ Partial Public Class FrmArac
 
     Private Sub txtdemirbasno_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtdemirbasno.ButtonClick
         Try
-            Dim frm As New ObredexDemirbasForms.FrmListDemirbas(False)
-            frm.ShowDialog()
+            Dim frm As New ObredexDemirbasForms.FrmListDemirbas(True)
+            If frm.ShowDialog() = DialogResult.OK AndAlso frm.Result.Count > 0 Then txtdemirbasno.Text = frm.Result(0).Kod
         Catch ex As Exception
 
         End Try

@@ -44,24 +44,24 @@ Partial Class FrmArac
     ''' ReadOnly holds the Image reference fixed for the form's lifetime. The image it points to is
     ''' not prevented from changing.
     ''' </summary>
-    Private ReadOnly BosResim As Image
+    Private ReadOnly BosResim As Image = My.Resources.Resources.ResimYok
     ''' <summary>
     ''' Con is a ObredexCommon Convert helper, not the database connection. The connection is Baglan.
-    ''' Like the other Dim fields here, it is Private at class level and starts as Nothing.
+    ''' Like the other Dim fields here, it is Private at class level.
     ''' </summary>
-    Dim Con As ObredexCommon.Obredex.Convert
+    Dim Con As New ObredexCommon.Obredex.Convert
     ''' <summary>
-    ''' One connection is shared by all methods of the form, and it is Nothing until something
-    ''' assigns it. Without MARS in the connection string, SqlConnection allows only one open
+    ''' One connection is shared by all methods of the form, made on the session's connection
+    ''' string. Without MARS in the connection string, SqlConnection allows only one open
     ''' DataReader at a time. Opening a second reader before the first is closed throws.
     ''' </summary>
-    Dim Baglan As SqlConnection
-    Dim Msg As ObredexCommon.Obredex.Editors.Messages
+    Dim Baglan As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+    Dim Msg As New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
     ''' <summary>
     ''' One command object is shared by every method of the form. SqlCommand keeps its CommandText
     ''' and Parameters between uses, so code that reuses komut has to reset both. Otherwise
     ''' parameters from an earlier statement stay in the collection, and adding a name that is
     ''' already there makes the statement fail.
     ''' </summary>
-    Dim komut As SqlCommand
+    Dim komut As New SqlCommand
 End Class

@@ -12,9 +12,9 @@ Public Class FrmAracResim
     ''' </summary>
     Private ReadOnly Sofor As Boolean
     Private Function Yetkili(izin As Yetki.Arac, Optional uyari As Boolean = True) As Boolean
-        Return FrmArac.YetkiKontrol(izin, uyari, Yetki)
+        Return FrmArac.YetkiKontrol(izin, uyari, YetkiDenetim)
     End Function
-    Private ReadOnly Yetki As New Yetki.Controls(KulInfo.KULYETKIKOD, Command)
+    Private ReadOnly YetkiDenetim As New Yetki.Controls(KulInfo.KULYETKIKOD, Command)
 #End Region
 #Region " KOD: Ekrana Çıkış Noktaları "
 

@@ -38,10 +38,10 @@ Partial Public Class FrmAracSefer
 
     ''' <summary>
     ''' Accepts only non-negative whole numbers. NumberStyles.Number allows thousands separators but
-    ''' not fractions.
+    ''' not fractions. The text is read in the current culture, the one the km editors' n0 mask shows it in.
     ''' </summary>
     Friend Shared Function KmOku(editor As TextEdit, ByRef deger As Decimal) As Boolean
-        Return Decimal.TryParse(editor.Text, NumberStyles.Number, KmKulturu, deger) AndAlso deger >= 0 _
+        Return Decimal.TryParse(editor.Text, NumberStyles.Number, CultureInfo.CurrentCulture, deger) AndAlso deger >= 0 _
             AndAlso Decimal.Truncate(deger) = deger
     End Function
 

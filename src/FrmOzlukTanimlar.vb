@@ -84,9 +84,9 @@ Public Class FrmOzlukTanimlar
 
             Liste()
 
-            ' Plain Kaydet clears the editors after saving. The other button keeps the saved
+            ' Kaydet && Yeni clears the editors after saving. Plain Kaydet keeps the saved
             ' record and its code on screen.
-            If e.Item.Name = "BrBttnKaydet" Then
+            If e.Item.Name = "BrBttnKaydetVeYeni" Then
                 YeniOzluk()
             Else
                 Msg.Mesaj("Kayıt İşlemi Başarıyla Tamamlandı ...", False)

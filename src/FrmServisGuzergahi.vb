@@ -108,7 +108,7 @@ ARACPLAKASI=@pARACPLAKASI
 WHERE GUZERGAHID=@pGUZERGAHID"
 
                 Cmd.Parameters.AddWithValue("@pGUZERGAHADI", txtGuzergahAdi.Text.Trim)
-                Cmd.Parameters.AddWithValue("@pGUZERGAHSAATI", txtGuzergahSaati.EditValue.ToString)
+                Cmd.Parameters.AddWithValue("@pGUZERGAHSAATI", CDate(txtGuzergahSaati.EditValue).ToString("HH:mm"))
                 Cmd.Parameters.AddWithValue("@pSOFORADI", txtSoforAdi.Text.Trim)
                 Cmd.Parameters.AddWithValue("@pARACPLAKASI", txtAracPlakasi.Text.Trim)
                 Cmd.Parameters.AddWithValue("@pGUZERGAHID", txtGuzergahID.Text.Trim)

@@ -12,7 +12,7 @@ Public Class FrmSnapDesign
 
     Public Sub New(dosyaKod As String)
         InitializeComponent()
-        DosyaKod = If(dosyaKod, "").Trim
+        Me.DosyaKod = If(dosyaKod, "").Trim
         Text = "Doküman Tasarımı - " & DosyaKod
     End Sub
 

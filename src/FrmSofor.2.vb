@@ -113,7 +113,7 @@ Partial Public Class FrmSofor
                 txtad.Text = SQLER("PERADISOYADI").ToString.Trim
                 txttcno.Text = SQLER("PERTCNO").ToString.Trim
                 txtdogumyeri.Text = SQLER("PERDOGUMYERI").ToString.Trim
-                txtdogumtar.Text = TarihYaz(SQLER("PERDOGUMTAR"))
+                txtdogumtar.Text = FrmArac.TarihYaz(SQLER("PERDOGUMTAR"))
                 txtbabaadi.Text = SQLER("PERBABAADI").ToString.Trim
                 txtanaadi.Text = SQLER("PERANNEADI").ToString.Trim
                 cinsiyet = SQLER("PERCINSIYET").ToString.Trim
@@ -131,7 +131,7 @@ Partial Public Class FrmSofor
                 txtehlcsinif.Text = SQLER("PEREHLSINIFI").ToString.Trim
                 txtehlno.Text = SQLER("PEREHLNO").ToString.Trim
                 txtehlverildigiyer.Text = SQLER("PERVERILDIGIYER").ToString.Trim
-                txtEhlVerilisTar.Text = TarihYaz(SQLER("PERVERILISTAR"))
+                txtEhlVerilisTar.Text = FrmArac.TarihYaz(SQLER("PERVERILISTAR"))
                 txtkangrubu.SelectedItem = SQLER("PERKANGRUBU").ToString.Trim
                 txtsrc.SelectedItem = SQLER("PERSRC").ToString.Trim
                 txtsrc2.SelectedItem = SQLER("PERSRC2").ToString.Trim
@@ -140,10 +140,10 @@ Partial Public Class FrmSofor
                 ' A NULL column yields Nothing, which as a Boolean is False, so the box is
                 ' unchecked.
                 chkpsikoteknik.Checked = If(IsDBNull(SQLER("PERPSIKOTEKNIK")), Nothing, Convert.ToBoolean(SQLER("PERPSIKOTEKNIK")))
-                txtPsikoGecerlilik.Text = TarihYaz(SQLER("PERPSIKOGECERLILIKTAR"))
-                txtisegiristar.Text = TarihYaz(SQLER("PERISEGIRISTAR"))
-                txtAyrilisTar.Text = TarihYaz(SQLER("PERAYRILISTAR"))
-                txtRaporTar.Text = TarihYaz(SQLER("PERRAPORTAR"))
+                txtPsikoGecerlilik.Text = FrmArac.TarihYaz(SQLER("PERPSIKOGECERLILIKTAR"))
+                txtisegiristar.Text = FrmArac.TarihYaz(SQLER("PERISEGIRISTAR"))
+                txtAyrilisTar.Text = FrmArac.TarihYaz(SQLER("PERAYRILISTAR"))
+                txtRaporTar.Text = FrmArac.TarihYaz(SQLER("PERRAPORTAR"))
                 txtsrcsertifikano.Text = SQLER("PERSERTIFIKANO").ToString.Trim
                 ' Two decimals with group separators in the current culture, e.g. 12500.5 shows as
                 ' "12,500.50" under en-US and "12.500,50" under tr-TR.

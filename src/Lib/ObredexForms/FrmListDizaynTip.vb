@@ -7,7 +7,7 @@ Namespace Global.ObredexForms
     ''' <summary>
     ''' The print designs of a module. The chosen design prints the given record: the record's
     ''' fields, one caption and value a line, in a print preview the user can print from.
-    ''' kod1..kod3 are the record keys the module's designs read (Arac_Task: vehicle id;
+    ''' kod1..kod3 are the record keys the module's designs read (Arac_Task: vehicle id; Sofor_Task: driver id;
     ''' IzinTippi: personnel id and leave request id).
     ''' </summary>
     Public Class FrmListDizaynTip
@@ -52,6 +52,14 @@ Namespace Global.ObredexForms
                                     ({"PERIZINBASTAR", "Başlangıç"}), ({"PERIZINBITTAR", "Bitiş"}), ({"PERIZINTOPSUREGUN", "Süre (Gün)"}),
                                     ({"PERIZINTOPSURESAAT", "Süre (Saat)"}), ({"PERIZINAMIR", "Amiri"}), ({"PERIZINTEL1", "Telefon"}),
                                     ({"PERIZINADRES", "İzin Adresi"}), ({"PERIZINSEBEP", "Sebep"}), ({"PERIZINACIKLAMA", "Açıklama"})}})
+                Case Moduller.Sofor_Task
+                    Dizaynlar.Add(New Dizayn With {
+                        .Ad = "Şoför Kartı",
+                        .Sorgu = "SELECT * FROM " & Ik & "..TARC_SOFOR WHERE PERID=@pKOD1",
+                        .Alanlar = {({"PERADISOYADI", "Adı Soyadı"}), ({"PERTCNO", "T.C. No"}), ({"PERDOGUMYERI", "Doğum Yeri"}),
+                                    ({"PERDOGUMTAR", "Doğum Tarihi"}), ({"PERTEL1", "Telefon"}), ({"PERADRES1", "Adres"}),
+                                    ({"PEREHLSINIFI", "Ehliyet Sınıfı"}), ({"PEREHLNO", "Ehliyet No"}), ({"PERSRC", "SRC"}),
+                                    ({"PERISEGIRISTAR", "İşe Giriş Tarihi"})}})
             End Select
 
             Dim Dt As New DataTable
