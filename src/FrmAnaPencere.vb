@@ -6,7 +6,7 @@ Public Class FrmAnaPencere
 
     ''' <summary>Başka hiçbir ekranın açmadığı ekranlar.</summary>
     Friend Shared ReadOnly Ekranlar As String() = {
-        "FrmArac", "FrmAracListesi", "FrmAracGenelParametre", "FrmAracSefer", "FrmSoforListesi", "FrmServisGuzergahi",
+        "FrmArac", "FrmAracListesi", "FrmAracPolice", "FrmAracGenelParametre", "FrmAracSefer", "FrmAracSeferListesi", "FrmSoforListesi", "FrmServisGuzergahi",
         "FrmPersonelList", "FrmSicil", "FrmTanimOnDeger", "FrmOzlukTanimlar", "FrmTanimDepartman", "FrmTanimGorev2",
         "FrmTanimMeslekKod", "FrmTanimTutanakDegerlendirme", "FrmListEgitim", "FrmListKaza", "FrmListTutanak", "FrmListZimmet",
         "FrmTanimIzin", "FrmTanimYillikIzinParametre", "FrmListIzinTalep", "FrmListIzin", "FrmListMasrafTalep",

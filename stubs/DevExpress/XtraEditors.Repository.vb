@@ -98,10 +98,21 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent EditValueChanging(sender, e)
         End Sub
 
+        Private _initCount As Integer
+
+        ''' <summary>True between BeginInit and EndInit (the Designer's InitializeComponent): editors raise no change events then.</summary>
+        Public ReadOnly Property IsLoading As Boolean
+            Get
+                Return _initCount > 0
+            End Get
+        End Property
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initCount += 1
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If _initCount > 0 Then _initCount -= 1
             OnPropertiesChanged()
         End Sub
     End Class

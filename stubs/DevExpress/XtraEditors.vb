@@ -200,9 +200,14 @@ Namespace DevExpress.XtraEditors
             Return value
         End Function
 
-        ''' <summary>Stores a value, raising EditValueChanging (may cancel), EditValueChanged and TextChanged.</summary>
+        ''' <summary>Stores a value, raising EditValueChanging (may cancel), EditValueChanged and TextChanged (none while the Properties load).</summary>
         Protected Sub SetEditValue(ByVal value As Object, ByVal refreshText As Boolean)
             If RepositoryItemLookUpEditBase.SameValue(_editValue, value) AndAlso (_editValue Is Nothing) = (value Is Nothing) AndAlso (_editValue Is Nothing OrElse value Is Nothing OrElse _editValue.GetType Is value.GetType) Then
+                If refreshText Then RefreshDisplay()
+                Return
+            End If
+            If _properties.IsLoading Then
+                _editValue = value
                 If refreshText Then RefreshDisplay()
                 Return
             End If
@@ -1333,7 +1338,7 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
 
         Private ReadOnly _panel As TableLayoutPanel
-        Private _lastIndex As Integer = -1
+        Private _selectedIndex As Integer = -1
 
         Public Event SelectedIndexChanged As EventHandler
 
@@ -1354,14 +1359,31 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ''' <summary>The checked item (kept by the control itself: items may share a value); EditValue is its value.</summary>
         Public Property SelectedIndex As Integer
             Get
-                Return Properties.Items.GetItemIndexByValue(EditValue)
+                Return _selectedIndex
             End Get
             Set(value As Integer)
-                If value < 0 OrElse value >= Properties.Items.Count Then EditValue = Nothing Else EditValue = Properties.Items(value).Value
+                If value < 0 OrElse value >= Properties.Items.Count Then value = -1
+                If value = _selectedIndex Then Return
+                _selectedIndex = value
+                RefreshDisplay()
+                SetEditValue(If(value < 0, Nothing, Properties.Items(value).Value), False)
+                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             End Set
         End Property
+
+        ''' <summary>Points the selection at the item holding EditValue unless the selected one holds it; True when it moved.</summary>
+        Private Function SyncIndex() As Boolean
+            Dim target = Properties.Items.GetItemIndexByValue(EditValue)
+            Dim i = _selectedIndex
+            Dim holds = i >= 0 AndAlso i < Properties.Items.Count AndAlso target >= 0 AndAlso Properties.Items.GetItemIndexByValue(Properties.Items(i).Value) = target
+            If Not holds Then i = target
+            If i = _selectedIndex Then Return False
+            _selectedIndex = i
+            Return True
+        End Function
 
         Protected Overrides Sub ApplyProperties()
             If _panel Is Nothing Then Return
@@ -1386,23 +1408,19 @@ Namespace DevExpress.XtraEditors
                 Dim index = i
                 AddHandler rb.CheckedChanged, Sub(s, e)
                                                   If Updating OrElse Not rb.Checked Then Return
-                                                  Updating = True
-                                                  Try
-                                                      SetEditValue(Properties.Items(index).Value, False)
-                                                  Finally
-                                                      Updating = False
-                                                  End Try
+                                                  SelectedIndex = index
                                               End Sub
                 ForwardEvents(rb)
                 _panel.Controls.Add(rb, i Mod cols, i \ cols)
             Next
             _panel.ResumeLayout()
+            SyncIndex()
             RefreshDisplay()
         End Sub
 
         Protected Overrides Sub RefreshDisplay()
             If _panel Is Nothing Then Return
-            Dim sel = SelectedIndex
+            Dim sel = _selectedIndex
             Updating = True
             Try
                 For Each rb As RadioButton In _panel.Controls.OfType(Of RadioButton)()
@@ -1414,12 +1432,10 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnEditValueChanged()
+            Dim moved = SyncIndex()
+            If moved Then RefreshDisplay()
             MyBase.OnEditValueChanged()
-            Dim i = SelectedIndex
-            If i <> _lastIndex Then
-                _lastIndex = i
-                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            End If
+            If moved Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 

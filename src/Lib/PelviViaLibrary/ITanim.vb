@@ -1,11 +1,28 @@
 Namespace Global.PelviVia.Library
 
     ''' <summary>
-    ''' Default values for new personnel cards, shared by the whole session. FrmTanimOnDeger sets
-    ''' them after it saves TIK_TANONDEGER.
+    ''' Default values for new personnel cards, shared by the whole session: read from TIK_TANONDEGER
+    ''' the first time they are used; FrmTanimOnDeger sets them after it saves that table.
     ''' </summary>
     Public NotInheritable Class ITanim
         Private Sub New()
+        End Sub
+
+        Shared Sub New()
+            Using cn As New SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString),
+                  cmd As New SqlClient.SqlCommand("SELECT * FROM [" & ObredexCommon.Islemler.IKName.Replace("]", "]]") & "]..TIK_TANONDEGER", cn)
+                cn.Open()
+                Using dr = cmd.ExecuteReader()
+                    If Not dr.Read() Then Return
+                    Dim deger = Function(ad As String) If(IsDBNull(dr(ad)), Nothing, dr(ad))
+                    Cinsiyet = dr("ONDEGERCINSIYET").ToString() = "1"
+                    Firma = deger("ONDEGERFIRMA") : IsYeri = deger("ONDEGERISYERI") : Gorev = deger("ONDEGERGOREV") : Departman = deger("ONDEGERDEPARTMAN")
+                    SigortaTur = dr("ONDEGERSIGORTATUR").ToString() : IstihdamDurum = dr("ONDEGERISTIHDAM").ToString()
+                    BankAd = dr("ONDEGERBANKAD").ToString() : BankSube = dr("ONDEGERBANKSUBE").ToString() : BankSubeKod = dr("ONDEGERBANKSUBEKOD").ToString()
+                    Ozkod1 = dr("ONDEGEROZKOD1").ToString() : Ozkod2 = dr("ONDEGEROZKOD2").ToString() : Ozkod3 = dr("ONDEGEROZKOD3").ToString()
+                    Ozkod4 = dr("ONDEGEROZKOD4").ToString() : Ozkod5 = dr("ONDEGEROZKOD5").ToString()
+                End Using
+            End Using
         End Sub
 
         ''' <summary>
