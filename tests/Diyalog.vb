@@ -37,11 +37,15 @@ Friend Module Diyalog
             If f Is Nothing OrElse f Is bekleyen Then Return
             bekleyen = f
         End SyncLock
-        f.BeginInvoke(Sub()
-                          Gosterilenler.Add(Metin(f))
-                          If cevaplar.Count > 0 Then cevaplar.Dequeue()(f) Else f.DialogResult = DialogResult.Cancel
-                          bekleyen = Nothing
-                      End Sub)
+        Try
+            f.BeginInvoke(Sub()
+                              Gosterilenler.Add(Metin(f))
+                              If cevaplar.Count > 0 Then cevaplar.Dequeue()(f) Else f.DialogResult = DialogResult.Cancel
+                              bekleyen = Nothing
+                          End Sub)
+        Catch ex As Exception When TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is ObjectDisposedException
+            bekleyen = Nothing ' closed before it could be answered
+        End Try
     End Sub
 
     Private Function Metin(c As Control) As String
