@@ -325,7 +325,7 @@ VALUES(@pFleet1,@pFleet2,@pFleet3,@pFleet4)"
                 ' wildcard. Example: "OTO*SER" becomes "%OTO%SER%". Code and name are filled only
                 ' when exactly one vendor matches. Zero or several matches leave the text as
                 ' typed.
-                Komut.CommandText = "SELECT count(*) as say FROM " & Islemler.SirketName & "..CARKART WITH(NOLOCK) WHERE CARKOD + '' + CARUNVAN LIKE '%' + @pFleet1 + '%'"
+                Komut.CommandText = "SELECT count(*) as say FROM CARKART WITH(NOLOCK) WHERE CARKOD + '' + CARUNVAN LIKE '%' + @pFleet1 + '%'"
                 Komut.Parameters.AddWithValue("@pFleet1", Replace(txtbakimcarkod.Text.Trim, "*", "%"))
                 Dim Kayit As Integer = 0
                 Kayit = Komut.ExecuteScalar
@@ -333,7 +333,7 @@ VALUES(@pFleet1,@pFleet2,@pFleet3,@pFleet4)"
                     If Baglan.State = ConnectionState.Open Then Baglan.Close()
                 Else
                     Komut.Parameters.Clear()
-                    Komut.CommandText = "SELECT top 1 CARKOD,CARUNVAN FROM " & Islemler.SirketName & "..CARKART WITH(NOLOCK) WHERE CARKOD + '' + CARUNVAN LIKE '%' + @pFleet1 + '%'"
+                    Komut.CommandText = "SELECT top 1 CARKOD,CARUNVAN FROM CARKART WITH(NOLOCK) WHERE CARKOD + '' + CARUNVAN LIKE '%' + @pFleet1 + '%'"
                     Komut.Parameters.AddWithValue("@pFleet1", Replace(txtbakimcarkod.Text.Trim, "*", "%"))
                     Dim Kayit2 As SqlDataReader = Komut.ExecuteReader
                     If Kayit2.Read = True Then
