@@ -255,13 +255,6 @@ Namespace DevExpress.XtraGrid.Columns
             Return Nothing
         End Function
 
-        Public Function ColumnByName(ByVal columnName As String) As GridColumn
-            For Each c In Me
-                If c.Name = columnName Then Return c
-            Next
-            Return Nothing
-        End Function
-
         Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As GridColumn
             Get
                 Return ColumnByFieldName(fieldName)

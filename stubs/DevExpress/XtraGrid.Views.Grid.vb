@@ -1013,35 +1013,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub ExportToPdf(ByVal filePath As String)
             GridExport.ToPdf(Me, filePath)
         End Sub
-
-        ''' <summary>Writes the columns' order, visibility, width and sort to an XML file.</summary>
-        Public Sub SaveLayoutToXml(ByVal xmlFile As String)
-            Dim doc As New Xml.Linq.XElement("Layout",
-                Columns.Select(Function(c) New Xml.Linq.XElement("Column",
-                    New Xml.Linq.XAttribute("Name", c.Name), New Xml.Linq.XAttribute("FieldName", c.FieldName),
-                    New Xml.Linq.XAttribute("VisibleIndex", c.VisibleIndex), New Xml.Linq.XAttribute("Width", c.Width),
-                    New Xml.Linq.XAttribute("SortOrder", CInt(c.SortOrder)))))
-            doc.Save(xmlFile)
-        End Sub
-
-        ''' <summary>Reads what SaveLayoutToXml wrote; columns not in the file stay as they are.</summary>
-        Public Sub RestoreLayoutFromXml(ByVal xmlFile As String)
-            If Not IO.File.Exists(xmlFile) Then Return
-            Dim doc = Xml.Linq.XElement.Load(xmlFile)
-            BeginUpdate()
-            Try
-                For Each x In doc.Elements("Column")
-                    Dim name = CStr(x.Attribute("Name"))
-                    Dim c = If(Columns.ColumnByName(name), Columns.ColumnByFieldName(CStr(x.Attribute("FieldName"))))
-                    If c Is Nothing OrElse Not c.OptionsColumn.AllowShowHide AndAlso Not c.Visible Then Continue For
-                    c.VisibleIndex = CInt(x.Attribute("VisibleIndex"))
-                    c.Width = CInt(x.Attribute("Width"))
-                    If x.Attribute("SortOrder") IsNot Nothing Then c.SortOrder = CType(CInt(x.Attribute("SortOrder")), DevExpress.Data.ColumnSortOrder)
-                Next
-            Finally
-                EndUpdate()
-            End Try
-        End Sub
 #End Region
 
         Protected Overrides Sub Dispose(disposing As Boolean)
