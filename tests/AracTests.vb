@@ -31,33 +31,12 @@ Public Class AracTests
         f.txtbekle.Text = "0" : f.Close() : f.Dispose()
     End Sub
 
-    Private Shared Function Deger(sql As String, ParamArray p As Object()) As Object
-        Dim k = ObredexCommon.Islemler.Command
-        k.Parameters.Clear()
-        k.CommandText = sql
-        For i = 0 To p.Length - 1 : k.Parameters.AddWithValue("@p" & i, p(i)) : Next
-        k.Connection.Open()
-        Try
-            Return k.ExecuteScalar()
-        Finally
-            k.Connection.Close()
-        End Try
-    End Function
-
-    Private Shared Function Sayi(sql As String, ParamArray p As Object()) As Integer
-        Return CInt(Deger(sql, p))
-    End Function
-
     Private Shared Function Say(tabloKosul As String, ParamArray p As Object()) As Integer
         Return Sayi("SELECT COUNT(*) FROM " & If(tabloKosul.Contains(".."), "", "IK..") & tabloKosul, p)
     End Function
 
     Private Shared Sub Tamam(n As Integer)
         Diyalog.Cevapla(Enumerable.Repeat(DialogResult.OK, n).ToArray())
-    End Sub
-
-    Private Shared Sub Gosterildi(metin As String)
-        Assert.True(Diyalog.Gosterilenler.Any(Function(s) s.Contains(metin)), metin & " <> " & String.Join(" | ", Diyalog.Gosterilenler))
     End Sub
 
     ''' <summary>A modal answer that records the dialog's class and closes it.</summary>
@@ -67,10 +46,6 @@ Public Class AracTests
                    d.DialogResult = DialogResult.Cancel
                End Sub
     End Function
-
-    Private Shared Sub CiftTikla(c As Control)
-        GetType(Control).GetMethod("OnDoubleClick", Gizli).Invoke(c, {EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub Kart_KaydetGuncelleVeKaydetYeni()
@@ -203,7 +178,7 @@ Public Class AracTests
         Dim a = Kaydet(f, "34ARC011")
         Dim yol = IO.Path.Combine(IO.Path.GetTempPath(), "arac_foto.png")
         Using bmp As New Bitmap(4, 3) : bmp.Save(yol, Imaging.ImageFormat.Png) : End Using
-        Diyalog.Cevapla(Dosya.Sec(yol))
+        Diyalog.Cevapla(Sub(d) DosyaSec(d, yol))
         f.btnFotoEkle.PerformClick()
         Tamam(2)
         f.btnKaydet.PerformClick()
@@ -261,11 +236,11 @@ Public Class AracTests
         Assert.Equal("", f.txtnot.Text)
         Dim yol = IO.Path.Combine(IO.Path.GetTempPath(), "arac_not.txt")
         IO.File.WriteAllText(yol, "Yağ değişimi 12000 km")
-        Diyalog.Cevapla(Dosya.Sec(yol))
+        Diyalog.Cevapla(Sub(d) DosyaSec(d, yol))
         f.BarButtonItem2.PerformClick()
         Assert.Equal("Yağ değişimi 12000 km", f.txtnot.Text)
         Dim cikti = IO.Path.Combine(IO.Path.GetTempPath(), "arac_not_" & Guid.NewGuid.ToString("N") & ".txt")
-        Diyalog.Cevapla(Dosya.Sec(cikti))
+        Diyalog.Cevapla(Sub(d) DosyaSec(d, cikti))
         f.BarButtonItem3.PerformClick()
         Assert.Equal("Yağ değişimi 12000 km", IO.File.ReadAllText(cikti, Text.Encoding.Default))
         Kapat(f)
@@ -547,7 +522,7 @@ Public Class AracTests
         Diyalog.Cevapla(Sub(d)
                             Dim x = CType(d, ObredexForms.FrmExport)
                             x.txtBicim.SelectedIndex = 2 : x.chkAc.Checked = False
-                            Diyalog.Cevapla(Dosya.Sec(yol))
+                            Diyalog.Cevapla(Sub(kutu) DosyaSec(kutu, yol))
                             Diyalog.Cevapla(Sub(m) m.DialogResult = DialogResult.OK)
                             x.btnDisaVer.PerformClick()
                         End Sub)
@@ -581,18 +556,3 @@ Public Class AracTests
     End Sub
 
 End Class
-
-''' <summary>Answers Mono's file dialogs: types the path into the file name box and presses Open/Save.</summary>
-Friend Module Dosya
-    Friend Function Sec(yol As String) As Action(Of Form)
-        Return Sub(d)
-                   Dim kutu = Tumu(d).OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
-                   kutu.Text = yol
-                   Tumu(d).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
-               End Sub
-    End Function
-
-    Private Function Tumu(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tumu(x)))
-    End Function
-End Module

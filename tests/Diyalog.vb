@@ -54,4 +54,32 @@ Friend Module Diyalog
         Dim metinler = {c.Text, If(kutuMetni?.GetValue(c), "").ToString()}
         Return String.Join(" ", metinler.Concat(c.Controls.Cast(Of Control).Select(AddressOf Metin)).Where(Function(x) x <> ""))
     End Function
+
+    ''' <summary>Every text the dialogs showed since the last answers were queued, joined with "|".</summary>
+    Friend Function Mesajlar() As String
+        Return String.Join("|", Gosterilenler)
+    End Function
+
+    Friend Sub Gosterildi(metin As String)
+        Assert.True(Gosterilenler.Any(Function(s) s.Contains(metin)), metin & " <> " & String.Join(" | ", Gosterilenler))
+    End Sub
+
+    ''' <summary>The modal form the action opens (closed with Cancel); clears what was shown before.</summary>
+    Friend Function Acilan(islem As Action) As Form
+        Dim f As Form = Nothing
+        Cevapla()
+        Cevapla(Sub(d)
+                    f = d
+                    d.DialogResult = DialogResult.Cancel
+                End Sub)
+        islem() : Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Answers Mono's own open/save file dialog: types the path into the file name box and presses Open/Save.</summary>
+    Friend Sub DosyaSec(f As Form, yol As String)
+        Dim ad = Kontroller(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
+        ad.Text = yol
+        Kontroller(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
+    End Sub
 End Module

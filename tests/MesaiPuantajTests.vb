@@ -11,26 +11,9 @@ Public Class MesaiPuantajTests
     Private Shared ReadOnly Ay As Date = New Date(Date.Today.Year, Date.Today.Month, 1).AddMonths(-1)
 
     Private Shared Sub Tikla(item As BarItem, Optional bekle As Boolean = True)
-        GetType(BarItem).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, {Nothing})
+        item.PerformClick()
         If bekle Then Application.DoEvents()
     End Sub
-
-    Private Shared Function Tablo(sql As String, ParamArray p() As Object) As DataTable
-        ' The program's own SQL Server stand-in, reached late-bound (the framework has the same names).
-        Dim komut As Object = ObredexCommon.Islemler.Command, asm = komut.GetType.Assembly
-        Dim cmd As Object = Activator.CreateInstance(komut.GetType, sql, Activator.CreateInstance(komut.Connection.GetType, komut.Connection.ConnectionString))
-        For i = 0 To p.Length - 1 : cmd.Parameters.AddWithValue("@p" & i, p(i)) : Next
-        Dim t As New DataTable
-        Dim da As Object = Activator.CreateInstance(asm.GetType("System.Data.SqlClient.SqlDataAdapter"), cmd)
-        da.Fill(t)
-        cmd.Connection.Dispose()
-        Return t
-    End Function
-
-    Private Shared Function Deger(sql As String, ParamArray p() As Object) As Object
-        Dim t = Tablo(sql, p)
-        Return If(t.Rows.Count = 0, Nothing, t.Rows(0)(0))
-    End Function
 
     Private Shared Sub Bekle(kosul As Func(Of Boolean))
         Dim son = Date.Now.AddSeconds(90)
@@ -38,38 +21,6 @@ Public Class MesaiPuantajTests
             Application.DoEvents() : Thread.Sleep(20)
         Loop
         Assert.True(kosul(), "zaman aşımı")
-    End Sub
-
-    ''' <summary>Double-clicks a data row as a user does: the pointer goes over the row, then the grid gets the double click.</summary>
-    Private Shared Sub CiftTikla(grid As GridControl, view As GridView, satir As Integer)
-        view.FocusedRowHandle = satir
-        Application.DoEvents()
-        Dim dgv = Alt(grid).OfType(Of DataGridView).First(Function(d) d.Visible)
-        For i = 0 To dgv.RowCount - 1
-            Dim r = dgv.GetCellDisplayRectangle(0, i, False)
-            Cursor.Position = dgv.PointToScreen(New Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
-            If view.CalcHitInfo(grid.PointToClient(Control.MousePosition)).RowHandle = satir Then Exit For
-        Next
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Function Alt(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Alt(x)))
-    End Function
-
-    Private Shared Function Goster(Of T As Form)(f As T) As T
-        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        f.Show() : Application.DoEvents()
-        Return f
-    End Function
-
-    Private Shared Function Goruldu() As String
-        Return String.Join("|", Diyalog.Gosterilenler)
-    End Function
-
-    Private Shared Sub Gordu(parca As String)
-        Assert.True(Diyalog.Gosterilenler.Any(Function(x) x.Contains(parca)), parca & ": " & Goruldu())
     End Sub
 
     Private Shared Sub Evet()
@@ -82,7 +33,7 @@ Public Class MesaiPuantajTests
 
     ''' <summary>Every dialog shown since the last answers were queued held one of these texts (no error).</summary>
     Private Shared Sub Yalniz(ParamArray parcalar As String())
-        Assert.True(Diyalog.Gosterilenler.All(Function(x) parcalar.Any(Function(p) x.Contains(p))), Goruldu())
+        Assert.True(Diyalog.Gosterilenler.All(Function(x) parcalar.Any(Function(p) x.Contains(p))), Mesajlar())
     End Sub
 
     Private Shared Function Personel(pk As String, ad As String, dep As Integer) As Integer
@@ -128,17 +79,6 @@ Public Class MesaiPuantajTests
         Dim e As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(metin)
         f.viewAylik.GetType.GetMethod("RaiseValidatingEditor", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.viewAylik, {e})
         Return If(e.Valid, "", e.ErrorText)
-    End Function
-
-    ''' <summary>Clicks the item and returns the type of the modal form it opened (closed again with Cancel).</summary>
-    Private Shared Function Acilan(item As BarItem) As String
-        Dim tip = ""
-        Diyalog.Cevapla(Sub(d)
-                            tip = d.GetType.Name
-                            d.DialogResult = DialogResult.Cancel
-                        End Sub)
-        Tikla(item)
-        Return tip
     End Function
 
     Private Shared Function AylikTablo(f As FrmAylikPuantaj) As DataTable
@@ -192,7 +132,7 @@ Public Class MesaiPuantajTests
             f.viewCalisma.SetRowCellValue(f.viewCalisma.LocateByValue("PLNTARIH", cumartesi), "PLNCSTID", saat)
             Evet() : Tikla(f.btnKaydet)
             Yalniz("kaydedil")
-            Dim plan = Tablo("SELECT PLNTARIH,PLNCSTID,PLNTATID,PLNTATBAS FROM IK..TIK_YILLIKCALISMAPLAN WHERE PLNCGRID=@p0 AND PLNTARIH BETWEEN @p1 AND @p2", grup, Ay, bit)
+            Dim plan = Sorgu("SELECT PLNTARIH,PLNCSTID,PLNTATID,PLNTATBAS FROM IK..TIK_YILLIKCALISMAPLAN WHERE PLNCGRID=@p0 AND PLNTARIH BETWEEN @p1 AND @p2", grup, Ay, bit)
             Assert.Equal(bit.Day, plan.Rows.Count)
             Dim cmt = plan.Select("PLNTARIH='" & cumartesi.ToString("yyyy-MM-dd") & "'")(0)
             Assert.Equal(saat, CInt(cmt("PLNCSTID"))) : Assert.Equal(haftaTatili, CInt(cmt("PLNTATID")))
@@ -243,7 +183,7 @@ Public Class MesaiPuantajTests
             Assert.Equal(200D, CDec(ra("EKSAATTUTAR")))
 
             Kaydet(f) : Yalniz("kaydedil")
-            Dim kayit = Tablo("SELECT AYPKESINTI,AYPEKSAAT,AYPACIKLAMA,AYPGUNCELTAR FROM IK..TIK_PERPUANTAJAYLIK WHERE AYPPERID=@p0 AND AYPDONEM=@p1", a, Ay)
+            Dim kayit = Sorgu("SELECT AYPKESINTI,AYPEKSAAT,AYPACIKLAMA,AYPGUNCELTAR FROM IK..TIK_PERPUANTAJAYLIK WHERE AYPPERID=@p0 AND AYPDONEM=@p1", a, Ay)
             Assert.Equal(100D, CDec(kayit.Rows(0)("AYPKESINTI"))) : Assert.Equal("MS not", kayit.Rows(0)("AYPACIKLAMA"))
             Assert.Equal(bit.Day, CInt(Deger("SELECT COUNT(*) FROM IK..TIK_PERPUANTAJ WHERE PUIPERID=@p0 AND PUITARIH BETWEEN @p1 AND @p2", a, Ay, bit)))
             Assert.Equal(480, CInt(Deger("SELECT PUIYILLIKIZIN FROM IK..TIK_PERPUANTAJ WHERE PUIPERID=@p0 AND PUITARIH=@p1", a, isGunleri(3))))
@@ -258,22 +198,22 @@ Public Class MesaiPuantajTests
             ' A punch added after the calculation stops the save.
             Deger("INSERT INTO IK..TIK_GIRISCIKIS(PKNO,GTARIH,GSAAT,CTARIH,CSAAT) VALUES('MSB1',@p0,'08:00:00',@p0,'12:00:00'); SELECT 1", isGunleri(1))
             Kaydet(f)
-            Gordu("hareket, izin, vardiya, ücret veya puantaj kaydı değişmiş")
+            Gosterildi("hareket, izin, vardiya, ücret veya puantaj kaydı değişmiş")
 
             ' Export, then close with unsaved entries: kept on No, closed on Yes.
-            Assert.Equal("FrmExport", Acilan(f.btnDisaVer))
+            Assert.Equal("FrmExport", Acilan(Sub() Tikla(f.btnDisaVer))?.GetType.Name)
             f.viewAylik.SetRowCellValue(h, "BES", 5D)
             Hayir() : f.Close() : Application.DoEvents()
-            Assert.True(f.Visible) : Gordu("Kaydedilmemiş tutar girişleri var")
+            Assert.True(f.Visible) : Gosterildi("Kaydedilmemiş tutar girişleri var")
             Evet() : f.Close() : Application.DoEvents()
-            Assert.False(f.Visible, "kapanmadı " & Goruldu())
+            Assert.False(f.Visible, "kapanmadı " & Mesajlar())
         End Using
 
         ' Definitions in use cannot be deleted.
         Using f = Goster(New FrmTanimTatil)
-            CiftTikla(f.grdTatil, f.viewTatil, f.viewTatil.LocateByValue("TATID", arife))
+            CiftTikla(f.viewTatil, f.viewTatil.LocateByValue("TATID", arife))
             Evet() : Tikla(f.btnSil)
-            Gordu("Yıllık planda kullanılan tatil silinemez")
+            Gosterildi("Yıllık planda kullanılan tatil silinemez")
         End Using
     End Sub
 
@@ -282,15 +222,15 @@ Public Class MesaiPuantajTests
         Oturum.Hazirla()
         Dim id = SaatTanimla("MS-T1")
         Using f = Goster(New FrmTanimCalismaSaatleri)
-            CiftTikla(f.grdTanimlar, f.viewTanimlar, f.viewTanimlar.LocateByValue("CSTID", id))
+            CiftTikla(f.viewTanimlar, f.viewTanimlar.LocateByValue("CSTID", id))
             Assert.Equal("MS-T1", f.txtKod.Text)
             ' Slice updated, a second break added, opened and removed again.
             f.tabDetaylar.SelectedTabPage = f.tabDilimler : Application.DoEvents()
-            CiftTikla(f.grdDilimler, f.viewDilimler, 0)
+            CiftTikla(f.viewDilimler, 0)
             f.txtMaxSure.Text = "08:00" : Tikla(f.btnDilimGuncelle)
             f.tabDetaylar.SelectedTabPage = f.tabMolalar : Application.DoEvents()
             f.txtMolaAd.Text = "Çay" : f.txtMolaBas.EditValue = Date.Today.AddHours(15) : f.txtMolaBit.EditValue = Date.Today.AddHours(15.25) : Tikla(f.btnMolaEkle)
-            CiftTikla(f.grdMolalar, f.viewMolalar, 1)
+            CiftTikla(f.viewMolalar, 1)
             Assert.Equal("Çay", f.txtMolaAd.Text)
             Evet() : Tikla(f.btnMolaSil)
             Evet() : Tikla(f.btnKaydet)
@@ -300,12 +240,12 @@ Public Class MesaiPuantajTests
             ' Changed meanwhile by someone else: the version check refuses the save.
             Deger("UPDATE IK..TIK_CALISMASAAT SET CSTADI=CSTADI WHERE CSTID=@p0; SELECT 1", id)
             f.txtAd.Text = "MS-T1 yeni" : Diyalog.Cevapla() : Tikla(f.btnKaydet)
-            Gordu("Tanım başka kullanıcı tarafından değiştirilmiş")
+            Gosterildi("Tanım başka kullanıcı tarafından değiştirilmiş")
             ' A new definition: each check of the save in turn.
             Evet() : Tikla(f.btnYeni)
             f.txtKod.Text = "MS-T1" : f.txtAd.Text = "İkinci"
             Dim kaydet = Sub(mesaj As String)
-                             Diyalog.Cevapla() : Tikla(f.btnKaydet) : Gordu(mesaj)
+                             Diyalog.Cevapla() : Tikla(f.btnKaydet) : Gosterildi(mesaj)
                          End Sub
             f.txtMolaAd.Text = "Taslak" : kaydet("önce Ekle / Güncelle")
             Evet() : Tikla(f.btnMolaYeni) : kaydet("Aktif tanıma en az bir çalışma dilimi")
@@ -316,17 +256,17 @@ Public Class MesaiPuantajTests
             ' A definition used in a plan is not deleted; an unused one is.
             Deger("INSERT INTO IK..TIK_YILLIKCALISMAPLAN(PLNCGRID,PLNTARIH,PLNCSTID) VALUES(-7,@p0,@p1); SELECT 1", Ay, id)
             Evet() : Tikla(f.btnYeni)
-            CiftTikla(f.grdTanimlar, f.viewTanimlar, f.viewTanimlar.LocateByValue("CSTID", id))
+            CiftTikla(f.viewTanimlar, f.viewTanimlar.LocateByValue("CSTID", id))
             Evet() : Tikla(f.btnSil)
-            Gordu("Yıllık planda kullanılan çalışma saati silinemez")
+            Gosterildi("Yıllık planda kullanılan çalışma saati silinemez")
             Deger("DELETE FROM IK..TIK_YILLIKCALISMAPLAN WHERE PLNCGRID=-7; SELECT 1")
             Evet() : Tikla(f.btnSil)
             Assert.Equal(0, CInt(Deger("SELECT COUNT(*) FROM IK..TIK_CALISMASAAT WHERE CSTID=@p0", id)))
-            Assert.Equal("FrmExport", Acilan(f.btnDisaVer))
+            Assert.Equal("FrmExport", Acilan(Sub() Tikla(f.btnDisaVer))?.GetType.Name)
             f.txtAd.Text = "değişti" : Hayir() : Tikla(f.btnKapat)
-            Assert.True(f.Visible) : Gordu("Kaydedilmemiş tanım")
+            Assert.True(f.Visible) : Gosterildi("Kaydedilmemiş tanım")
             Evet() : Tikla(f.btnKapat)
-            Assert.False(f.Visible, "kapanmadı " & Goruldu())
+            Assert.False(f.Visible, "kapanmadı " & Mesajlar())
         End Using
     End Sub
 
@@ -335,29 +275,29 @@ Public Class MesaiPuantajTests
         Oturum.Hazirla()
         Dim id = TatilTanimla("MS Bayram", "07:30", 8)
         Using f = Goster(New FrmTanimTatil)
-            CiftTikla(f.grdTatil, f.viewTatil, f.viewTatil.LocateByValue("TATID", id))
+            CiftTikla(f.viewTatil, f.viewTatil.LocateByValue("TATID", id))
             Assert.Equal("07:30", f.txtHak.Text)
-            Assert.Equal("FrmExport", Acilan(f.btnDisaVer))
+            Assert.Equal("FrmExport", Acilan(Sub() Tikla(f.btnDisaVer))?.GetType.Name)
             f.txtHak.Text = "04:00" : Evet() : Tikla(f.btnKaydet)
             Assert.Equal(240, CInt(Deger("SELECT TATHAKDAKIKA FROM IK..TIK_TATILTANIM WHERE TATID=@p0", id)))
             f.txtHak.Text = "25:00" : Diyalog.Cevapla() : Tikla(f.btnKaydet)
-            Gordu("Hak edilen süre 00:00 ile 24:00 arasında")
+            Gosterildi("Hak edilen süre 00:00 ile 24:00 arasında")
             f.txtHak.Text = "04:00"
             Evet() : Tikla(f.btnYeni)
             f.txtAd.Text = "MS Bayram" : Diyalog.Cevapla() : Tikla(f.btnKaydet)
-            Gordu("Bu tatil adı zaten kullanılıyor")
+            Gosterildi("Bu tatil adı zaten kullanılıyor")
             Evet() : Tikla(f.btnYeni)
-            CiftTikla(f.grdTatil, f.viewTatil, f.viewTatil.LocateByValue("TATID", id))
+            CiftTikla(f.viewTatil, f.viewTatil.LocateByValue("TATID", id))
             Evet() : Tikla(f.btnSil)
             Assert.Equal(0, CInt(Deger("SELECT COUNT(*) FROM IK..TIK_TATILTANIM WHERE TATID=@p0", id)))
             f.txtAd.Text = "MS Bayram 2" : Evet() : Tikla(f.btnKaydet)
             Deger("UPDATE IK..TIK_TATILTANIM SET TATADI=TATADI WHERE TATADI='MS Bayram 2'; SELECT 1")
             f.txtHak.Text = "01:00" : Diyalog.Cevapla() : Tikla(f.btnKaydet)
-            Gordu("Tatil başka kullanıcı tarafından değiştirilmiş")
+            Gosterildi("Tatil başka kullanıcı tarafından değiştirilmiş")
             Hayir() : Tikla(f.btnKapat)
             Assert.True(f.Visible)
             Evet() : Tikla(f.btnKapat)
-            Assert.False(f.Visible, "kapanmadı " & Goruldu())
+            Assert.False(f.Visible, "kapanmadı " & Mesajlar())
         End Using
     End Sub
 
@@ -372,18 +312,18 @@ Public Class MesaiPuantajTests
                 f.txtGrupAna.Text = "MS Plan" : f.txtGrupAlt.Text = altAd
                 Evet() : Tikla(f.btnGrupKaydet)
             Next
-            Gordu("Bu ana/alt grup zaten tanımlı")
+            Gosterildi("Bu ana/alt grup zaten tanımlı")
             Dim grup = CInt(Deger("SELECT CGRID FROM IK..TIK_CALISMAGRUP WHERE CGRANA='MS Plan' AND CGRALT='P1'"))
             Evet() : Tikla(f.btnGrupYeni)
             f.txtAlt.EditValue = grup : f.txtYil.Value = Ay.Year
             Assert.Equal(grup, CInt(f.txtAlt.EditValue))
             f.tablar.SelectedTabPage = f.tabCalisma
             f.txtBas.EditValue = Ay.AddYears(-1) : Diyalog.Cevapla() : Tikla(f.btnCalismaAktar)
-            Gordu("Seçili yıl içinde geçerli bir başlangıç")
+            Gosterildi("Seçili yıl içinde geçerli bir başlangıç")
             f.txtBas.EditValue = Ay : f.txtBit.EditValue = Ay.AddDays(6) : Diyalog.Cevapla() : Tikla(f.btnCalismaAktar)
-            Gordu("En az bir gün için tanım seçiniz")
+            Gosterildi("En az bir gün için tanım seçiniz")
             Diyalog.Cevapla() : Tikla(f.btnOzelTatil)
-            Gordu("Tatil tanımı seçiniz")
+            Gosterildi("Tatil tanımı seçiniz")
             f.txtCalPzt.EditValue = saat : f.txtCalSal.EditValue = saat : Tikla(f.btnCalismaAktar)
             Evet() : Tikla(f.btnKaydet)
             Assert.Equal(2, CInt(Deger("SELECT COUNT(*) FROM IK..TIK_YILLIKCALISMAPLAN WHERE PLNCGRID=@p0", grup)))
@@ -391,31 +331,31 @@ Public Class MesaiPuantajTests
             Deger("UPDATE IK..TIK_YILLIKCALISMAPLAN SET PLNTATID=NULL WHERE PLNCGRID=@p0; SELECT 1", grup)
             f.txtCalCar.EditValue = saat : Tikla(f.btnCalismaAktar)
             Diyalog.Cevapla() : Tikla(f.btnKaydet)
-            Gordu("başka kullanıcı tarafından değiştirildi")
+            Gosterildi("başka kullanıcı tarafından değiştirildi")
             Evet() : Tikla(f.btnYenile)
             ' Assign the person, open the assignment and remove it.
             f.tablar.SelectedTabPage = f.tabPersonel : Application.DoEvents()
             f.txtPersonel.EditValue = p : Evet() : Tikla(f.btnAtamaKaydet)
             Assert.Equal(grup, CInt(Deger("SELECT PCGCGRID FROM IK..TIK_PERCALISMAGRUP WHERE PCGPERID=@p0", p)))
-            CiftTikla(f.grdPersoneller, f.viewPersoneller, 0)
+            CiftTikla(f.viewPersoneller, 0)
             Evet() : Tikla(f.btnAtamaSil)
             Assert.Equal(0, CInt(Deger("SELECT COUNT(*) FROM IK..TIK_PERCALISMAGRUP WHERE PCGPERID=@p0", p)))
             ' A group with a plan is not deleted; an unused one is.
             f.tablar.SelectedTabPage = f.tabGruplar : Application.DoEvents()
-            CiftTikla(f.grdGruplar, f.viewGruplar, f.viewGruplar.LocateByValue("CGRID", grup))
+            CiftTikla(f.viewGruplar, f.viewGruplar.LocateByValue("CGRID", grup))
             Evet() : Tikla(f.btnGrupSil)
-            Gordu("kullanılan grup silinemez")
-            CiftTikla(f.grdGruplar, f.viewGruplar, f.viewGruplar.LocateByValue("CGRALT", "P2"))
+            Gosterildi("kullanılan grup silinemez")
+            CiftTikla(f.viewGruplar, f.viewGruplar.LocateByValue("CGRALT", "P2"))
             Evet() : Tikla(f.btnGrupSil)
             Assert.Equal(0, CInt(Deger("SELECT COUNT(*) FROM IK..TIK_CALISMAGRUP WHERE CGRANA='MS Plan' AND CGRALT='P2'")))
-            Assert.Equal("FrmTanimCalismaSaatleri", Acilan(f.btnSaatTanim))
+            Assert.Equal("FrmTanimCalismaSaatleri", Acilan(Sub() Tikla(f.btnSaatTanim))?.GetType.Name)
             f.tablar.SelectedTabPage = f.tabCalisma
-            Assert.Equal("FrmExport", Acilan(f.btnDisaVer))
+            Assert.Equal("FrmExport", Acilan(Sub() Tikla(f.btnDisaVer))?.GetType.Name)
             f.txtCalPer.EditValue = saat : Tikla(f.btnCalismaAktar)
             Hayir() : Tikla(f.btnKapat)
-            Assert.True(f.Visible) : Gordu("Kaydedilmemiş plan")
+            Assert.True(f.Visible) : Gosterildi("Kaydedilmemiş plan")
             Evet() : Tikla(f.btnKapat)
-            Assert.False(f.Visible, "kapanmadı " & Goruldu())
+            Assert.False(f.Visible, "kapanmadı " & Mesajlar())
         End Using
     End Sub
 
@@ -425,7 +365,7 @@ Public Class MesaiPuantajTests
         Dim p = Personel("MSD1", "Deniz", 9103), gun = Ay.AddDays(9)
         Using GirisCikis(p, "MSD1", Nothing, gun, "08:00", "12:00") : End Using
         Yalniz("kaydedilsin")
-        Dim satir = Tablo("SELECT GIRCIKID,PKNO,GTARIH,GSAAT,CTARIH,CSAAT,GUNCELLEMETARIHI,SOURCEKEY FROM IK..TIK_GIRISCIKIS WHERE PKNO='MSD1'").Rows(0)
+        Dim satir = Sorgu("SELECT GIRCIKID,PKNO,GTARIH,GSAAT,CTARIH,CSAAT,GUNCELLEMETARIHI,SOURCEKEY FROM IK..TIK_GIRISCIKIS WHERE PKNO='MSD1'").Rows(0)
         Assert.StartsWith("MANUEL|", satir("SOURCEKEY").ToString)
         Using f = GirisCikis(p, "MSD1", satir, gun, "08:00", "13:00")
             Assert.Equal(DialogResult.OK, f.DialogResult)
@@ -436,17 +376,17 @@ Public Class MesaiPuantajTests
                           ({"12:00", "08:00", "0", "Çıkış, girişten sonra olmalıdır"}), ({"08:00", "14:00", "0", "seçilen güne ait kaydı var"}),
                           ({"22:00", "09:00", "-1", "çakışıyor"}), ({"23:00", Nothing, "5", "başka bir açık girişi var"})}
             Using f = GirisCikis(p, "MSD1", Nothing, gun.AddDays(CInt(hata(2))), hata(0), hata(1), gun)
-                Assert.True(f.Visible) : Gordu(hata(3))
+                Assert.True(f.Visible) : Gosterildi(hata(3))
             End Using
         Next
         Using f = GirisCikis(p, "MSD1", Nothing, gun.AddDays(7), "08:00", Nothing)
             f.txtCikisTarihi.EditValue = gun.AddDays(7) : Diyalog.Cevapla() : f.btnKaydet.PerformClick()
-            Gordu("Çıkış tarihi ve saati birlikte")
+            Gosterildi("Çıkış tarihi ve saati birlikte")
         End Using
         ' A stored time that is not a time stops the overlap check.
         Deger("INSERT INTO IK..TIK_GIRISCIKIS(PKNO,GTARIH,GSAAT) VALUES('MSD1',@p0,'8.00x'); SELECT 1", gun.AddDays(12))
         Using f = GirisCikis(p, "MSD1", Nothing, gun.AddDays(1), "08:00", "09:00")
-            Gordu("Geçerli bir saat giriniz")
+            Gosterildi("Geçerli bir saat giriniz")
         End Using
     End Sub
 
@@ -459,7 +399,7 @@ Public Class MesaiPuantajTests
             Tikla(f.btnYenile)
             Dim t = CType(f.GridControlGirisCikis.DataSource, DataTable)
             Assert.Equal(1, t.Select("PKNO='MSL1'").Length)
-            Assert.Equal("FrmExport", Acilan(f.btnDisaVer))
+            Assert.Equal("FrmExport", Acilan(Sub() Tikla(f.btnDisaVer))?.GetType.Name)
         End Using
     End Sub
 
@@ -473,7 +413,7 @@ Public Class MesaiPuantajTests
             Dim gelecek = Date.Today.AddMonths(1)
             f.txtYil.Value = gelecek.Year : f.txtAy.SelectedIndex = gelecek.Month - 1
             Hesapla(f)
-            Gordu("Gelecekteki bir ay için puantaj hesaplanamaz")
+            Gosterildi("Gelecekteki bir ay için puantaj hesaplanamaz")
             f.txtYil.Value = Ay.Year : f.txtAy.SelectedIndex = Ay.Month - 1
             Diyalog.Cevapla()
             Tikla(f.btnHesapla, False) : Tikla(f.btnIptal, False)
@@ -483,11 +423,11 @@ Public Class MesaiPuantajTests
             Dim r = AylikTablo(f).Rows.Find(p)
             Assert.Equal("Hesaplanamadı: Personelin çalışma grubu tanımlı değil.", r("DURUM"))
             Kaydet(f)
-            Gordu("puantajda eksik gün veya kontrol var")
+            Gosterildi("puantajda eksik gün veya kontrol var")
             f.txtYil.Value = Date.Today.Year : f.txtAy.SelectedIndex = Date.Today.Month - 1
             Hesapla(f)
             Kaydet(f)
-            Gordu("ay tamamlandıktan sonra kaydedilebilir")
+            Gosterildi("ay tamamlandıktan sonra kaydedilebilir")
         End Using
     End Sub
 End Class

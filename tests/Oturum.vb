@@ -29,4 +29,19 @@ Friend Module Veri
             Return tablo
         End Using
     End Function
+
+    ''' <summary>The first value the SQL selects (Nothing when it selects no row), as ExecuteScalar gives it; also runs INSERT/DELETE.</summary>
+    Friend Function Deger(sql As String, ParamArray degerler As Object()) As Object
+        Dim tablo = Sorgu(sql, degerler)
+        Return If(tablo.Rows.Count = 0, Nothing, tablo.Rows(0)(0))
+    End Function
+
+    ''' <summary>A short text no other row of the run holds.</summary>
+    Friend Function Benzersiz() As String
+        Return Guid.NewGuid.ToString("N").Substring(0, 6).ToUpperInvariant
+    End Function
+
+    Friend Function Sayi(sql As String, ParamArray degerler As Object()) As Integer
+        Return CInt(Deger(sql, degerler))
+    End Function
 End Module

@@ -4,90 +4,34 @@ Imports PelviVia.Definition
 ''' <summary>Personnel card, personnel list, workplaces, document types, wages, garnishments, defaults and the record lists.</summary>
 Public Class PersonelTests
 
-    ''' <summary>Runs SQL on a connection of its own (the SQL stand-in's types, reached late-bound from here).</summary>
-    Private Shared Function Sql(metin As String, ParamArray p As Object()) As DataTable
-        Dim asm = ObredexCommon.Islemler.Command.GetType().Assembly
-        Dim cn As Object = Activator.CreateInstance(asm.GetType("System.Data.SqlClient.SqlConnection"), ObredexCommon.Islemler.Command.Connection.ConnectionString)
-        Try
-            Dim cmd As Object = Activator.CreateInstance(asm.GetType("System.Data.SqlClient.SqlCommand"))
-            cmd.CommandText = metin
-            cmd.Connection = cn
-            For i = 0 To p.Length - 2 Step 2
-                cmd.Parameters.AddWithValue(CStr(p(i)), p(i + 1))
-            Next
-            Dim dt As New DataTable
-            Dim da As Object = Activator.CreateInstance(asm.GetType("System.Data.SqlClient.SqlDataAdapter"), cmd)
-            da.Fill(dt)
-            Return dt
-        Finally
-            cn.Dispose()
-        End Try
-    End Function
-
-    Private Shared Function Deger(metin As String, ParamArray p As Object()) As Object
-        Dim dt = Sql(metin, p)
-        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
-    End Function
-
-    ''' <summary>Clicks a bar item as the user does: through its tool strip button.</summary>
-    Private Shared Sub Tikla(frm As Control, item As BarItem)
-        For Each ts In Kontroller(frm).OfType(Of ToolStrip)()
-            For Each ti In ts.Items.Cast(Of ToolStripItem)().Where(Function(x) x.Tag Is item)
-                ti.PerformClick()
-                Application.DoEvents()
-                Return
-            Next
-        Next
-        Throw New InvalidOperationException("Bar item not shown: " & item.Name)
-    End Sub
-
-    ''' <summary>A double-click on a control (the grid raises its DoubleClick as on a row).</summary>
-    Private Shared Sub CiftTikla(c As Control)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Iterator Function Kontroller(c As Control) As IEnumerable(Of Control)
-        For Each k As Control In c.Controls
-            Yield k
-            For Each a In Kontroller(k)
-                Yield a
-            Next
-        Next
-    End Function
-
-    Private Shared Function Benzersiz() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 8).ToUpperInvariant
-    End Function
-
     Private Shared Function PersonelEkle(ad As String, Optional cikis As Date? = Nothing) As Integer
-        Return CInt(Deger("INSERT INTO IK..TIK_PERSONEL(PERADI,PERSOYAD,PERPKNO,PERISTENCIKTAR,PERNETMAAS) VALUES(@a,'TEST',@pk,@c,1000); SELECT CAST(SCOPE_IDENTITY() AS int)",
-                          "@a", ad, "@pk", Benzersiz(), "@c", If(cikis, New Date(1900, 1, 1))))
+        Return CInt(Deger("INSERT INTO IK..TIK_PERSONEL(PERADI,PERSOYAD,PERPKNO,PERISTENCIKTAR,PERNETMAAS) VALUES(@p0,'TEST',@p1,@p2,1000); SELECT CAST(SCOPE_IDENTITY() AS int)",
+                          ad, Benzersiz(), If(cikis, New Date(1900, 1, 1))))
     End Function
 
     <Fact>
     Public Sub Kart_YeniKaydetGrupSil()
         Oturum.Hazirla()
         Dim ad = "KART" & Benzersiz()
-        Dim grup = CInt(Deger("INSERT INTO IK..TIK_CALISMAGRUP(CGRANA,CGRALT,CGRAKTIF,CGRMESAIODE) VALUES(@a,'ALT',1,0); SELECT CAST(SCOPE_IDENTITY() AS int)", "@a", ad))
+        Dim grup = CInt(Deger("INSERT INTO IK..TIK_CALISMAGRUP(CGRANA,CGRALT,CGRAKTIF,CGRMESAIODE) VALUES(@p0,'ALT',1,0); SELECT CAST(SCOPE_IDENTITY() AS int)", ad))
         Dim pk = Benzersiz()
         Using kart As New FrmInsanKaynaklari
             kart.Show()
             Diyalog.Cevapla()
             Tikla(kart, kart.btnKaydet)
-            Assert.Contains("Lütfen Personel Adını Giriniz", String.Join("|", Diyalog.Gosterilenler))
+            Assert.Contains("Lütfen Personel Adını Giriniz", Mesajlar())
             kart.txtAdi.Text = ad : kart.txtSoyadi.Text = "BIR" : kart.txtPkNo.Text = pk
             kart.txtCalismaGrubu.EditValue = grup
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             Tikla(kart, kart.btnKaydet)
-            Dim id = CInt(Deger("SELECT PERID FROM IK..TIK_PERSONEL WHERE PERADI=@a", "@a", ad))
-            Assert.Equal(grup, CInt(Deger("SELECT PCGCGRID FROM IK..TIK_PERCALISMAGRUP WHERE PCGPERID=@p", "@p", id)))
+            Dim id = CInt(Deger("SELECT PERID FROM IK..TIK_PERSONEL WHERE PERADI=@p0", ad))
+            Assert.Equal(grup, CInt(Deger("SELECT PCGCGRID FROM IK..TIK_PERCALISMAGRUP WHERE PCGPERID=@p0", id)))
             Assert.Equal(id.ToString, kart.txtDosyaNumarasi.Text)
             Assert.True(kart.TabUcret.PageVisible)
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             Tikla(kart, kart.btnSil)
-            Assert.Equal(0, Sql("SELECT PERID FROM IK..TIK_PERSONEL WHERE PERID=@p", "@p", id).Rows.Count)
-            Assert.Equal(0, Sql("SELECT PCGID FROM IK..TIK_PERCALISMAGRUP WHERE PCGPERID=@p", "@p", id).Rows.Count)
+            Assert.Equal(0, Sorgu("SELECT PERID FROM IK..TIK_PERSONEL WHERE PERID=@p0", id).Rows.Count)
+            Assert.Equal(0, Sorgu("SELECT PCGID FROM IK..TIK_PERCALISMAGRUP WHERE PCGPERID=@p0", id).Rows.Count)
             kart.Close()
         End Using
     End Sub
@@ -96,7 +40,7 @@ Public Class PersonelTests
     Public Sub Kart_UcretIcraGirisCikisBilgi()
         Oturum.Hazirla()
         Dim id = PersonelEkle("ALT" & Benzersiz())
-        Sql("UPDATE IK..TIK_PERSONEL SET PERILKISEGIRTAR=@g,PERDOGTAR=@d WHERE PERID=@p", "@g", Date.Today.AddYears(-3).AddDays(-10), "@d", Date.Today.AddYears(-30).AddDays(5), "@p", id)
+        Sorgu("UPDATE IK..TIK_PERSONEL SET PERILKISEGIRTAR=@p0,PERDOGTAR=@p1 WHERE PERID=@p2", Date.Today.AddYears(-3).AddDays(-10), Date.Today.AddYears(-30).AddDays(5), id)
         Using kart As New FrmInsanKaynaklari
             kart.Show()
             kart.EskiPersonel(id)
@@ -119,16 +63,16 @@ Public Class PersonelTests
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
             kart.TabControl.SelectedTabPage = kart.TabUcret
             kart.btnUcretTanim.PerformClick()
-            Assert.Contains("Ücret Eksi Olamaz", String.Join("|", Diyalog.Gosterilenler))
-            Assert.Equal(2, Sql("SELECT UCRID FROM IK..TIK_PERUCRET WHERE UCRPERID=@p", "@p", id).Rows.Count)
-            Assert.Equal(3000D, CDec(Deger("SELECT PERNETMAAS FROM IK..TIK_PERSONEL WHERE PERID=@p", "@p", id)))
+            Assert.Contains("Ücret Eksi Olamaz", Mesajlar())
+            Assert.Equal(2, Sorgu("SELECT UCRID FROM IK..TIK_PERUCRET WHERE UCRPERID=@p0", id).Rows.Count)
+            Assert.Equal(3000D, CDec(Deger("SELECT PERNETMAAS FROM IK..TIK_PERSONEL WHERE PERID=@p0", id)))
             Assert.Equal(3000D.ToString("N2"), kart.txtNetMaas.Text)
             ' garnishment and its payments
             kart.txtIcraDaire.Text = "ANKARA 1" : kart.txtIcraDosyaNo.Text = "2024/1" : kart.txtIcraTutar.Text = "5000"
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             kart.TabControl.SelectedTabPage = kart.TabIcra
             kart.btnIcraEkle.PerformClick()
-            Dim icra = Deger("SELECT ICRAID FROM IK..TIK_ICRA WHERE ICRAPERID=@p", "@p", id).ToString
+            Dim icra = Deger("SELECT ICRAID FROM IK..TIK_ICRA WHERE ICRAPERID=@p0", id).ToString
             kart.viewIcra.FocusedRowHandle = 0
             Diyalog.Cevapla(Sub(f)
                                 Dim o = DirectCast(f, FrmIcraOdemeler)
@@ -143,8 +87,8 @@ Public Class PersonelTests
                             End Sub)
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK, DialogResult.OK)
             kart.btnIcraOdemeler.PerformClick()
-            Assert.Contains("Lütfen Tutar Giriniz", String.Join("|", Diyalog.Gosterilenler))
-            Assert.Equal(750D, CDec(Deger("SELECT ODETUTAR FROM IK..TIK_ICRAODEME WHERE ODEPERID=@p AND ODEICRAID=@i AND ODEEVRNO='E1'", "@p", id, "@i", icra)))
+            Assert.Contains("Lütfen Tutar Giriniz", Mesajlar())
+            Assert.Equal(750D, CDec(Deger("SELECT ODETUTAR FROM IK..TIK_ICRAODEME WHERE ODEPERID=@p0 AND ODEICRAID=@p1 AND ODEEVRNO='E1'", id, icra)))
             ' entry/exit record through FrmPersonelGirisCikis
             Diyalog.Cevapla(Sub(f)
                                 Dim g = DirectCast(f, FrmPersonelGirisCikis)
@@ -156,24 +100,17 @@ Public Class PersonelTests
             kart.TabControl.SelectedTabPage = kart.TabGirisCikis
             kart.btnGirisCikisYeni.PerformClick()
             Assert.Equal(1, kart.viewGirisCikis.RowCount)
-            Assert.Equal("17:00:00", Deger("SELECT CSAAT FROM IK..TIK_GIRISCIKIS WHERE PKNO=@k", "@k", kart.txtPkNo.Text).ToString)
+            Assert.Equal("17:00:00", Deger("SELECT CSAAT FROM IK..TIK_GIRISCIKIS WHERE PKNO=@p0", kart.txtPkNo.Text).ToString)
             kart.Close()
         End Using
     End Sub
 
-    Private Shared Function Satir(view As DevExpress.XtraGrid.Views.Grid.GridView, alan As String, deger As Object) As Integer
-        For h = 0 To view.RowCount - 1
-            If Convert.ToString(view.GetRowCellValue(h, alan)) = Convert.ToString(deger) Then Return h
-        Next
-        Return -1
-    End Function
-
     ''' <summary>A permission profile with every grant of the full one but the given Personel rights.</summary>
     Private Shared Function Profil(ParamArray eksik As Integer()) As String
         Dim kod = "P" & Benzersiz()
-        Sql("INSERT INTO MASTER..TKULYETKI(YETKIKOD,MODUL,YETKI) SELECT @k,MODUL,YETKI FROM MASTER..TKULYETKI WHERE YETKIKOD='TAM'", "@k", kod)
+        Sorgu("INSERT INTO MASTER..TKULYETKI(YETKIKOD,MODUL,YETKI) SELECT @p0,MODUL,YETKI FROM MASTER..TKULYETKI WHERE YETKIKOD='TAM'", kod)
         For Each y In eksik
-            Sql("DELETE FROM MASTER..TKULYETKI WHERE YETKIKOD=@k AND MODUL='Personel' AND YETKI=@y", "@k", kod, "@y", y)
+            Sorgu("DELETE FROM MASTER..TKULYETKI WHERE YETKIKOD=@p0 AND MODUL='Personel' AND YETKI=@p1", kod, y)
         Next
         Return kod
     End Function
@@ -204,7 +141,7 @@ Public Class PersonelTests
                 ObredexCommon.Islemler.KulInfo.KULYETKIKOD = Profil(CInt(ObredexCommon.Obredex.Yetki.Personel.Disa_VeriAktar))
                 Diyalog.Cevapla()
                 Tikla(l, l.btnDisaVer)
-                Assert.Contains("Disa_VeriAktar", String.Join("|", Diyalog.Gosterilenler))
+                Assert.Contains("Disa_VeriAktar", Mesajlar())
             Finally
                 ObredexCommon.Islemler.KulInfo.KULYETKIKOD = eski
             End Try
@@ -243,7 +180,7 @@ Public Class PersonelTests
     Public Sub Sicil_KaydetAcSilIlIlceWeb()
         Oturum.Hazirla()
         Dim ad = "SCL" & Benzersiz()
-        Dim firma = CInt(Deger("INSERT INTO IK..TIK_TANSIRKET(SIRAD) VALUES(@a); SELECT CAST(SCOPE_IDENTITY() AS int)", "@a", ad))
+        Dim firma = CInt(Deger("INSERT INTO IK..TIK_TANSIRKET(SIRAD) VALUES(@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", ad))
         Using s As New FrmSicil
             s.Show() : Application.DoEvents()
             s.txtSicilDurum.SelectedItem = "Aktif"
@@ -251,7 +188,7 @@ Public Class PersonelTests
             s.txtBasTar.EditValue = Date.Today : s.txtBitTar.EditValue = Date.Today.AddDays(-1)
             Diyalog.Cevapla()
             Tikla(s, s.btnKaydet)
-            Assert.Contains("Başlangıç Tarihi Bitiş Tarihinden Büyük Olamaz", String.Join("|", Diyalog.Gosterilenler))
+            Assert.Contains("Başlangıç Tarihi Bitiş Tarihinden Büyük Olamaz", Mesajlar())
             s.txtBitTar.EditValue = Nothing
             s.txtIl.SelectedItem = "ANKARA"
             Assert.Contains("ÇANKAYA", s.txtIlce.Properties.Items.Cast(Of Object).Select(Function(x) x.ToString))
@@ -259,8 +196,8 @@ Public Class PersonelTests
             s.txtKulKod.Text = "KUL1" : s.txtIsYeriSifre.Text = "IS1" : s.txtSistemSifre.Text = "SIS1" : s.txtBaglantiKod.Text = "BAG1"
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             Tikla(s, s.btnKaydetYeni)
-            Dim dolu = CInt(Deger("SELECT SICILID FROM IK..TIK_SICIL WHERE SICILUNVAN=@a", "@a", ad))
-            Assert.Equal("ÇANKAYA", Deger("SELECT SICILILCE FROM IK..TIK_SICIL WHERE SICILID=@i", "@i", dolu))
+            Dim dolu = CInt(Deger("SELECT SICILID FROM IK..TIK_SICIL WHERE SICILUNVAN=@p0", ad))
+            Assert.Equal("ÇANKAYA", Deger("SELECT SICILILCE FROM IK..TIK_SICIL WHERE SICILID=@p0", dolu))
             Assert.Equal("", s.txtId.Text)
             s.txtSicilDurum.SelectedItem = "Aktif" : s.txtFirma.EditValue = firma : s.txtUnvan.Text = ad & "B" : s.txtIsAdi.Text = "IS" : s.txtBasTar.EditValue = Date.Today
             s.txtIl.SelectedItem = "BURSA" : s.txtIlce.SelectedItem = "NİLÜFER"
@@ -268,7 +205,7 @@ Public Class PersonelTests
             Tikla(s, s.btnKaydet)
             Dim bos = CInt(s.txtId.Text)
             Dim per = PersonelEkle("SCP" & Benzersiz())
-            Sql("UPDATE IK..TIK_PERSONEL SET PERCALISTIGISUBE=@s WHERE PERID=@p", "@s", dolu, "@p", per)
+            Sorgu("UPDATE IK..TIK_PERSONEL SET PERCALISTIGISUBE=@p0 WHERE PERID=@p1", dolu, per)
             s.RadioGroup1.SelectedIndex = 1
             s.GridView1.FocusedRowHandle = Satir(s.GridView1, "SICILID", dolu)
             CiftTikla(s.GridControl1)
@@ -276,7 +213,7 @@ Public Class PersonelTests
             Assert.True(Satir(s.UserPersonelList1.GridView1, "PERID", per) >= 0)
             Diyalog.Cevapla(DialogResult.OK)
             Tikla(s, s.btnSil)
-            Assert.Contains("Kayıtlı Personel Bulunmaktadır", String.Join("|", Diyalog.Gosterilenler))
+            Assert.Contains("Kayıtlı Personel Bulunmaktadır", Mesajlar())
             ' the SGK login page gets the workplace's credentials
             Diyalog.Cevapla(Sub(f)
                                 Dim w = DirectCast(f, FrmWebBrovser)
@@ -287,8 +224,8 @@ Public Class PersonelTests
             CiftTikla(s.GridControl1)
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             Tikla(s, s.btnSil)
-            Assert.Equal(0, Sql("SELECT SICILID FROM IK..TIK_SICIL WHERE SICILID=@i", "@i", bos).Rows.Count)
-            Assert.Equal(1, Sql("SELECT SICILID FROM IK..TIK_SICIL WHERE SICILID=@i", "@i", dolu).Rows.Count)
+            Assert.Equal(0, Sorgu("SELECT SICILID FROM IK..TIK_SICIL WHERE SICILID=@p0", bos).Rows.Count)
+            Assert.Equal(1, Sorgu("SELECT SICILID FROM IK..TIK_SICIL WHERE SICILID=@p0", dolu).Rows.Count)
             Diyalog.Cevapla(Sub(f)
                                 Assert.IsType(Of ObredexForms.FrmExport)(f)
                                 f.Close()
@@ -296,13 +233,6 @@ Public Class PersonelTests
             s.GroupControl5.PerformCustomButtonClick(s.GroupControl5.CustomHeaderButtons(0))
             Tikla(s, s.btnKapat)
         End Using
-    End Sub
-
-    ''' <summary>Answers Mono's own open/save file dialog with a full path.</summary>
-    Private Shared Sub DosyaSec(f As Form, yol As String)
-        Dim ad = Kontroller(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-        ad.Text = yol
-        Kontroller(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
     End Sub
 
     <Fact>
@@ -314,17 +244,17 @@ Public Class PersonelTests
             o.Show() : Application.DoEvents()
             Diyalog.Cevapla()
             Tikla(o, o.BrBttnKaydet)
-            Assert.Contains("Lütfen Dosya Açıklaması Girin", String.Join("|", Diyalog.Gosterilenler))
+            Assert.Contains("Lütfen Dosya Açıklaması Girin", Mesajlar())
             o.txtDosyaAciklama.Text = ad : o.txtDosyaGecGun.EditValue = 30
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             Tikla(o, o.BrBttnKaydet)
-            kod = CInt(Deger("SELECT DOSKOD FROM IK..TIK_TANOZLUK WHERE DOSACIKLAMA=@a", "@a", ad))
+            kod = CInt(Deger("SELECT DOSKOD FROM IK..TIK_TANOZLUK WHERE DOSACIKLAMA=@p0", ad))
             Assert.Equal(kod.ToString, o.txtDosyaKod.Text)
             Assert.True(o.btnDesign.Visible)
             o.txtDosyaAciklama.Text = ad & "X"
             Diyalog.Cevapla(DialogResult.OK)
             Tikla(o, o.BrBttnKaydetVeYeni)
-            Assert.Equal(ad & "X", Deger("SELECT DOSACIKLAMA FROM IK..TIK_TANOZLUK WHERE DOSKOD=@k", "@k", kod))
+            Assert.Equal(ad & "X", Deger("SELECT DOSACIKLAMA FROM IK..TIK_TANOZLUK WHERE DOSKOD=@p0", kod))
             Assert.Equal("", o.txtDosyaKod.Text)
             o.GridView1.FocusedRowHandle = Satir(o.GridView1, "DOSKOD", kod)
             CiftTikla(o.GrdCntrlTanimlar)
@@ -352,7 +282,7 @@ Public Class PersonelTests
             Tikla(o, o.BrBttnKaydet)
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             Tikla(o, o.BrBttnSil)
-            Assert.Equal(0, Sql("SELECT DOSKOD FROM IK..TIK_TANOZLUK WHERE DOSACIKLAMA=@a", "@a", ad & "SIL").Rows.Count)
+            Assert.Equal(0, Sorgu("SELECT DOSKOD FROM IK..TIK_TANOZLUK WHERE DOSACIKLAMA=@p0", ad & "SIL").Rows.Count)
             Tikla(o, o.btnKapat)
         End Using
         ' the person's files of this type (FrmDokuman from the card)
@@ -369,7 +299,7 @@ Public Class PersonelTests
                                 Dim d = DirectCast(f, FrmDokuman)
                                 d.Ekle()
                                 satirlar = d.GridView2.RowCount
-                                gecerlilik = CDate(Deger("SELECT DOKGECTAR FROM IK..TIK_DOKUMAN WHERE DOKPERID=@p", "@p", id)).Date
+                                gecerlilik = CDate(Deger("SELECT DOKGECTAR FROM IK..TIK_DOKUMAN WHERE DOKPERID=@p0", id)).Date
                                 Kontroller(d.WindowsUIButtonPanel1).OfType(Of Button)().First(Function(b) b.Text = "Farklı Kaydet").PerformClick()
                                 Kontroller(d.WindowsUIButtonPanel1).OfType(Of Button)().First(Function(b) b.Text = "Kaldır").PerformClick()
                                 Kontroller(d.WindowsUIButtonPanel1).OfType(Of Button)().First(Function(b) b.Text = "Kapat").PerformClick()
@@ -382,7 +312,7 @@ Public Class PersonelTests
             Assert.Equal(1, satirlar)
             Assert.Equal(Date.Today.AddDays(30), gecerlilik)
             Assert.Equal("belge", IO.File.ReadAllText(dosya & ".kopya"))
-            Assert.Equal(0, Sql("SELECT DOKID FROM IK..TIK_DOKUMAN WHERE DOKPERID=@p", "@p", id).Rows.Count)
+            Assert.Equal(0, Sorgu("SELECT DOKID FROM IK..TIK_DOKUMAN WHERE DOKPERID=@p0", id).Rows.Count)
             kart.Close()
         End Using
     End Sub
@@ -391,10 +321,10 @@ Public Class PersonelTests
     Public Sub OnDeger_KaydetYeniKartaGecerKapat()
         Oturum.Hazirla()
         Dim ad = "OND" & Benzersiz()
-        Dim firma = CInt(Deger("INSERT INTO IK..TIK_TANSIRKET(SIRAD) VALUES(@a); SELECT CAST(SCOPE_IDENTITY() AS int)", "@a", ad))
-        Dim sicil = CInt(Deger("INSERT INTO IK..TIK_SICIL(SIRID,SICILDURUM,SICILUNVAN,SICILISAD) VALUES(@f,'Aktif',@a,'IS'); SELECT CAST(SCOPE_IDENTITY() AS int)", "@f", firma, "@a", ad))
-        Dim dep = CInt(Deger("INSERT INTO IK..TIK_TANDEPARTMAN(TANDEPKOD,TANDEPACIK,TANDEPTUR) VALUES(@a,@a,0); SELECT CAST(SCOPE_IDENTITY() AS int)", "@a", ad))
-        Dim mes = CInt(Deger("INSERT INTO IK..TIK_TANMESLEK(TANMESKOD,TANMESACIKLAMA) VALUES(@a,@a); SELECT CAST(SCOPE_IDENTITY() AS int)", "@a", ad))
+        Dim firma = CInt(Deger("INSERT INTO IK..TIK_TANSIRKET(SIRAD) VALUES(@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", ad))
+        Dim sicil = CInt(Deger("INSERT INTO IK..TIK_SICIL(SIRID,SICILDURUM,SICILUNVAN,SICILISAD) VALUES(@p0,'Aktif',@p1,'IS'); SELECT CAST(SCOPE_IDENTITY() AS int)", firma, ad))
+        Dim dep = CInt(Deger("INSERT INTO IK..TIK_TANDEPARTMAN(TANDEPKOD,TANDEPACIK,TANDEPTUR) VALUES(@p0,@p0,0); SELECT CAST(SCOPE_IDENTITY() AS int)", ad))
+        Dim mes = CInt(Deger("INSERT INTO IK..TIK_TANMESLEK(TANMESKOD,TANMESACIKLAMA) VALUES(@p0,@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", ad))
         Using d As New FrmTanimOnDeger
             d.Show() : Application.DoEvents()
             d.txtFirma.EditValue = firma : d.txtIsYeri.EditValue = sicil : d.txtDepartman.EditValue = dep : d.txtGorev.EditValue = mes
@@ -433,10 +363,10 @@ Public Class PersonelTests
     Public Sub Listeler_EgitimKazaTutanakZimmet()
         Oturum.Hazirla()
         Dim per = PersonelEkle("LSTR" & Benzersiz())
-        Dim egitim = CInt(Deger("INSERT INTO IK..TIK_PEREGITIM(PERID,PEREGTNO,PEREGTTUR,PEREGTAD) VALUES(@p,'E-1','IS GUVENLIGI','YANGIN'); SELECT CAST(SCOPE_IDENTITY() AS int)", "@p", per))
-        Dim kaza = CInt(Deger("INSERT INTO IK..TIK_ISKAZASI(KAZAPERID,KAZATAR,KAZAYAPANTAR,KAZAYAPANTC,KAZAYAPANISYERI,KAZAYAPANGOREVI,KAZAYAPANSAAT,KAZAADRES,KAZAACIKLAMA,KAZAYARAYERI) VALUES(@p,@t,@t,'1',0,'G','10:00','A','ACIK','EL'); SELECT CAST(SCOPE_IDENTITY() AS int)", "@p", per, "@t", Date.Today))
-        Dim tutanak = CInt(Deger("INSERT INTO IK..TIK_TUTANAK(TUTPERID,TUTTAR,TUTSAAT,TUTTIP,TUTSAHIT1,TUTSAHIT2,TUTSAHIT3,TUTSAHIT4,TUTKARARTIP,TUTACIKLAMA1,TUTACIKLAMA2,TUTACIKLAMA3) VALUES(@p,@t,'09:00',0,0,0,0,0,'K','1','2','3'); SELECT CAST(SCOPE_IDENTITY() AS int)", "@p", per, "@t", Date.Today))
-        Dim zimmet = CInt(Deger("INSERT INTO IK..TIK_TDEMZIMMET(DEMZIMDEMID,DEMZIMPERID,DEMZIMTAR,DEMZIMACIKLAMA) VALUES(0,@p,@t,'LAPTOP'); SELECT CAST(SCOPE_IDENTITY() AS int)", "@p", per, "@t", Date.Today))
+        Dim egitim = CInt(Deger("INSERT INTO IK..TIK_PEREGITIM(PERID,PEREGTNO,PEREGTTUR,PEREGTAD) VALUES(@p0,'E-1','IS GUVENLIGI','YANGIN'); SELECT CAST(SCOPE_IDENTITY() AS int)", per))
+        Dim kaza = CInt(Deger("INSERT INTO IK..TIK_ISKAZASI(KAZAPERID,KAZATAR,KAZAYAPANTAR,KAZAYAPANTC,KAZAYAPANISYERI,KAZAYAPANGOREVI,KAZAYAPANSAAT,KAZAADRES,KAZAACIKLAMA,KAZAYARAYERI) VALUES(@p0,@p1,@p1,'1',0,'G','10:00','A','ACIK','EL'); SELECT CAST(SCOPE_IDENTITY() AS int)", per, Date.Today))
+        Dim tutanak = CInt(Deger("INSERT INTO IK..TIK_TUTANAK(TUTPERID,TUTTAR,TUTSAAT,TUTTIP,TUTSAHIT1,TUTSAHIT2,TUTSAHIT3,TUTSAHIT4,TUTKARARTIP,TUTACIKLAMA1,TUTACIKLAMA2,TUTACIKLAMA3) VALUES(@p0,@p1,'09:00',0,0,0,0,0,'K','1','2','3'); SELECT CAST(SCOPE_IDENTITY() AS int)", per, Date.Today))
+        Dim zimmet = CInt(Deger("INSERT INTO IK..TIK_TDEMZIMMET(DEMZIMDEMID,DEMZIMPERID,DEMZIMTAR,DEMZIMACIKLAMA) VALUES(0,@p0,@p1,'LAPTOP'); SELECT CAST(SCOPE_IDENTITY() AS int)", per, Date.Today))
         Using l As New FrmListEgitim
             l.Show() : Application.DoEvents()
             Assert.True(Satir(l.GridView1, "PEREGTID", egitim) >= 0)

@@ -125,7 +125,7 @@ Public Class SeferSoforTests
             f.Show() : Application.DoEvents()
             ' Open from the grid by double-click, record the return and save (update).
             f.GrdViewSeferBilgileri.FocusedRowHandle = f.GrdViewSeferBilgileri.LocateByValue("SFRID", id)
-            Olay(f.GrdCntrlSeferBilgileri, "OnDoubleClick", EventArgs.Empty)
+            Olay(f.GrdCntrlSeferBilgileri, "DoubleClick", EventArgs.Empty)
             Assert.Equal(100D, CDec(f.txtCikisKm.EditValue))
             Assert.Equal({"Bursa"}, f.lstGorevYerleri.Items.Cast(Of Object).Select(Function(x) x.ToString).ToArray)
             f.txtDonusTar.EditValue = #4/1/2024 12:15:00 PM#
@@ -191,7 +191,7 @@ Public Class SeferSoforTests
                                 km = DirectCast(frm, FrmAracSefer).txtDonusKm.EditValue
                                 frm.Close()
                             End Sub)
-            Olay(l.GridControl1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            Olay(l.GridControl1, "KeyDown", New KeyEventArgs(Keys.Enter))
             Assert.Equal(10D, CDec(km))
             Dim bos As Object = 1
             Diyalog.Cevapla(Sub(frm)
@@ -271,7 +271,7 @@ Public Class SeferSoforTests
             Dim id = CInt(f.txtid.Text)
             Assert.Equal(1L, CLng(Deger("SELECT COUNT(*) FROM SIRKET..RESIMLER WHERE RESIMREFNO=@p0 AND RESIMTIP=1", id)))
             Assert.Equal(1, f.txtlogo.Images.Count)
-            Assert.IsType(Of FrmAracResim)(Acilan(Sub() Olay(f.txtlogo, "OnDoubleClick", EventArgs.Empty)))
+            Assert.IsType(Of FrmAracResim)(Acilan(Sub() Olay(f.txtlogo, "DoubleClick", EventArgs.Empty)))
             Diyalog.Cevapla(DialogResult.OK)
             f.btnFotoSil.PerformClick()
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
@@ -313,7 +313,7 @@ Public Class SeferSoforTests
                                 kart = DirectCast(frm, FrmSofor).txtad.Text
                                 frm.Close()
                             End Sub)
-            Olay(l.GridControl1, "OnDoubleClick", EventArgs.Empty)
+            Olay(l.GridControl1, "DoubleClick", EventArgs.Empty)
             Assert.Equal(ad, kart)
             Diyalog.Cevapla(Sub(frm)
                                 kart = DirectCast(frm, FrmSofor).txtid.Text
@@ -355,7 +355,7 @@ Public Class SeferSoforTests
             Tikla(f, f.BarButtonItem1)
             Assert.Equal("", f.txtGuzergahID.Text)
             f.GridView1.FocusedRowHandle = f.GridView1.LocateByValue("GUZERGAHID", id)
-            Olay(f.txtGrdCntrlTanimliGuzegahlar, "OnDoubleClick", EventArgs.Empty)
+            Olay(f.txtGrdCntrlTanimliGuzegahlar, "DoubleClick", EventArgs.Empty)
             Assert.Equal(ad, f.txtGuzergahAdi.Text)
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             Tikla(f, f.BarButtonItem2)
@@ -375,10 +375,6 @@ Public Class SeferSoforTests
     End Sub
 
     ' ---------------------------------------------------------------- helpers
-
-    Private Shared Function Benzersiz() As String
-        Return Guid.NewGuid().ToString("N").Substring(0, 6).ToUpperInvariant()
-    End Function
 
     Private Shared Function AracEkle() As (Id As Integer, Plaka As String)
         Dim plaka = "SF " & Benzersiz()
@@ -401,49 +397,7 @@ Public Class SeferSoforTests
         Return DirectCast(v.GridControl.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) CStr(r("PLAKA")) = plaka).ToList
     End Function
 
-    Private Shared Function Deger(sql As String, ParamArray p As Object()) As Object
-        Dim t = Sorgu(sql, p)
-        Return If(t.Rows.Count > 0, t.Rows(0)(0), Nothing)
-    End Function
-
-    ''' <summary>The modal form the action opens (answered with Cancel).</summary>
-    Private Shared Function Acilan(eylem As Action) As Form
-        Dim f As Form = Nothing
-        Diyalog.Cevapla(Sub(frm)
-                            f = frm
-                            frm.DialogResult = DialogResult.Cancel
-                        End Sub)
-        eylem()
-        Return f
-    End Function
-
-    Private Shared Sub Gosterildi(metin As String)
-        Assert.True(Diyalog.Gosterilenler.Any(Function(x) x.Contains(metin)), metin & " <> " & String.Join(" | ", Diyalog.Gosterilenler))
-    End Sub
-
-    ''' <summary>Raises a control's input event (a key, a double-click) as the user's action does.</summary>
-    Private Shared Sub Olay(c As Control, metot As String, e As EventArgs)
-        c.GetType().GetMethod(metot, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-        Application.DoEvents()
-    End Sub
-
     Private Shared Sub Tus(c As Control, tus As Keys)
-        Olay(c, "OnKeyDown", New KeyEventArgs(tus))
+        Olay(c, "KeyDown", New KeyEventArgs(tus))
     End Sub
-
-    ''' <summary>Types the file name into the open-file dialog and presses its Open button.</summary>
-    Private Shared Sub DosyaSec(frm As Form, yol As String)
-        Dim hepsi = Kontroller(frm)
-        Dim ad = hepsi.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
-        ad.Text = yol
-        hepsi.OfType(Of Button).First(Function(b) b.Text.Replace("&", "").StartsWith("Open")).PerformClick()
-    End Sub
-
-    Private Shared Function Kontroller(c As Control) As List(Of Control)
-        Dim l As New List(Of Control) From {c}
-        For Each alt As Control In c.Controls
-            l.AddRange(Kontroller(alt))
-        Next
-        Return l
-    End Function
 End Class

@@ -14,74 +14,6 @@ Public Class TanimMisafirTests
         f.Show() : Application.DoEvents()
         Return f
     End Function
-
-    Private Shared Function Deger(sql As String, ParamArray p As Object()) As Object
-        Dim k = ObredexCommon.Islemler.Command
-        k.Parameters.Clear()
-        k.CommandText = sql
-        For i = 0 To p.Length - 1 : k.Parameters.AddWithValue("@p" & i, p(i)) : Next
-        k.Connection.Open()
-        Try
-            Return k.ExecuteScalar()
-        Finally
-            k.Connection.Close()
-        End Try
-    End Function
-
-    Private Shared Function Sayi(sql As String, ParamArray p As Object()) As Integer
-        Return CInt(Deger(sql, p))
-    End Function
-
-    Private Shared Function Benzersiz() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 6).ToUpperInvariant
-    End Function
-
-    ''' <summary>Clicks a bar item through its tool strip button, answering the dialogs it shows.</summary>
-    Private Shared Sub Tikla(frm As Control, item As BarItem, ParamArray cevaplar As DialogResult())
-        Diyalog.Cevapla(cevaplar)
-        For Each ts In Alt(frm).OfType(Of ToolStrip)()
-            For Each ti In ts.Items.Cast(Of ToolStripItem)().Where(Function(x) x.Tag Is item)
-                ti.PerformClick() : Application.DoEvents()
-                Return
-            Next
-        Next
-        Throw New InvalidOperationException("Bar item not shown: " & item.Name)
-    End Sub
-
-    Private Shared Function Alt(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Alt(x)))
-    End Function
-
-    ''' <summary>Double-clicks a row of a view as the user does: on the view's own drawn grid.</summary>
-    Private Shared Sub CiftTikla(view As GridView, satir As Integer)
-        view.FocusedRowHandle = satir : Application.DoEvents()
-        Dim dgv = Alt(view.GridControl).OfType(Of DataGridView).First(Function(d) d.Parent Is view.GetType.GetProperty("HostControl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(view))
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Function Satir(view As GridView, alan As String, deger As Object) As Integer
-        For i = 0 To view.RowCount - 1
-            If Convert.ToString(view.GetRowCellValue(i, alan)) = Convert.ToString(deger) Then Return i
-        Next
-        Return -1
-    End Function
-
-    Private Shared Sub Gosterildi(metin As String)
-        Assert.True(Diyalog.Gosterilenler.Any(Function(s) s.Contains(metin)), metin & " <> " & String.Join(" | ", Diyalog.Gosterilenler))
-    End Sub
-
-    ''' <summary>The form the next dialog is (closed with Cancel).</summary>
-    Private Shared Function Acilan(islem As Action) As String
-        Dim tip = ""
-        Diyalog.Cevapla()
-        Diyalog.Cevapla(Sub(d)
-                            tip = d.GetType.Name
-                            d.DialogResult = DialogResult.Cancel
-                        End Sub)
-        islem() : Application.DoEvents()
-        Return tip
-    End Function
 #End Region
 
 #Region "FrmTanimDepartman"
@@ -121,7 +53,7 @@ Public Class TanimMisafirTests
         f.BarButtonItem2.PerformClick() ' "Yenile" has no link on the bar
         Assert.Equal(-1, Satir(f.GridView1, "TANDEPKOD", "B" & u))
 
-        Assert.Equal("FrmExport", Acilan(Sub() f.GroupControl2.PerformCustomButtonClick(f.GroupControl2.CustomHeaderButtons(0))))
+        Assert.Equal("FrmExport", Acilan(Sub() f.GroupControl2.PerformCustomButtonClick(f.GroupControl2.CustomHeaderButtons(0)))?.GetType.Name)
         f.txtDepKod.Text = "X"
         Tikla(f, f.BarButtonItem4, DialogResult.Cancel)
         Assert.True(f.Visible)
@@ -194,7 +126,7 @@ Public Class TanimMisafirTests
         f.txtMeslekKod.Text = "K" & u : f.txtMeslekAciklama.Text = ""
         Tikla(f, f.BarButtonItem1, DialogResult.OK) : Gosterildi("Lütfen Meslek Açıklaması Giriniz...")
         Assert.Equal(0, Sayi("SELECT COUNT(*) FROM IK..TIK_TANMESLEK WHERE TANMESKOD=@p0", "K" & u))
-        Assert.Equal("FrmExport", Acilan(Sub() f.GroupControl2.PerformCustomButtonClick(f.GroupControl2.CustomHeaderButtons(0))))
+        Assert.Equal("FrmExport", Acilan(Sub() f.GroupControl2.PerformCustomButtonClick(f.GroupControl2.CustomHeaderButtons(0)))?.GetType.Name)
         Tikla(f, f.BarButtonItem4, DialogResult.OK)
         Assert.False(f.Visible)
     End Sub
@@ -218,7 +150,7 @@ Public Class TanimMisafirTests
         Assert.NotEqual(-1, Satir(f.GridView1, "TANTUTDEGACIKLAMA", "Nötr " & u))
         Tikla(f, f.BarButtonItem3)
         Tikla(f, f.BarButtonItem1, DialogResult.OK) : Gosterildi("Lütfen Değerlendirme Açıklaması Giriniz...")
-        Assert.Equal("FrmExport", Acilan(Sub() f.GroupControl2.PerformCustomButtonClick(f.GroupControl2.CustomHeaderButtons(0))))
+        Assert.Equal("FrmExport", Acilan(Sub() f.GroupControl2.PerformCustomButtonClick(f.GroupControl2.CustomHeaderButtons(0)))?.GetType.Name)
         f.txtTutDeger.Text = "y"
         Tikla(f, f.BarButtonItem4, DialogResult.Cancel)
         Assert.True(f.Visible)
@@ -266,7 +198,7 @@ Public Class TanimMisafirTests
         Tikla(f, f.btnKaydet, DialogResult.OK, DialogResult.OK)
         Assert.Equal("Firma " & u, Deger("SELECT MISFIRMA FROM IK..TIK_MISAFIRGIRISCIKIS WHERE MISID=@p0", yaya))
         f.txtCikisTarihi.EditValue = giris.AddMinutes(-5)
-        Tikla(f, f.btnCikis)
+        Diyalog.Cevapla() : Tikla(f, f.btnCikis)
         Gosterildi("Çıkış Tarihi Giriş Tarihinden Önce Olamaz ...")
         f.txtCikisTarihi.EditValue = Date.Now.AddMinutes(-5)
         Tikla(f, f.btnCikis, DialogResult.OK, DialogResult.OK)
@@ -303,7 +235,7 @@ Public Class TanimMisafirTests
         ListedenAc(f, yaya)
         Assert.Equal("Ayşe " & u, f.txtAdSoyad.Text)
         Assert.Contains("Çıkış Yapıldı", f.lblDurum.Text)
-        Assert.Equal("FrmExport", Acilan(Sub() Tikla(f, f.btnDisaVer)))
+        Assert.Equal("FrmExport", Acilan(Sub() Tikla(f, f.btnDisaVer))?.GetType.Name)
         Tikla(f, f.btnYeni)
         Assert.Equal("Kayıt No: Yeni Kayıt", f.lblKayitNo.Text)
         f.txtAdSoyad.Text = "x"
@@ -322,7 +254,7 @@ Public Class TanimMisafirTests
         Dim dene = Sub(sekil As Integer, ad As String, sebep As String, dep As Object, giris As Date, mesaj As String)
                        Doldur(f, sekil, ad, sebep, giris)
                        f.txtDepartman.EditValue = dep
-                       Tikla(f, f.btnKaydet)
+                       Diyalog.Cevapla() : Tikla(f, f.btnKaydet)
                        Gosterildi(mesaj)
                    End Sub
         dene(0, "", "Toplantı", z(0), Date.Now, "Lütfen Misafir Adı Soyadı Giriniz ...")
@@ -352,7 +284,7 @@ Public Class TanimMisafirTests
     <Fact>
     Public Sub Diagram_BaslangictanAcilirKapanir()
         Dim f = Ac(Of FrmDiagram)("FrmDiagram")
-        Dim ici = Alt(f).ToList
+        Dim ici = Kontroller(f).ToList
         Assert.Contains(f.RibbonControl1, ici)
         Assert.Contains(f.DiagramControl1, ici)
         Assert.True(f.DiagramControl1.Visible)
