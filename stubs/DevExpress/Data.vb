@@ -17,16 +17,6 @@ Namespace DevExpress.Data
         Descending = 2
     End Enum
 
-    Public Enum UnboundColumnType
-        Bound = 0
-        [Integer] = 1
-        [Decimal] = 2
-        DateTime = 3
-        [String] = 4
-        [Boolean] = 5
-        [Object] = 6
-    End Enum
-
     Public Enum CustomSummaryProcess
         Start = 0
         Calculate = 1
@@ -37,11 +27,9 @@ Namespace DevExpress.Data
     Public Class CustomSummaryEventArgs
         Inherits EventArgs
         Public Property IsTotalSummary As Boolean = True
-        Public Property IsGroupSummary As Boolean
         Public Property Item As Object
         Public Property SummaryProcess As CustomSummaryProcess
         Public Property TotalValue As Object
-        Public Property TotalValueReady As Boolean
         Public Property FieldValue As Object
         Public Property RowHandle As Integer
     End Class

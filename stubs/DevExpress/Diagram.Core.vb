@@ -2,8 +2,6 @@
 Namespace DevExpress.Diagram.Core
 
     Public Enum CanvasSizeMode
-        None = 0
-        AutoSize = 1
         Fill = 2
     End Enum
 

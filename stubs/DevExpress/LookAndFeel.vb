@@ -19,7 +19,6 @@ Namespace DevExpress.LookAndFeel
             Public Shared ReadOnly Property Critical As Color = Color.FromArgb(214, 57, 57)
             Public Shared ReadOnly Property Question As Color = Color.FromArgb(30, 110, 200)
             Public Shared ReadOnly Property Information As Color = Color.FromArgb(40, 120, 60)
-            Public Shared ReadOnly Property Warning As Color = Color.FromArgb(200, 130, 0)
         End Class
 
         Public NotInheritable Class FillColors
@@ -28,7 +27,6 @@ Namespace DevExpress.LookAndFeel
             Public Shared ReadOnly Property Danger As Color = Color.FromArgb(236, 120, 120)
             Public Shared ReadOnly Property Success As Color = Color.FromArgb(120, 200, 120)
             Public Shared ReadOnly Property Warning As Color = Color.FromArgb(245, 200, 100)
-            Public Shared ReadOnly Property Question As Color = Color.FromArgb(120, 170, 230)
         End Class
     End Class
 

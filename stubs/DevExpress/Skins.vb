@@ -4,8 +4,6 @@ Namespace DevExpress.Skins
     Public Class SkinPaddingEdges
         Public Property Left As Integer
         Public Property Right As Integer
-        Public Property Top As Integer
-        Public Property Bottom As Integer
     End Class
 
 End Namespace

@@ -30,11 +30,6 @@ Namespace DevExpress.Utils
     Public Enum Trimming
         [Default] = 0
         None = 1
-        Character = 2
-        Word = 3
-        EllipsisCharacter = 4
-        EllipsisWord = 5
-        EllipsisPath = 6
     End Enum
 
     Public Enum FormatType
@@ -46,29 +41,20 @@ Namespace DevExpress.Utils
 
     Public Enum ToolTipAnchor
         [Default] = 0
-        BottomCenter = 1
-        Cursor = 2
-        [Object] = 3
     End Enum
 
     Public Enum GroupElementLocation
-        [Default] = 0
         BeforeText = 1
         AfterText = 2
     End Enum
 
     Public Enum GroupStyle
-        [Default] = 0
         Title = 1
         Light = 2
         Card = 3
-        Inherited = 4
     End Enum
 
     Public Enum Locations
-        [Default] = 0
-        Top = 1
-        Bottom = 2
         Left = 3
         Right = 4
     End Enum
@@ -149,8 +135,6 @@ Namespace DevExpress.Utils
         Public Property UseBackColor As Boolean
         Public Property UseForeColor As Boolean
         Public Property UseFont As Boolean
-        Public Property UseBorderColor As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     ''' <summary>Colours, font and text layout of a painted element (looks only).</summary>
@@ -169,7 +153,6 @@ Namespace DevExpress.Utils
             AddHandler TextOptions.Changed, Sub(s, e) RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
         Public Property BackColor2 As Color = Color.Empty
-        Public Property BorderColor As Color = Color.Empty
 
         Public Property BackColor As Color
             Get
@@ -203,12 +186,6 @@ Namespace DevExpress.Utils
                 RaiseEvent Changed(Me, EventArgs.Empty)
             End Set
         End Property
-
-        Public Sub Reset()
-            _backColor = Color.Empty
-            _foreColor = Color.Empty
-            _font = Nothing
-        End Sub
     End Class
 
     Public Class SerializableAppearanceObject
@@ -337,34 +314,13 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    ''' <summary>Image list of a form (the code sets images only).</summary>
-    Public Class ImageCollection
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(ByVal container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property Images As New List(Of Image)
-    End Class
-
 End Namespace
 
 Namespace DevExpress.Utils.Drawing
     Public Enum ImageLayoutMode
-        [Default] = 0
         TopLeft = 1
-        TopCenter = 2
-        TopRight = 3
-        MiddleLeft = 4
         MiddleCenter = 5
-        MiddleRight = 6
-        BottomLeft = 7
-        BottomCenter = 8
-        BottomRight = 9
         Stretch = 10
-        ZoomInside = 11
-        ZoomOutside = 12
         StretchHorizontal = 13
         StretchVertical = 14
         Squeeze = 15

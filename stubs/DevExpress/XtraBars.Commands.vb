@@ -10,7 +10,6 @@ Namespace DevExpress.XtraBars.Commands
 
         Public ReadOnly Property BarItems As New Collection(Of BarItem)
         Public Property RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
-        Public Property BarManager As BarManager
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -29,9 +28,6 @@ Namespace DevExpress.XtraBars.Commands
         Inherits PopupMenu
 
         Public Sub New()
-        End Sub
-        Public Sub New(ByVal container As IContainer)
-            MyBase.New(container)
         End Sub
 
         Public ReadOnly Property Gallery As New DevExpress.XtraBars.Ribbon.BaseGallery

@@ -5,7 +5,6 @@ Namespace DevExpress.XtraBars.Docking2010
 
     Public Enum ButtonStyle
         PushButton = 0
-        CheckButton = 1
     End Enum
 
     Public Class BaseButtonEventArgs

@@ -9,7 +9,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     <Flags>
     Public Enum RibbonItemStyles
-        [Default] = 0
         Large = 1
         SmallWithText = 2
         SmallWithoutText = 4
@@ -17,17 +16,11 @@ Namespace DevExpress.XtraBars.Ribbon
     End Enum
 
     Public Enum RibbonControlStyle
-        [Default] = 0
-        Office2007 = 1
-        Office2010 = 2
         Office2013 = 3
-        Office2019 = 4
     End Enum
 
     Public Enum RibbonQuickAccessToolbarLocation
-        [Default] = 0
         Above = 1
-        Below = 2
         Hidden = 3
     End Enum
 
@@ -44,13 +37,9 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub New()
         End Sub
-        Public Sub New(ByVal text As String)
-            Me.Text = text
-        End Sub
 
         Public Property Name As String = ""
         Public Property Text As String = ""
-        Public Property Tag As Object
         Public Property Visible As Boolean = True
         Public Property AllowTextClipping As Boolean = True
         Public Property CaptionButtonVisible As DefaultBoolean = DefaultBoolean.Default
@@ -71,13 +60,9 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub New()
         End Sub
-        Public Sub New(ByVal text As String)
-            Me.Text = text
-        End Sub
 
         Public Property Name As String = ""
         Public Property Text As String = ""
-        Public Property Tag As Object
         Public Property Visible As Boolean = True
         Public ReadOnly Property Groups As New RibbonPageGroupCollection
     End Class
@@ -98,7 +83,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Name As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
-        Public Property Color As Color = Color.Empty
         Public Property AutoStretchPageHeaders As Boolean
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property Pages As New RibbonPageCollection
@@ -245,9 +229,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub New()
         End Sub
-        Public Sub New(ByVal container As IContainer)
-            MyBase.New(container)
-        End Sub
 
         Public Property MinWidth As Integer
     End Class
@@ -255,8 +236,6 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class GalleryItem
         Public Property Caption As String = ""
         Public Property Image As Image
-        Public Property Tag As Object
-        Public Property Checked As Boolean
     End Class
 
     Public Class GalleryItemGroup
@@ -310,17 +289,10 @@ End Namespace
 Namespace DevExpress.XtraBars.Ribbon.Gallery
 
     Public Enum ItemCheckMode
-        None = 0
-        SingleCheck = 1
         SingleRadio = 2
-        Multiple = 3
-        SingleRadioInGroup = 4
-        SingleCheckInGroup = 5
     End Enum
 
     Public Enum ShowScrollBar
-        [Auto] = 0
-        Show = 1
         Hide = 2
     End Enum
 

@@ -8,7 +8,6 @@ Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraBars
 
     Public Enum BarDockStyle
-        None = 0
         Left = 1
         Top = 2
         Right = 3
@@ -18,13 +17,7 @@ Namespace DevExpress.XtraBars
 
     <Flags>
     Public Enum BarCanDockStyle
-        None = 0
-        Floating = 1
-        Left = 2
-        Top = 4
-        Right = 8
         Bottom = 16
-        Standalone = 32
         All = 63
     End Enum
 
@@ -38,51 +31,36 @@ Namespace DevExpress.XtraBars
     Public Enum BarItemVisibility
         Always = 0
         Never = 1
-        OnlyInCustomizing = 2
         OnlyInRuntime = 3
     End Enum
 
     <Flags>
     Public Enum BarLinkUserDefines
-        None = 0
-        Caption = 1
-        Glyph = 2
         PaintStyle = 4
         Width = 8
-        KeyTip = 16
     End Enum
 
     Public Enum BarItemLinkAlignment
-        [Default] = 0
         Left = 1
         Right = 2
     End Enum
 
     Public Enum BarItemContentAlignment
-        [Default] = 0
-        Near = 1
-        Center = 2
         Far = 3
     End Enum
 
     Public Enum BarButtonStyle
-        [Default] = 0
-        Check = 1
         DropDown = 2
         CheckDropDown = 3
     End Enum
 
     Public Enum MenuDrawMode
-        [Default] = 0
-        SmallImagesText = 1
         LargeImagesText = 2
         LargeImagesTextDescription = 3
     End Enum
 
     Public Enum CheckBoxVisibility
-        None = 0
         BeforeText = 1
-        AfterText = 2
     End Enum
 
     ''' <summary>A key combination that fires an item (the form's key presses are watched by the BarManager).</summary>
@@ -111,7 +89,6 @@ Namespace DevExpress.XtraBars
         Public Property ImageUri As New DxImageUri
         Public Property SvgImageSize As Size
         Public Property AllowGlyphSkinning As DefaultBoolean = DefaultBoolean.Default
-        Public Property ImageIndex As Integer = -1
 
         Public Property Image As Image
             Get
@@ -136,9 +113,7 @@ Namespace DevExpress.XtraBars
 
     Public Class StateAppearances
         Public ReadOnly Property Normal As New AppearanceObject
-        Public ReadOnly Property Hovered As New AppearanceObject
         Public ReadOnly Property Pressed As New AppearanceObject
-        Public ReadOnly Property Disabled As New AppearanceObject
     End Class
 
     Public Class ItemClickEventArgs
@@ -164,11 +139,6 @@ Namespace DevExpress.XtraBars
         Public Property Width As Integer
         Public Property UserPaintStyle As BarItemPaintStyle
         Public Property UserDefine As BarLinkUserDefines
-        Public ReadOnly Property Caption As String
-            Get
-                Return Item.Caption
-            End Get
-        End Property
         Friend ReadOnly ToolItems As New List(Of ToolStripItem)
     End Class
 
@@ -178,12 +148,6 @@ Namespace DevExpress.XtraBars
         Public Overloads Function Add(ByVal item As BarItem) As BarItemLink
             Dim link As New BarItemLink(item)
             MyBase.Add(link)
-            Return link
-        End Function
-
-        Public Overloads Function Add(ByVal item As BarItem, ByVal beginGroup As Boolean) As BarItemLink
-            Dim link = Add(item)
-            link.BeginGroup = beginGroup
             Return link
         End Function
     End Class
@@ -270,10 +234,8 @@ Namespace DevExpress.XtraBars
         Public Property SuperTip As SuperToolTip
         Public Property Alignment As BarItemLinkAlignment
         Public Property Description As String = ""
-        Public Property Hint As String = ""
         Public Property AllowHtmlText As DefaultBoolean = DefaultBoolean.Default
         Public Property Manager As BarManager
-        Public ReadOnly Property ItemAppearance As New StateAppearances
         Public ReadOnly Property ItemInMenuAppearance As New StateAppearances
 
         Public ReadOnly Property ImageOptions As BarItemImageOptions
@@ -327,7 +289,6 @@ Namespace DevExpress.XtraBars
         Protected Friend Overridable Sub OnClick(ByVal link As BarItemLink)
             If Not _enabled Then Return
             RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
-            If Manager IsNot Nothing Then Manager.RaiseItemClick(Me, link)
         End Sub
 
         Friend Function ImageFor(ByVal large As Boolean) As Image
@@ -416,16 +377,9 @@ Namespace DevExpress.XtraBars
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal manager As BarManager, ByVal caption As String)
-            Me.Manager = manager
-            Me.Caption = caption
-        End Sub
-
         Public Property ButtonStyle As BarButtonStyle
         Public Property DropDownControl As Object
-        Public Property ActAsDropDown As Boolean
         Public Property RememberLastCommand As Boolean
-        Public Property Down As Boolean
         Public Property MenuDrawMode As MenuDrawMode
 
         Friend Overrides Function CreateToolItems(ByVal link As BarItemLink, ByVal inMenu As Boolean) As List(Of ToolStripItem)
@@ -448,20 +402,13 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Class BarLargeButtonItem
-        Inherits BarButtonItem
-    End Class
-
     ''' <summary>A two-state item; a click toggles Checked.</summary>
     Public Class BarCheckItem
         Inherits BarItem
 
         Private _checked As Boolean
 
-        Public Event CheckedChanged As ItemClickEventHandler
-
         Public Property CheckBoxVisibility As CheckBoxVisibility
-        Public Property GroupIndex As Integer
 
         Public Property Checked As Boolean
             Get
@@ -471,7 +418,6 @@ Namespace DevExpress.XtraBars
                 If _checked = value Then Return
                 _checked = value
                 UpdateLinks()
-                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
             End Set
         End Property
 
@@ -521,10 +467,6 @@ Namespace DevExpress.XtraBars
     Public Class BarStaticItem
         Inherits BarItem
 
-        Public Property AutoSize As BarStaticItemSize = BarStaticItemSize.Content
-        Public Property Width As Integer
-        Public Property TextAlignment As StringAlignment
-
         Friend Overrides Function CreateToolItems(ByVal link As BarItemLink, ByVal inMenu As Boolean) As List(Of ToolStripItem)
             Dim ti As New ToolStripLabel()
             AddHandler ti.Click, Sub(s, e) OnClick(link)
@@ -532,18 +474,9 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Enum BarStaticItemSize
-        None = 0
-        Content = 1
-        Spring = 2
-    End Enum
-
     ''' <summary>A header line in a menu.</summary>
     Public Class BarHeaderItem
         Inherits BarItem
-
-        Public Property MultiColumn As DefaultBoolean = DefaultBoolean.Default
-        Public ReadOnly Property OptionsMultiColumn As New MultiColumnOptions
 
         Friend Overrides Function CreateToolItems(ByVal link As BarItemLink, ByVal inMenu As Boolean) As List(Of ToolStripItem)
             Dim ti As New ToolStripLabel() With {.Font = New Font(SystemFonts.MenuFont, FontStyle.Bold)}
@@ -553,8 +486,6 @@ Namespace DevExpress.XtraBars
 
     Public Class MultiColumnOptions
         Public Property LargeImages As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowItemText As DefaultBoolean = DefaultBoolean.Default
-        Public Property ColumnCount As Integer
     End Class
 
     ''' <summary>Several items shown side by side.</summary>
@@ -562,7 +493,6 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
 
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
-        Public Property ButtonGroupsLayout As Integer
 
         Friend Overrides Function CreateToolItems(ByVal link As BarItemLink, ByVal inMenu As Boolean) As List(Of ToolStripItem)
             Dim result As New List(Of ToolStripItem)
@@ -590,7 +520,6 @@ Namespace DevExpress.XtraBars
         Public Property EditWidth As Integer = 100
         Public Property CaptionAlignment As HorzAlignment
         Public Property ContentHorizontalAlignment As BarItemContentAlignment
-        Public Property EditHeight As Integer = -1
 
         Public Property Edit As RepositoryItem
             Get
@@ -677,8 +606,6 @@ Namespace DevExpress.XtraBars
 
     Public Class BarAppearances
         Public ReadOnly Property Normal As New AppearanceObject
-        Public ReadOnly Property Hovered As New AppearanceObject
-        Public ReadOnly Property Pressed As New AppearanceObject
         Public ReadOnly Property Disabled As New AppearanceObject
     End Class
 
@@ -687,13 +614,7 @@ Namespace DevExpress.XtraBars
     Public Class Bar
         Inherits Component
 
-        Private _visible As Boolean = True
-
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal manager As BarManager)
-            Me.Manager = manager
         End Sub
 
         Public Property BarName As String = ""
@@ -712,16 +633,6 @@ Namespace DevExpress.XtraBars
 
         ''' <summary>The ToolStrip that shows this bar, once the manager has built it.</summary>
         Friend Strip As ToolStrip
-
-        Public Property Visible As Boolean
-            Get
-                Return _visible
-            End Get
-            Set(value As Boolean)
-                _visible = value
-                If Strip IsNot Nothing Then Strip.Visible = value
-            End Set
-        End Property
 
         Friend Sub FillStrip(ByVal strip As ToolStrip)
             Me.Strip = strip
@@ -757,7 +668,6 @@ Namespace DevExpress.XtraBars
                 End If
                 strip.Items.AddRange(items.ToArray())
             Next
-            strip.Visible = _visible
         End Sub
     End Class
 
@@ -775,12 +685,6 @@ Namespace DevExpress.XtraBars
             If item.Manager Is Nothing Then item.Manager = Owner
             MyBase.InsertItem(index, item)
         End Sub
-
-        Default Public Overloads ReadOnly Property Item(ByVal name As String) As Bar
-            Get
-                Return Me.FirstOrDefault(Function(b) b.BarName = name)
-            End Get
-        End Property
     End Class
 
     Public Class BarItems
@@ -801,11 +705,6 @@ Namespace DevExpress.XtraBars
 
     Public Class BarDockControls
         Inherits Collection(Of BarDockControl)
-        Public Sub AddRange(ByVal controls As BarDockControl())
-            For Each c In controls
-                Add(c)
-            Next
-        End Sub
     End Class
 
     ''' <summary>The strip along a side of the form (or a standalone place) that holds bars.</summary>
@@ -824,8 +723,6 @@ Namespace DevExpress.XtraBars
 
     Public Class StandaloneBarDockControl
         Inherits BarDockControl
-
-        Public Property AutoSize2 As Boolean
     End Class
 
     Public Class BarManagerProperties
@@ -838,9 +735,6 @@ Namespace DevExpress.XtraBars
         Implements ISupportInitialize
 
         Public Sub New()
-        End Sub
-        Public Sub New(ByVal container As IContainer)
-            container?.Add(Me)
         End Sub
 
         Public ReadOnly Property PropertiesBar As New BarManagerProperties
@@ -861,8 +755,6 @@ Namespace DevExpress.XtraBars
         Private _built As Boolean
         Private ReadOnly _bars As New Bars
         Private ReadOnly _items As New BarItems
-
-        Public Event ItemClick As ItemClickEventHandler
 
         Public Sub New()
             _bars.Owner = Me
@@ -895,10 +787,7 @@ Namespace DevExpress.XtraBars
         Public Property AllowMoveBarOnToolbar As Boolean = True
         Public Property AllowQuickCustomization As Boolean = True
         Public Property AllowShowToolbarsPopup As Boolean = True
-        Public Property AllowCustomization As Boolean = True
         Public Property LargeIcons As Boolean
-        Public Property Controller As BarAndDockingController
-        Public Property Images As Object
 
         Public Property Form As Control
             Get
@@ -921,10 +810,6 @@ Namespace DevExpress.XtraBars
                 End If
             End Set
         End Property
-
-        Friend Sub RaiseItemClick(ByVal item As BarItem, ByVal link As BarItemLink)
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(item, link))
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _initializing = True
@@ -1029,33 +914,13 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Implements ISupportInitialize
 
-        Private _menu As ContextMenuStrip
-
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal container As IContainer)
-            container?.Add(Me)
         End Sub
 
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
         Public Property Name As String = ""
-        Public Property Manager As BarManager
         Public Property Ribbon As DevExpress.XtraBars.Ribbon.RibbonControl
         Public Property MenuDrawMode As MenuDrawMode
-        Public Property MultiColumn As DefaultBoolean = DefaultBoolean.Default
-        Public ReadOnly Property OptionsMultiColumn As New MultiColumnOptions
-
-        Public Sub ShowPopup(ByVal p As Point)
-            If _menu IsNot Nothing Then _menu.Dispose()
-            _menu = New ContextMenuStrip()
-            _menu.Items.AddRange(BarItem.MenuItemsFor(ItemLinks).ToArray())
-            _menu.Show(p)
-        End Sub
-
-        Public Sub HidePopup()
-            If _menu IsNot Nothing Then _menu.Close()
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -1068,10 +933,6 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Public Sub New()
         End Sub
-        Public Sub New(ByVal container As IContainer)
-            container?.Add(Me)
-        End Sub
-        Public Property ParentControl As Control
     End Class
 
 End Namespace

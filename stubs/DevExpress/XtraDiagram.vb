@@ -53,9 +53,6 @@ Namespace DevExpress.XtraDiagram
 
         Public Sub New()
         End Sub
-        Public Sub New(ByVal container As IContainer)
-            container?.Add(Me)
-        End Sub
 
         Public Property ConnectorFromMember As String = ""
         Public Property ConnectorToMember As String = ""

@@ -75,24 +75,6 @@ Namespace DevExpress.XtraEditors.ButtonPanel
             End Set
         End Property
 
-        Public Property Tag As Object
-            Get
-                Return _properties.Tag
-            End Get
-            Set(value As Object)
-                _properties.Tag = value
-            End Set
-        End Property
-
-        Public Property Enabled As Boolean
-            Get
-                Return _properties.Enabled
-            End Get
-            Set(value As Boolean)
-                _properties.Enabled = value
-            End Set
-        End Property
-
         Public Property Visible As Boolean
             Get
                 Return _properties.Visible
@@ -149,7 +131,6 @@ Namespace DevExpress.XtraEditors.ButtonsPanelControl
 
     Public Class ButtonImageOptions
         Public Property Image As Image
-        Public Property ImageUri As New DevExpress.Utils.DxImageUri
     End Class
 
     ''' <summary>A button in a GroupControl's header.</summary>

@@ -36,39 +36,23 @@ Namespace DevExpress.XtraEditors.Controls
         [Default] = 0
         NoBorder = 1
         Simple = 2
-        Flat = 3
-        HotFlat = 4
-        UltraFlat = 5
-        Style3D = 6
-        Office2003 = 7
     End Enum
 
     Public Enum SearchMode
-        AutoComplete = 0
-        AutoFilter = 1
         OnlyInPopup = 2
-        AutoSearch = 3
     End Enum
 
     Public Enum StyleIndeterminate
         [Default] = -1
-        Grayed = 0
         Unchecked = 1
-        Inactive = 2
     End Enum
 
     Public Enum PictureSizeMode
-        Clip = 0
-        Stretch = 1
-        Zoom = 2
-        Squeeze = 3
-        StretchHorizontal = 4
         StretchVertical = 5
     End Enum
 
     Public Class EditorButtonImageOptions
         Public Property Image As Image
-        Public Property ImageUri As New DevExpress.Utils.DxImageUri
     End Class
 
     ''' <summary>A button of a ButtonEdit (and of the editors built on it).</summary>
@@ -113,7 +97,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property ToolTip As String = ""
         Public Property Tag As Object
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
-        Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Friend Collection As EditorButtonCollection
 
         Public Property Caption As String
@@ -300,7 +283,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property FormatType As DevExpress.Utils.FormatType
         Public Property FormatString As String = ""
         Public Property Visible As Boolean = True
-        Public Property Alignment As DevExpress.Utils.HorzAlignment
         Public Property SortOrder As DevExpress.Data.ColumnSortOrder
         Public Property AllowSort As DevExpress.Utils.DefaultBoolean
     End Class
@@ -313,12 +295,6 @@ Namespace DevExpress.XtraEditors.Controls
                 Add(c)
             Next
         End Sub
-
-        Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As LookUpColumnInfo
-            Get
-                Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
-            End Get
-        End Property
     End Class
 
     Public Class RadioGroupItem
@@ -394,18 +370,6 @@ Namespace DevExpress.XtraEditors.Controls
             For Each i In items
                 Add(i)
             Next
-        End Sub
-
-        Public Sub AddRange(ByVal items As IEnumerable)
-            For Each i In items
-                Add(i)
-            Next
-        End Sub
-
-        Public Sub BeginUpdate()
-        End Sub
-
-        Public Sub EndUpdate()
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As Object)

@@ -6,15 +6,10 @@ Imports DevExpress.XtraEditors.Controls
 Namespace DevExpress.XtraEditors.Repository
 
     Public Enum CalendarView
-        [Default] = 0
         Classic = 1
-        Vista = 2
-        TouchUI = 3
     End Enum
 
     Public Enum SmallChangeUseMode
-        [Default] = 0
-        ArrowKeys = 1
         ArrowKeysAndMouse = 2
     End Enum
 
@@ -29,19 +24,12 @@ Namespace DevExpress.XtraEditors.Repository
 
         ''' <summary>Raised when a setting that changes what the editor shows is changed.</summary>
         Public Event PropertiesChanged As EventHandler
-        Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As ChangingEventHandler
 
         Public Property Name As String = ""
         Public Property AutoHeight As Boolean = True
-        Public Property Tag As Object
         Public Property BorderStyle As BorderStyles
-        Public Property AllowFocused As Boolean = True
         Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject
-        Public ReadOnly Property AppearanceDisabled As New AppearanceObject
-        Public ReadOnly Property AppearanceFocused As New AppearanceObject
         Public ReadOnly Property DisplayFormat As New FormatInfo
         Public ReadOnly Property EditFormat As New FormatInfo
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
@@ -89,14 +77,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overridable Function CreateEditor() As BaseEdit
             Return New BaseEdit(Me)
         End Function
-
-        Public Sub RaiseEditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
-            RaiseEvent EditValueChanged(sender, e)
-        End Sub
-
-        Public Sub RaiseEditValueChanging(ByVal sender As Object, ByVal e As ChangingEventArgs)
-            RaiseEvent EditValueChanging(sender, e)
-        End Sub
 
         Private _initCount As Integer
 
@@ -246,7 +226,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private _textEditStyle As TextEditStyles = TextEditStyles.Standard
 
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         Public Sub New()
             Buttons = New EditorButtonCollection
@@ -272,7 +251,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Public Sub RaiseButtonClick(ByVal sender As Object, ByVal e As ButtonPressedEventArgs)
-            RaiseEvent ButtonPressed(sender, e)
             RaiseEvent ButtonClick(sender, e)
         End Sub
 
@@ -293,8 +271,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
 
         Public Property PopupSizeable As Boolean = True
-        Public Property ShowDropDown As Boolean = True
-        Public Property ImmediatePopup As Boolean
     End Class
 
     Public Class RepositoryItemDateEdit
@@ -347,7 +323,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
         Public Property Increment As Decimal = 1D
-        Public Property SmallChangeUseMode As SmallChangeUseMode
 
         Public Overrides Function CreateEditor() As BaseEdit
             Return New SpinEdit(Me)
@@ -520,12 +495,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return Nothing
         End Function
 
-        Public Function GetDisplayValueByKeyValue(ByVal value As Object) As Object
-            Dim row = GetDataSourceRowByKeyValue(value)
-            If row Is Nothing Then Return Nothing
-            Return GetFieldValue(row, If(String.IsNullOrEmpty(DisplayMember), ValueMember, DisplayMember))
-        End Function
-
         Public Function GetKeyValueByDisplayText(ByVal text As String) As Object
             For Each row In GetRows()
                 If String.Equals(GetRowDisplay(row), text, StringComparison.CurrentCultureIgnoreCase) Then Return GetRowValue(row)
@@ -554,24 +523,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property SearchMode As SearchMode
         Public Property DropDownRows As Integer = 7
 
-        ''' <summary>One visible column for each field of the data source.</summary>
-        Public Sub PopulateColumns()
-            Columns.Clear()
-            Dim rows = GetRows()
-            If TypeOf rows Is DataView Then
-                For Each c As DataColumn In CType(rows, DataView).Table.Columns
-                    Columns.Add(New LookUpColumnInfo(c.ColumnName, c.Caption))
-                Next
-            ElseIf rows.Count > 0 Then
-                For Each p As PropertyDescriptor In TypeDescriptor.GetProperties(rows(0))
-                    Columns.Add(New LookUpColumnInfo(p.Name, p.DisplayName))
-                Next
-            End If
-        End Sub
-
-        Public Sub ForceInitialize()
-        End Sub
-
         Public Overrides Function CreateEditor() As BaseEdit
             Return New LookUpEdit(Me)
         End Function
@@ -586,7 +537,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property NullStyle As StyleIndeterminate
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
 
         Public Property Caption As String
             Get
@@ -644,7 +594,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemPictureEdit
         Inherits RepositoryItem
         Public Property SizeMode As PictureSizeMode
-        Public Property ShowMenu As Boolean = True
 
         Public Overrides Function GetDisplayText(ByVal editValue As Object) As String
             Return ""
@@ -666,28 +615,11 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
     End Class
 
-    Public Class PersistentRepository
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(ByVal container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property Items As New RepositoryItemCollection
-    End Class
-
 End Namespace
 
 Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
-        None = 0
-        DateTime = 1
-        DateTimeAdvancingCaret = 2
         Numeric = 3
-        RegEx = 4
         Regular = 5
-        Simple = 6
-        Custom = 7
-        TimeSpan = 8
     End Enum
 End Namespace

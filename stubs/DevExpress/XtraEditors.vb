@@ -14,23 +14,11 @@ Namespace DevExpress.XtraEditors
     End Enum
 
     Public Enum ImageLocation
-        [Default] = 0
-        TopCenter = 1
-        TopLeft = 2
-        TopRight = 3
         MiddleCenter = 4
-        MiddleLeft = 5
-        MiddleRight = 6
-        BottomCenter = 7
-        BottomLeft = 8
-        BottomRight = 9
     End Enum
 
     Public Enum ImageAlignToText
         None = 0
-        LeftTop = 1
-        LeftCenter = 2
-        LeftBottom = 3
         RightTop = 4
         RightCenter = 5
         RightBottom = 6
@@ -43,11 +31,6 @@ Namespace DevExpress.XtraEditors
     End Enum
 
     Public Enum ShowNullValuePromptOptions
-        [Default] = 0
-        NullValue = 1
-        EmptyValue = 2
-        EditorFocused = 4
-        EditorReadOnly = 8
         EmptyValueAndFocused = 6
     End Enum
 
@@ -61,7 +44,6 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public ReadOnly Property IconOptions As FormIconOptions
     End Class
 
@@ -89,8 +71,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class XtraUserControl
         Inherits UserControl
-        Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
     End Class
 
     ''' <summary>A modal message box; returns the button pressed.</summary>
@@ -98,24 +78,8 @@ Namespace DevExpress.XtraEditors
         Private Sub New()
         End Sub
 
-        Public Shared Function Show(ByVal text As String) As DialogResult
-            Return MessageBox.Show(text)
-        End Function
-
-        Public Shared Function Show(ByVal text As String, ByVal caption As String) As DialogResult
-            Return MessageBox.Show(text, caption)
-        End Function
-
-        Public Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(text, caption, buttons)
-        End Function
-
         Public Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(text, caption, buttons, icon)
-        End Function
-
-        Public Shared Function Show(ByVal owner As IWin32Window, ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(owner, text, caption, buttons, icon)
         End Function
     End Class
 
@@ -128,8 +92,6 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly _properties As RepositoryItem
         Private _editValue As Object
-        Private _errorProvider As ErrorProvider
-        Private _errorText As String = ""
         Private _toolTip As String = ""
         Private Shared ReadOnly SharedToolTip As New ToolTip
         Protected Updating As Boolean
@@ -161,8 +123,6 @@ Namespace DevExpress.XtraEditors
         Public Property EnterMoveNextControl As Boolean
         Public Property OldEditValue As Object
         Public Property IsModified As Boolean
-        Public Property SuperTip As SuperToolTip
-        Public Property ToolTipController As ToolTipController
         Public Property AllowHtmlTextInToolTip As DefaultBoolean
 
         Public Property ToolTip As String
@@ -172,17 +132,6 @@ Namespace DevExpress.XtraEditors
             Set(value As String)
                 _toolTip = If(value, "")
                 SharedToolTip.SetToolTip(Me, _toolTip)
-            End Set
-        End Property
-
-        Public Property ErrorText As String
-            Get
-                Return _errorText
-            End Get
-            Set(value As String)
-                _errorText = If(value, "")
-                If _errorProvider Is Nothing AndAlso _errorText <> "" Then _errorProvider = New ErrorProvider With {.BlinkStyle = ErrorBlinkStyle.NeverBlink}
-                If _errorProvider IsNot Nothing Then _errorProvider.SetError(Me, _errorText)
             End Set
         End Property
 
@@ -213,7 +162,6 @@ Namespace DevExpress.XtraEditors
             End If
             Dim changing As New ChangingEventArgs(_editValue, value)
             RaiseEvent EditValueChanging(Me, changing)
-            _properties.RaiseEditValueChanging(Me, changing)
             If changing.Cancel Then
                 RefreshDisplay()
                 Return
@@ -227,7 +175,6 @@ Namespace DevExpress.XtraEditors
 
         Protected Overridable Sub OnEditValueChanged()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            _properties.RaiseEditValueChanged(Me, EventArgs.Empty)
             OnTextChanged(EventArgs.Empty)
         End Sub
 
@@ -258,14 +205,6 @@ Namespace DevExpress.XtraEditors
                 EditValue = value
             End Set
         End Property
-
-        Public Overridable Function DoValidate() As Boolean
-            Return True
-        End Function
-
-        Public Sub Reset()
-            EditValue = Nothing
-        End Sub
 
         Public Overridable Sub SelectAll()
         End Sub
@@ -413,24 +352,6 @@ Namespace DevExpress.XtraEditors
             TextBox.Paste()
         End Sub
 
-        Public Property SelectionStart As Integer
-            Get
-                Return TextBox.SelectionStart
-            End Get
-            Set(value As Integer)
-                TextBox.SelectionStart = value
-            End Set
-        End Property
-
-        Public Property SelectionLength As Integer
-            Get
-                Return TextBox.SelectionLength
-            End Get
-            Set(value As Integer)
-                TextBox.SelectionLength = value
-            End Set
-        End Property
-
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
             If TextBox IsNot Nothing AndAlso TextBox.Visible Then TextBox.Focus()
@@ -475,7 +396,6 @@ Namespace DevExpress.XtraEditors
         Private _builtFor As String
 
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         Public Sub New()
             Me.New(Nothing)
@@ -557,7 +477,6 @@ Namespace DevExpress.XtraEditors
         ''' <summary>What pressing a button does: raises ButtonPressed and ButtonClick (editor's and Properties').</summary>
         Public Overridable Sub PerformButtonClick(ByVal button As EditorButton)
             Dim e As New ButtonPressedEventArgs(button)
-            RaiseEvent ButtonPressed(Me, e)
             RaiseEvent ButtonClick(Me, e)
             Properties.RaiseButtonClick(Me, e)
         End Sub
@@ -572,10 +491,6 @@ Namespace DevExpress.XtraEditors
         Inherits ButtonEdit
 
         Private _dropDown As ToolStripDropDown
-
-        Public Event QueryPopUp As CancelEventHandler
-        Public Event Popup As EventHandler
-        Public Event Closed As EventHandler
 
         Public Sub New()
             Me.New(Nothing)
@@ -639,19 +554,14 @@ Namespace DevExpress.XtraEditors
 
         Public Sub ShowPopup()
             If Properties.ReadOnly OrElse Not Enabled Then Return
-            Dim q As New CancelEventArgs
-            RaiseEvent QueryPopUp(Me, q)
-            If q.Cancel Then Return
             Dim content = CreatePopupControl()
             If content Is Nothing Then Return
             ClosePopup()
             _dropDown = New ToolStripDropDown With {.AutoSize = True, .Padding = Padding.Empty}
             Dim host As New ToolStripControlHost(content) With {.AutoSize = False, .Size = content.Size, .Margin = Padding.Empty, .Padding = Padding.Empty}
             _dropDown.Items.Add(host)
-            AddHandler _dropDown.Closed, Sub(s, e) RaiseEvent Closed(Me, EventArgs.Empty)
             _dropDown.Show(Me, New Point(0, Height))
             content.Focus()
-            RaiseEvent Popup(Me, EventArgs.Empty)
         End Sub
 
         Public Sub ClosePopup()
@@ -662,17 +572,11 @@ Namespace DevExpress.XtraEditors
                 d.Dispose()
             End If
         End Sub
-
-        Public Sub CancelPopup()
-            ClosePopup()
-        End Sub
     End Class
 
     ''' <summary>A date editor: EditValue is a Date (or Nothing); the drop-down is a month calendar.</summary>
     Public Class DateEdit
         Inherits PopupBaseEdit
-
-        Public Event DateTimeChanged As EventHandler
 
         Public Sub New()
             Me.New(Nothing)
@@ -743,11 +647,6 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnInnerLeave()
             RefreshDisplay()
-        End Sub
-
-        Protected Overrides Sub OnEditValueChanged()
-            MyBase.OnEditValueChanged()
-            RaiseEvent DateTimeChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Function CreatePopupControl() As Control
@@ -1091,18 +990,6 @@ Namespace DevExpress.XtraEditors
         Public Function GetSelectedDataRow() As Object
             Return Properties.GetDataSourceRowByKeyValue(EditValue)
         End Function
-
-        Public Property ItemIndex As Integer
-            Get
-                Dim row = GetSelectedDataRow()
-                If row Is Nothing Then Return -1
-                Return Properties.GetRows().IndexOf(row)
-            End Get
-            Set(value As Integer)
-                Dim rows = Properties.GetRows()
-                If value < 0 OrElse value >= rows.Count Then EditValue = Nothing Else EditValue = Properties.GetRowValue(rows(value))
-            End Set
-        End Property
     End Class
 
     ''' <summary>A lookup: shows DisplayMember of the Properties.DataSource row whose ValueMember is EditValue.</summary>
@@ -1188,7 +1075,6 @@ Namespace DevExpress.XtraEditors
         Protected ReadOnly CheckBox As CheckBox
 
         Public Event CheckedChanged As EventHandler
-        Public Event CheckStateChanged As EventHandler
 
         Public Sub New()
             Me.New(Nothing)
@@ -1226,15 +1112,6 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Boolean)
                 EditValue = If(value, Properties.ValueChecked, Properties.ValueUnchecked)
-            End Set
-        End Property
-
-        Public Property CheckState As CheckState
-            Get
-                Return If(Checked, CheckState.Checked, CheckState.Unchecked)
-            End Get
-            Set(value As CheckState)
-                Checked = value = CheckState.Checked
             End Set
         End Property
 
@@ -1285,15 +1162,12 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnEditValueChanged()
             MyBase.OnEditValueChanged()
             RaiseEvent CheckedChanged(Me, EventArgs.Empty)
-            RaiseEvent CheckStateChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 
     ''' <summary>An on/off switch (a check box showing OnText/OffText).</summary>
     Public Class ToggleSwitch
         Inherits CheckEdit
-
-        Public Event Toggled As EventHandler
 
         Public Sub New()
             MyBase.New(New RepositoryItemToggleSwitch)
@@ -1325,11 +1199,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub RefreshDisplay()
             MyBase.RefreshDisplay()
             If CheckBox IsNot Nothing Then CheckBox.Text = If(Checked, Properties.OnText, Properties.OffText)
-        End Sub
-
-        Protected Overrides Sub OnEditValueChanged()
-            MyBase.OnEditValueChanged()
-            RaiseEvent Toggled(Me, EventArgs.Empty)
         End Sub
     End Class
 
@@ -1445,8 +1314,6 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly _picture As PictureBox
 
-        Public Event ImageChanged As EventHandler
-
         Public Sub New()
             Me.New(Nothing)
         End Sub
@@ -1457,12 +1324,6 @@ Namespace DevExpress.XtraEditors
             Controls.Add(_picture)
             ForwardEvents(_picture)
         End Sub
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemPictureEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemPictureEdit)
-            End Get
-        End Property
 
         Public Property Image As Image
             Get
@@ -1488,11 +1349,6 @@ Namespace DevExpress.XtraEditors
             If _picture IsNot Nothing Then _picture.Image = Image
         End Sub
 
-        Protected Overrides Sub OnEditValueChanged()
-            MyBase.OnEditValueChanged()
-            RaiseEvent ImageChanged(Me, EventArgs.Empty)
-        End Sub
-
         Public Overrides Function GetDisplayText() As String
             Return ""
         End Function
@@ -1512,13 +1368,6 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property AppearanceDisabled As New AppearanceObject
-        Public ReadOnly Property AppearanceHovered As New AppearanceObject
-        Public ReadOnly Property AppearancePressed As New AppearanceObject
-        Public Property AllowHtmlString As Boolean
-        Public Property ToolTip As String = ""
-        Public Property SuperTip As SuperToolTip
-        Public Property LineVisible As Boolean
 
         Public Property AutoSizeMode As LabelAutoSizeMode
             Get
@@ -1570,10 +1419,6 @@ Namespace DevExpress.XtraEditors
         Friend Sub New(ByVal owner As Button)
             _owner = owner
         End Sub
-
-        Public Property ImageUri As New DxImageUri
-        Public Property SvgImageSize As Size
-        Public Property AllowGlyphSkinning As DefaultBoolean
 
         Public Property Image As Image
             Get
@@ -1639,11 +1484,9 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property ImageOptions As SimpleButtonImageOptions
         Public Shadows ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property ButtonStyle As BorderStyles
         Public Property ToolTip As String = ""
         Public Property SuperTip As SuperToolTip
-        Public Property AllowFocus As Boolean = True
     End Class
 
     ''' <summary>A panel.</summary>
@@ -1695,7 +1538,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class GroupCaptionImageOptions
         Public Property Image As Image
-        Public Property ImageUri As New DxImageUri
     End Class
 
     ''' <summary>A panel with a caption bar; its header buttons (CustomHeaderButtons) raise CustomButtonClick.</summary>
@@ -1706,7 +1548,6 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly _buttonRects As New List(Of KeyValuePair(Of Rectangle, ButtonPanel.IBaseButton))
 
         Public Event CustomButtonClick As DevExpress.XtraBars.Docking2010.BaseButtonEventHandler
-        Public Event CustomButtonChecked As DevExpress.XtraBars.Docking2010.BaseButtonEventHandler
 
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
@@ -1882,17 +1723,6 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Panel1 As SplitGroupPanel
         Public ReadOnly Property Panel2 As SplitGroupPanel
-        Public Property FixedPanel As SplitFixedPanel
-
-        Public Property Horizontal As Boolean
-            Get
-                Return _horizontal
-            End Get
-            Set(value As Boolean)
-                _horizontal = value
-                ApplyLayout()
-            End Set
-        End Property
 
         Public Property SplitterPosition As Integer
             Get
@@ -1923,12 +1753,6 @@ Namespace DevExpress.XtraEditors
             ApplyLayout()
         End Sub
     End Class
-
-    Public Enum SplitFixedPanel
-        None = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
 
     ''' <summary>A thin line between controls.</summary>
     Public Class SeparatorControl
@@ -1973,8 +1797,6 @@ Namespace DevExpress.XtraEditors
             IntegralHeight = False
         End Sub
 
-        Public ReadOnly Property Appearance As New AppearanceObject
-
         Public Property ToolTip As String
             Get
                 Return _toolTip
@@ -2000,8 +1822,6 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             AutoScroll = True
         End Sub
-
-        Public ReadOnly Property Appearance As New AppearanceObject
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -2029,7 +1849,6 @@ Namespace DevExpress.XtraEditors.Container
         Private _toolTipController As ToolTipController
 
         Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
-        Public Property ExternalRepository As PersistentRepository
 
         ''' <summary>Its tooltips: mouse moves over the container (and the children it names) ask the controller for the text.</summary>
         Public Property ToolTipController As ToolTipController
@@ -2042,12 +1861,6 @@ Namespace DevExpress.XtraEditors.Container
                 If value IsNot Nothing Then value.AddClientControl(Me)
             End Set
         End Property
-
-        ''' <summary>For a child that covers the container: asks the controller as if the mouse were over the container.</summary>
-        Protected Sub ShowToolTipFromChild(ByVal child As Control, ByVal childPoint As Point)
-            If _toolTipController Is Nothing Then Return
-            _toolTipController.ShowHintFor(Me, PointToClient(child.PointToScreen(childPoint)))
-        End Sub
     End Class
 
 End Namespace

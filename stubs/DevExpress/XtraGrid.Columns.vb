@@ -7,9 +7,7 @@ Imports DevExpress.XtraGrid.Views.Base
 Namespace DevExpress.XtraGrid.Columns
 
     Public Enum FixedStyle
-        None = 0
         Left = 1
-        Right = 2
     End Enum
 
     Public Class OptionsColumn
@@ -33,7 +31,6 @@ Namespace DevExpress.XtraGrid.Columns
     Public Class GridColumnImageOptions
         Public Property Image As Image
         Public Property Alignment As StringAlignment = StringAlignment.Near
-        Public Property AllowGlyphSkinning As DefaultBoolean = DefaultBoolean.Default
     End Class
 
     ''' <summary>A column of a grid view: the field it shows, its caption, place, width and format.</summary>
@@ -170,13 +167,6 @@ Namespace DevExpress.XtraGrid.Columns
             Get
                 If Summary.Count = 0 Then Summary.Add(New GridColumnSummaryItem())
                 Return Summary(0)
-            End Get
-        End Property
-
-        Public ReadOnly Property AbsoluteIndex As Integer
-            Get
-                If View Is Nothing Then Return -1
-                Return View.Columns.IndexOf(Me)
             End Get
         End Property
 

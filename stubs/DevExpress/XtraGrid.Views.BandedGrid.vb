@@ -62,14 +62,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
             If bc IsNot Nothing Then info.Band = bc.OwnerBand
             Return info
         End Function
-
-        Public Shadows Function CalcHitInfo(ByVal x As Integer, ByVal y As Integer) As BandedGridHitInfo
-            Return CalcHitInfo(New Point(x, y))
-        End Function
-    End Class
-
-    Public Class AdvBandedGridView
-        Inherits BandedGridView
     End Class
 
     Public Class GridBand
@@ -85,8 +77,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Friend Property View As BandedGridView
 
         Public Property Name As String = ""
-        Public Property Tag As Object
-        Public Property Width As Integer = 75
         Public Property Fixed As FixedStyle
         Public ReadOnly Property AppearanceHeader As New AppearanceObject
         Public ReadOnly Property Columns As GridBandColumnCollection
@@ -164,8 +154,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
     Public Class BandedGridColumn
         Inherits GridColumn
         Public Property OwnerBand As GridBand
-        Public Property ColVIndex As Integer
-        Public Property RowIndex As Integer
     End Class
 
 End Namespace

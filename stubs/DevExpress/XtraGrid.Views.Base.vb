@@ -16,10 +16,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Protected InitCount As Integer
 
         Public Event DoubleClick As EventHandler
-        Public Event Click As EventHandler
 
         Public Property Name As String = ""
-        Public Property Tag As Object
         Public Property ViewCaption As String = ""
         Public Property ViewCaptionHeight As Integer = -1
 
@@ -69,10 +67,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub RaiseDoubleClick(ByVal e As EventArgs)
             RaiseEvent DoubleClick(Me, e)
         End Sub
-
-        Friend Sub RaiseClick(ByVal e As EventArgs)
-            RaiseEvent Click(Me, e)
-        End Sub
     End Class
 
     ''' <summary>A view of rows and columns over a list (DataView of a DataTable, BindingSource or any list).
@@ -91,13 +85,11 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
-        Public Event CellValueChanging As CellValueChangedEventHandler
         Public Event CustomColumnDisplayText As CustomColumnDisplayTextEventHandler
         Public Event ColumnFilterChanged As EventHandler
         Public Event ShowingEditor As CancelEventHandler
         Public Event ValidatingEditor As BaseContainerValidateEditorEventHandler
         Public Event CustomSummaryCalculate As CustomSummaryEventHandler
-        Public Event DataSourceChanged As EventHandler
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
@@ -136,7 +128,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim prev = _focused
             _focused = If(_rows.Count > 0, 0, GridControl.InvalidRowHandle)
             OnDataChanged()
-            RaiseEvent DataSourceChanged(Me, EventArgs.Empty)
             If prev <> _focused Then RaiseFocusedRowChanged(prev, _focused)
         End Sub
 
@@ -340,23 +331,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return rowHandle >= 0 AndAlso rowHandle < _rows.Count
         End Function
 
-        Public Function IsValidRowHandle(ByVal rowHandle As Integer) As Boolean
-            Return IsDataRow(rowHandle)
-        End Function
-
-        Public Function IsGroupRow(ByVal rowHandle As Integer) As Boolean
-            Return False
-        End Function
-
-        Public Function GetDataSourceRowIndex(ByVal rowHandle As Integer) As Integer
-            Return GetListIndex(rowHandle)
-        End Function
-
-        Public Function GetRowHandle(ByVal dataSourceIndex As Integer) As Integer
-            Dim i = _rows.IndexOf(dataSourceIndex)
-            Return If(i < 0, GridControl.InvalidRowHandle, i)
-        End Function
-
         Public Function GetRow(ByVal rowHandle As Integer) As Object
             Dim i = GetListIndex(rowHandle)
             If i < 0 Then Return Nothing
@@ -392,22 +366,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(_focused, fieldName)
         End Function
 
-        Public Function GetFocusedRowCellValue(ByVal column As GridColumn) As Object
-            Return GetRowCellValue(_focused, column)
-        End Function
-
-        ''' <summary>The text the cell shows (format, repository item and CustomColumnDisplayText applied).</summary>
-        Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal column As GridColumn) As String
-            If column Is Nothing Then Return ""
-            Return GetDisplayText(rowHandle, column, GetRowCellValue(rowHandle, column))
-        End Function
-
-        Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal fieldName As String) As String
-            Dim c = Columns.ColumnByFieldName(fieldName)
-            If c Is Nothing Then Return Convert.ToString(GetRowCellValue(rowHandle, fieldName))
-            Return GetRowCellDisplayText(rowHandle, c)
-        End Function
-
         Friend Function GetDisplayText(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object) As String
             Dim e As New CustomColumnDisplayTextEventArgs(column, value, FormatCellText(column, value), GetListIndex(rowHandle), rowHandle)
             RaiseEvent CustomColumnDisplayText(Me, e)
@@ -424,20 +382,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             SetCellValueCore(rowHandle, column.FieldName, column, value)
         End Sub
 
-        Public Sub SetFocusedRowCellValue(ByVal fieldName As String, ByVal value As Object)
-            SetRowCellValue(_focused, fieldName, value)
-        End Sub
-
-        Public Sub SetFocusedRowCellValue(ByVal column As GridColumn, ByVal value As Object)
-            SetRowCellValue(_focused, column, value)
-        End Sub
-
         ''' <summary>Writes a value through to the list item (converted to the field's type) and raises CellValueChanged.</summary>
         Private Sub SetCellValueCore(ByVal rowHandle As Integer, ByVal fieldName As String, ByVal column As GridColumn, ByVal value As Object)
             Dim i = GetListIndex(rowHandle)
             If i < 0 Then Return
             Dim item = _list(i)
-            If column IsNot Nothing Then RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(rowHandle, column, value))
             SuppressListChanged += 1
             Try
                 Dim drv = TryCast(item, DataRowView)
@@ -481,13 +430,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function LocateByValue(ByVal fieldName As String, ByVal value As Object) As Integer
             For h = 0 To _rows.Count - 1
                 If SameValue(GetRowCellValue(h, fieldName), value) Then Return h
-            Next
-            Return GridControl.InvalidRowHandle
-        End Function
-
-        Public Function LocateByValue(ByVal startRowHandle As Integer, ByVal column As GridColumn, ByVal value As Object) As Integer
-            For h = Math.Max(0, startRowHandle) To _rows.Count - 1
-                If SameValue(GetRowCellValue(h, column), value) Then Return h
             Next
             Return GridControl.InvalidRowHandle
         End Function
@@ -550,13 +492,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             _focusedColumn = value
         End Sub
 
-        Public Sub MoveFirst()
-            If _rows.Count > 0 Then FocusedRowHandle = 0
-        End Sub
-
-        Public Sub MoveLast()
-            If _rows.Count > 0 Then FocusedRowHandle = _rows.Count - 1
-        End Sub
 #End Region
 
 #Region "Editing"
@@ -605,16 +540,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
         End Sub
 
-        Public Sub ClearColumnsFilter()
-            Dim any = False
-            For Each c In Columns
-                If c.FilterText <> "" Then any = True
-                c.FilterText = ""
-            Next
-            If Not any Then Return
-            RefreshData()
-            RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
-        End Sub
 #End Region
 
 #Region "Summaries"
@@ -722,11 +647,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property DisplayText As String
         Public ReadOnly Property ListSourceRowIndex As Integer
         Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property IsForGroupRow As Boolean
-            Get
-                Return False
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub CustomColumnDisplayTextEventHandler(ByVal sender As Object, ByVal e As CustomColumnDisplayTextEventArgs)

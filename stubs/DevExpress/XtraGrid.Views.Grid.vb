@@ -11,14 +11,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Enum NewItemRowPosition
         None = 0
-        Top = 1
         Bottom = 2
     End Enum
 
     Public Enum DrawFocusRectStyle
-        None = 0
         CellFocus = 1
-        RowFocus = 2
         RowFullFocus = 3
     End Enum
 
@@ -45,7 +42,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowPreview As Boolean
         Public Property ShowVerticalLines As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowHorizontalLines As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowViewCaption As Boolean
 
         Public Property ShowAutoFilterRow As Boolean
             Get
@@ -162,7 +158,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Property EnableAppearanceFocusedCell As Boolean = True
         Public Property EnableAppearanceHideSelection As Boolean = True
-        Public Property MultiSelect As Boolean
 
         Public Property EnableAppearanceFocusedRow As Boolean
             Get
@@ -178,12 +173,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class OptionsColumnLayout
         Public Property AddNewColumns As Boolean = True
         Public Property RemoveOldColumns As Boolean = True
-        Public Property StoreAppearance As Boolean
     End Class
 
     Public Class GridOptionsLayout
         Public ReadOnly Property Columns As New OptionsColumnLayout
-        Public Property StoreAllOptions As Boolean
     End Class
 
     Public Class GridOptionsDetail
@@ -198,10 +191,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class GridViewAppearances
         Public ReadOnly Property HeaderPanel As New AppearanceObject
         Public ReadOnly Property ViewCaption As New AppearanceObject
-        Public ReadOnly Property Row As New AppearanceObject
-        Public ReadOnly Property EvenRow As New AppearanceObject
-        Public ReadOnly Property FocusedRow As New AppearanceObject
-        Public ReadOnly Property FooterPanel As New AppearanceObject
     End Class
 
     ''' <summary>A view of rows and columns drawn by a DataGridView (virtual mode): auto filter row, footer
@@ -226,7 +215,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event RowCellStyle As RowCellStyleEventHandler
         Public Event CustomDrawRowIndicator As RowIndicatorCustomDrawEventHandler
         Public Event MasterRowGetRelationDisplayCaption As MasterRowGetRelationNameEventHandler
-        Public Event MasterRowGetRelationName As MasterRowGetRelationNameEventHandler
 
         Public Sub New()
             OptionsView = New GridOptionsView With {.View = Me}
@@ -265,7 +253,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _dgv.KeyDown, Sub(s, e) If GridControl IsNot Nothing Then GridControl.RaiseKeyDownFrom(e)
             AddHandler _dgv.KeyUp, Sub(s, e) If GridControl IsNot Nothing Then GridControl.RaiseKeyUpFrom(e)
             AddHandler _dgv.Click, Sub(s, e)
-                                       RaiseClick(e)
                                        If GridControl IsNot Nothing Then GridControl.RaiseClickFrom(e)
                                    End Sub
             ' The grid control's DoubleClick comes first, then the view's (as DevExpress raises them).
@@ -350,12 +337,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 OrderBy(Function(x) x.c.VisibleIndex).ThenBy(Function(x) x.i).Select(Function(x) x.c).ToList
         End Function
 
-        Public ReadOnly Property VisibleColumns As IList(Of GridColumn)
-            Get
-                Return GetVisibleColumns()
-            End Get
-        End Property
-
         Public Overrides Sub Focus()
             _dgv.Focus()
         End Sub
@@ -379,10 +360,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If IsRelationProperty(p) AndAlso Not names.Contains(p.Name) Then names.Add(p.Name)
             Next
             Return names
-        End Function
-
-        Public Function GetRelationCount(ByVal rowHandle As Integer) As Integer
-            Return GetRelationNames().Count
         End Function
 
         Public Function GetRelationName(ByVal rowHandle As Integer, ByVal relationIndex As Integer) As String
@@ -415,10 +392,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim info As New GridHitInfo
             FillHitInfo(info, pt)
             Return info
-        End Function
-
-        Public Function CalcHitInfo(ByVal x As Integer, ByVal y As Integer) As GridHitInfo
-            Return CalcHitInfo(New Point(x, y))
         End Function
 
         Protected Sub FillHitInfo(ByVal info As GridHitInfo, ByVal pt As Point)
@@ -976,19 +949,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit()
         End Sub
 
-        Public Sub ShowEditor()
-            If _dgv.CurrentCell IsNot Nothing Then _dgv.BeginEdit(True)
-        End Sub
 #End Region
 
 #Region "Print, export and layout"
-        Public Sub ShowPrintPreview()
-            GridExport.ShowPrintPreview(Me, _dgv.FindForm())
-        End Sub
-
-        Public Sub Print()
-            GridExport.Print(Me)
-        End Sub
 
         Public Sub ExportToXlsx(ByVal filePath As String)
             GridExport.ToXlsx(Me, filePath)
@@ -1057,11 +1020,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property Appearance As AppearanceObject
-        Public ReadOnly Property CellValue As Object
-            Get
-                Return Nothing
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub RowCellStyleEventHandler(ByVal sender As Object, ByVal e As RowCellStyleEventArgs)
@@ -1114,12 +1072,6 @@ Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
         Public Property InRowCell As Boolean
         Public Property InColumn As Boolean
         Public Property InColumnPanel As Boolean
-
-        Public ReadOnly Property InDataRow As Boolean
-            Get
-                Return InRow AndAlso RowHandle >= 0
-            End Get
-        End Property
     End Class
 
 End Namespace

@@ -37,7 +37,6 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property ViewCollection As ViewRepositoryCollection
         Public ReadOnly Property LevelTree As New GridLevelTree
         Public Property MenuManager As Object
-        Public Property UseEmbeddedNavigator As Boolean
 
         Public Property MainView As BaseView
             Get
@@ -65,15 +64,6 @@ Namespace DevExpress.XtraGrid
             Dim gv = TryCast(view, GridView)
             Return If(gv Is Nothing, Nothing, gv.HostControl)
         End Function
-
-        Public Property DefaultView As BaseView
-            Get
-                Return _mainView
-            End Get
-            Set(value As BaseView)
-                MainView = value
-            End Set
-        End Property
 
         Public Property FocusedView As BaseView
             Get
@@ -142,10 +132,6 @@ Namespace DevExpress.XtraGrid
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If _initCount > 0 Then _initCount -= 1
             If _initCount = 0 AndAlso _bindPending Then Bind()
-        End Sub
-
-        Public Sub RefreshDataSource()
-            Bind()
         End Sub
 
         ''' <summary>The view drawn at a point of this control (client coordinates).</summary>
@@ -262,37 +248,6 @@ Namespace DevExpress.XtraGrid
             If MainColumnView IsNot Nothing Then GridExport.ShowPrintPreview(MainColumnView, FindForm())
         End Sub
 
-        Public Sub ShowRibbonPrintPreview()
-            ShowPrintPreview()
-        End Sub
-
-        Public Sub Print()
-            If MainColumnView IsNot Nothing Then GridExport.Print(MainColumnView)
-        End Sub
-
-        Public Sub ExportToXlsx(ByVal filePath As String)
-            GridExport.ToXlsx(MainColumnView, filePath)
-        End Sub
-
-        Public Sub ExportToXls(ByVal filePath As String)
-            GridExport.ToXls(MainColumnView, filePath)
-        End Sub
-
-        Public Sub ExportToCsv(ByVal filePath As String)
-            GridExport.ToCsv(MainColumnView, filePath)
-        End Sub
-
-        Public Sub ExportToText(ByVal filePath As String)
-            GridExport.ToText(MainColumnView, filePath)
-        End Sub
-
-        Public Sub ExportToHtml(ByVal filePath As String)
-            GridExport.ToHtml(MainColumnView, filePath)
-        End Sub
-
-        Public Sub ExportToPdf(ByVal filePath As String)
-            GridExport.ToPdf(MainColumnView, filePath)
-        End Sub
 #End Region
     End Class
 
@@ -431,12 +386,6 @@ Namespace DevExpress.XtraGrid
                 Add(ci)
             Next
         End Sub
-
-        Public Overloads Function Add(ByVal summaryType As SummaryItemType, ByVal fieldName As String, ByVal displayFormat As String) As GridColumnSummaryItem
-            Dim i As New GridColumnSummaryItem(summaryType, fieldName, displayFormat)
-            Add(i)
-            Return i
-        End Function
 
         Protected Overrides Sub InsertItem(index As Integer, item As GridColumnSummaryItem)
             MyBase.InsertItem(index, item)

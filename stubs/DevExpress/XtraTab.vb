@@ -18,8 +18,6 @@ Namespace DevExpress.XtraTab
 
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject
-        Public ReadOnly Property HeaderActive As New AppearanceObject
-        Public ReadOnly Property PageClient As New AppearanceObject
     End Class
 
     Public Class XtraTabPageImageOptions
@@ -55,7 +53,6 @@ Namespace DevExpress.XtraTab
         End Property
 
         Public Property TabPageWidth As Integer
-        Public ReadOnly Property Appearance As New PageAppearance
 
         Public Property PageEnabled As Boolean
             Get
@@ -116,15 +113,6 @@ Namespace DevExpress.XtraTab
                 ElseIf value.PageVisible Then
                     _pending = value
                 End If
-            End Set
-        End Property
-
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
             End Set
         End Property
 

@@ -16,10 +16,6 @@ Namespace Global.System.Data.SqlClient
         Public Sub New()
         End Sub
 
-        Public Sub New(cmdText As String)
-            CommandText = cmdText
-        End Sub
-
         Public Sub New(cmdText As String, connection As SqlConnection)
             CommandText = cmdText
             Me.Connection = connection

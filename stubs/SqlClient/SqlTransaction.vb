@@ -8,9 +8,6 @@ Namespace Global.System.Data.SqlClient
 
         Private _connection As SqlConnection
         Friend ReadOnly Npg As NpgsqlTransaction
-        ' Statements whose parameter types have not been seen yet run behind a savepoint, so that a
-        ' failed type inference can be retried without losing the transaction.
-        Friend SavepointCount As Integer
 
         Friend Sub New(connection As SqlConnection, npg As NpgsqlTransaction)
             _connection = connection
