@@ -583,15 +583,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public Sub New(ByVal item As RepositoryItemDateEdit)
-            MyBase.New(If(item, NewItem()))
+            MyBase.New(If(item, New RepositoryItemDateEdit))
         End Sub
-
-        Private Shared Function NewItem() As RepositoryItemDateEdit
-            Dim i As New RepositoryItemDateEdit
-            i.Buttons.Add(New EditorButton(ButtonPredefines.Combo))
-            i.Buttons.Varsayilan = True
-            Return i
-        End Function
 
         Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
             Get
@@ -843,7 +836,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public Sub New(ByVal item As RepositoryItemComboBox)
-            MyBase.New(If(item, NewItem()))
+            MyBase.New(If(item, New RepositoryItemComboBox))
             AddHandler TextBox.KeyDown, Sub(s, e)
                                             If Properties.ReadOnly OrElse e.Alt Then Return
                                             If e.KeyCode = Keys.Down AndAlso SelectedIndex < Properties.Items.Count - 1 Then
@@ -855,13 +848,6 @@ Namespace DevExpress.XtraEditors
                                             End If
                                         End Sub
         End Sub
-
-        Private Shared Function NewItem() As RepositoryItemComboBox
-            Dim i As New RepositoryItemComboBox
-            i.Buttons.Add(New EditorButton(ButtonPredefines.Combo))
-            i.Buttons.Varsayilan = True
-            Return i
-        End Function
 
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
             Get
@@ -1001,15 +987,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public Sub New(ByVal item As RepositoryItemLookUpEdit)
-            MyBase.New(If(item, NewItem()))
+            MyBase.New(If(item, New RepositoryItemLookUpEdit))
         End Sub
-
-        Private Shared Function NewItem() As RepositoryItemLookUpEdit
-            Dim i As New RepositoryItemLookUpEdit
-            i.Buttons.Add(New EditorButton(ButtonPredefines.Combo))
-            i.Buttons.Varsayilan = True
-            Return i
-        End Function
 
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEdit
             Get

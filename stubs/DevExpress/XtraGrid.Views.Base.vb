@@ -429,24 +429,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>The handle of the first row whose field equals value, or GridControl.InvalidRowHandle.</summary>
         Public Function LocateByValue(ByVal fieldName As String, ByVal value As Object) As Integer
             For h = 0 To _rows.Count - 1
-                If SameValue(GetRowCellValue(h, fieldName), value) Then Return h
+                If DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase.SameValue(GetRowCellValue(h, fieldName), value) Then Return h
             Next
             Return GridControl.InvalidRowHandle
         End Function
 
-        Friend Shared Function SameValue(ByVal a As Object, ByVal b As Object) As Boolean
-            If a Is Nothing OrElse IsDBNull(a) Then Return b Is Nothing OrElse IsDBNull(b)
-            If b Is Nothing OrElse IsDBNull(b) Then Return False
-            If a.Equals(b) Then Return True
-            If IsNumeric(a) AndAlso IsNumeric(b) AndAlso Not TypeOf a Is String AndAlso Not TypeOf b Is String Then
-                Try
-                    Return CDec(a) = CDec(b)
-                Catch ex As Exception
-                End Try
-            End If
-            If TypeOf a Is Date AndAlso TypeOf b Is Date Then Return CDate(a) = CDate(b)
-            Return String.Equals(Convert.ToString(a), Convert.ToString(b), StringComparison.Ordinal)
-        End Function
 #End Region
 
 #Region "Focus"
