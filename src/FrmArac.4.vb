@@ -468,6 +468,7 @@ GROUP BY BAKHARMASRAF ORDER BY BAKHARMASRAF"
                 txtsigortabitis.Text = TarihYaz(sr("BITTAR"))
                 txtsigortafirma.Text = sr("FIRMA").ToString.Trim
                 txtsigortaid.Text = sr("ID").ToString.Trim
+                txtsigortatip.SelectedIndex = CInt(sr("TIP")) - 1
                 txtsigortapoliceno.Text = sr("POLICENO").ToString.Trim
                 txtsigortaaciklama.Text = sr("ACIKLAMA").ToString.Trim
                 txtsigortatutar.EditValue = SayisalDeger(sr("TUTAR"))

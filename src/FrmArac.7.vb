@@ -357,6 +357,7 @@ VALUES(@pFleet1,@pFleet2,@pFleet3,@pFleet4)"
 
     Private Sub txtbakimcarkod_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtbakimcarkod.ButtonClick
         Try
+            txtbakimcarkod_KeyDown(txtbakimcarkod, New KeyEventArgs(Keys.Enter))
         Catch ex As Exception
         End Try
     End Sub

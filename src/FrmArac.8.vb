@@ -134,6 +134,17 @@ Partial Public Class FrmArac
         End Try
     End Sub
 
+    Private Sub txtresim_DoubleClick(sender As Object, e As EventArgs) Handles txtresim.DoubleClick
+        If Not Yetkili(Yetki.Arac.TRFrmAracResimler, True) Then Exit Sub
+        Try
+            Using frm As New FrmAracResim(txtresim)
+                frm.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            Msg.Hata(ex)
+        End Try
+    End Sub
+
     Private Sub GroupControl10_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl10.CustomButtonClick
         If Not Yetkili(Yetki.Arac.ExportAdmin, True) Then Exit Sub
         Try

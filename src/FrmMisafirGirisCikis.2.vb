@@ -41,7 +41,7 @@ Partial Public Class FrmMisafirGirisCikis
     End Sub
 
     Private Sub FrmMisafirGirisCikis_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If Not Yetkili(Arac.Misafir) Then Close() : Return
+        If Not Yetkili(Arac.Misafir) Then BeginInvoke(New MethodInvoker(AddressOf Close)) : Return
         IlkYukleme()
     End Sub
 

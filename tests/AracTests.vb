@@ -3,7 +3,6 @@ Imports DevExpress.XtraEditors
 
 ''' <summary>Vehicle card (FrmArac) and its editors, viewers and lists, driven from the program's start.</summary>
 Public Class AracTests
-    Private Const Gizli = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     Private Shared Function Kart() As FrmArac
         Oturum.Hazirla()
@@ -187,6 +186,8 @@ Public Class AracTests
         g.EskiArac(a)
         Assert.Equal(1, g.txtresim.Images.Count)
         Assert.Equal(4, g.txtresim.Images(0).Width)
+        Dim resim = CType(Acilan(Sub() CiftTikla(g.txtresim)), FrmAracResim)
+        Assert.Equal(1, resim.imageSlider1.Images.Count)
         g.txtresim.CurrentImageIndex = 0
         Tamam(3)
         g.btnFotoSil.PerformClick()
@@ -260,8 +261,10 @@ Public Class AracTests
         Tamam(2)
         f.btnSigortaKaydet.PerformClick()
         Assert.Equal(1, Say("TARC_SIGORTA WHERE ARACID=@p0 AND TIP=2 AND POLICENO='POL-1' AND BITTAR='20250101' AND TUTAR=1500", a))
+        f.txtsigortatip.SelectedIndex = 0
         f.GridView2.FocusedRowHandle = 0 : CiftTikla(f.GridControl2)
         Assert.Equal("POL-1", f.txtsigortapoliceno.Text)
+        Assert.Equal("Kasko", f.txtsigortatip.Text)
         f.txtsigortatutar.EditValue = 0D
         Tamam(2)
         f.btnSigortaKaydet.PerformClick()
@@ -404,7 +407,7 @@ Public Class AracTests
         f.btnBakimKaydet.PerformClick()
         Gosterildi("Seçmiş Olduğunuz Firma Tabloda Kayıtlı Değil")
         f.txtbakimcarkod.Text = "Lastik"
-        f.GetType.GetMethod("txtbakimcarkod_KeyDown", Gizli).Invoke(f, {f.txtbakimcarkod, New KeyEventArgs(Keys.Enter)})
+        f.txtbakimcarkod.PerformButtonClick(f.txtbakimcarkod.Properties.Buttons(0))
         Assert.Equal("120.01.002", f.txtbakimcarkod.Text)
         Tamam(2)
         f.btnBakimKaydet.PerformClick()

@@ -137,6 +137,10 @@ Public Class MesaiPuantajTests
             Dim cmt = plan.Select("PLNTARIH='" & cumartesi.ToString("yyyy-MM-dd") & "'")(0)
             Assert.Equal(saat, CInt(cmt("PLNCSTID"))) : Assert.Equal(haftaTatili, CInt(cmt("PLNTATID")))
             Assert.Equal(New TimeSpan(13, 0, 0), CType(plan.Select("PLNTARIH='" & arifeGunu.ToString("yyyy-MM-dd") & "'")(0)("PLNTATBAS"), TimeSpan))
+            ' The holiday plan tab shows each day's holiday by its name.
+            f.tablar.SelectedTabPage = f.tabTatil : Application.DoEvents()
+            Dim tatilHucreleri = Kontroller(f.grdTatil).OfType(Of DataGridView).First.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells("viewTatilCol2").FormattedValue))
+            Assert.Contains("MS Hafta Tatili", tatilHucreleri)
             ' Both people join the group.
             f.tablar.SelectedTabPage = f.tabPersonel
             For Each p In {a, b}

@@ -328,6 +328,7 @@ Public Class PersonelTests
         Using d As New FrmTanimOnDeger
             d.Show() : Application.DoEvents()
             d.txtFirma.EditValue = firma : d.txtIsYeri.EditValue = sicil : d.txtDepartman.EditValue = dep : d.txtGorev.EditValue = mes
+            d.txtSigortaTuru.SelectedIndex = 0 : d.txtIstihdam.SelectedIndex = 0
             d.txtBankAd.Text = ad
             Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
             d.SimpleButton1.PerformClick()

@@ -413,6 +413,7 @@ Namespace DevExpress.XtraEditors.Controls
             Controls.Add(_next)
             AddHandler _prev.Click, Sub() SlidePrev()
             AddHandler _next.Click, Sub() SlideNext()
+            AddHandler _picture.DoubleClick, Sub(s, e) OnDoubleClick(e)
         End Sub
 
         Public ReadOnly Property Images As SliderImageCollection

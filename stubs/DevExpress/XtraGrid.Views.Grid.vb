@@ -834,6 +834,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim h = e.RowIndex - _offset
             If h >= RowCount Then Return
             Dim col = ColumnAt(e.ColumnIndex)
+            ' An editable lookup column shows the lookup's display text, as a read-only one does.
+            If TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn AndAlso TypeOf col.ColumnEdit Is RepositoryItemLookUpEditBase Then
+                e.Value = GetDisplayText(h, col, GetRowCellValue(h, col))
+                e.FormattingApplied = True
+            End If
             Dim rs As New RowStyleEventArgs(h, New AppearanceObject)
             RaiseEvent RowStyle(Me, rs)
             ApplyAppearance(rs.Appearance, e.CellStyle, rs.HighPriority)

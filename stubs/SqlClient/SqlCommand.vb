@@ -100,6 +100,7 @@ Namespace Global.System.Data.SqlClient
                 Dim ad = If(p.ParameterName.StartsWith("@"), p.ParameterName, "@" & p.ParameterName)
                 Dim metindeki As String = Nothing
                 If adlar.TryGetValue(ad, metindeki) Then ad = metindeki
+                If p.Value Is Nothing Then Throw SqlException.Eksik(CommandText, ad)
                 If Not c.Parameters.Contains(ad) Then c.Parameters.Add(p.ToNpgsql(ad, tipli))
             Next
             Return c

@@ -1,6 +1,6 @@
 ' Stand-in for SQL Server's client (System.Data.SqlClient): hands on to PostgreSQL through Npgsql.
-' Fill gives the result columns upper-case names, as the T-SQL writes them (PostgreSQL folds
-' unquoted names to lower case).
+' Fill names the result columns as SQL Server does: an alias as the query writes it, a table column
+' as the schema declares it, in upper case (PostgreSQL folds unquoted names to lower case).
 Imports Npgsql
 
 Namespace Global.System.Data.SqlClient
@@ -25,8 +25,10 @@ Namespace Global.System.Data.SqlClient
                     If r.FieldCount = 0 Then Return 0
                     Dim sira(r.FieldCount - 1) As Integer
                     Dim gorulen As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+                    Dim takmaAdlar = SqlTranslator.TakmaAdlar(_selectCommand.CommandText)
                     For i = 0 To r.FieldCount - 1
-                        Dim ad = r.GetName(i).ToUpperInvariant()
+                        Dim ad As String = Nothing
+                        If Not takmaAdlar.TryGetValue(r.GetName(i), ad) Then ad = r.GetName(i).ToUpperInvariant()
                         Dim temel = ad, n = 0
                         While gorulen.Contains(ad) : n += 1 : ad = temel & n : End While
                         gorulen.Add(ad)

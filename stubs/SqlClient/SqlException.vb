@@ -22,6 +22,11 @@ Namespace Global.System.Data.SqlClient
             End Get
         End Property
 
+        ''' <summary>Error 8178: a parameter whose value is Nothing is not sent (DBNull.Value sends NULL).</summary>
+        Friend Shared Function Eksik(metin As String, ad As String) As SqlException
+            Return New SqlException("The parameterized query '" & metin & "' expects the parameter '" & ad & "', which was not supplied.", 8178, Nothing)
+        End Function
+
         Friend Shared Function From(ex As NpgsqlException) As SqlException
             Dim numara = 0
             Dim pg = TryCast(ex, PostgresException)

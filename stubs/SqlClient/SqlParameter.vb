@@ -1,6 +1,7 @@
 ' Stand-in for SQL Server's client (System.Data.SqlClient): hands on to PostgreSQL through Npgsql.
 ' Values go to PostgreSQL as text of unknown type, so that the server takes the type of the column
-' they meet, as SQL Server converts implicitly; Byte() goes as bytea.
+' they meet, as SQL Server converts implicitly; Byte() goes as bytea. DBNull.Value sends NULL; a value
+' of Nothing is refused by SqlCommand, as SQL Server refuses it.
 Imports System.Globalization
 Imports Npgsql
 Imports NpgsqlTypes
@@ -40,7 +41,7 @@ Namespace Global.System.Data.SqlClient
         Friend Function ToNpgsql(name As String, typed As Boolean) As NpgsqlParameter
             Dim p As New NpgsqlParameter() With {.ParameterName = name}
             Dim v = Value
-            If v Is Nothing OrElse TypeOf v Is DBNull Then
+            If TypeOf v Is DBNull Then
                 p.Value = DBNull.Value
                 If typed Then p.NpgsqlDbType = TypeFor(Nothing) Else p.NpgsqlDbType = NpgsqlDbType.Unknown
                 Return p

@@ -27,6 +27,10 @@ Namespace Global.System.Data.SqlClient
         End Class
 
         Private ReadOnly Cache As New Dictionary(Of String, String)
+        Private ReadOnly AdCache As New Dictionary(Of String, Dictionary(Of String, String))
+        Private ReadOnly AnahtarKelimeler As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+            "SELECT", "DISTINCT", "BY", "AND", "OR", "NOT", "WHERE", "SET", "WHEN", "THEN", "ELSE", "IN", "IS", "LIKE",
+            "FROM", "JOIN", "ON", "CASE", "UNION", "ALL", "VALUES", "INTO", "EXISTS", "BETWEEN", "HAVING", "TOP"}
         Private ReadOnly Hints As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
             "NOLOCK", "UPDLOCK", "HOLDLOCK", "ROWLOCK", "PAGLOCK", "TABLOCK", "TABLOCKX", "XLOCK", "READPAST",
             "READCOMMITTED", "READUNCOMMITTED", "REPEATABLEREAD", "SERIALIZABLE", "NOWAIT", "NOEXPAND"}
@@ -55,6 +59,31 @@ Namespace Global.System.Data.SqlClient
                 If metin <> "" Then parcalar.Add(metin)
             Next
             Return String.Join(";" & vbLf, parcalar)
+        End Function
+
+        ''' <summary>
+        ''' The column aliases the text writes ("AS ad", or a bare name after an expression and before a
+        ''' comma, FROM or a closing parenthesis), keyed by the lower-case name PostgreSQL gives them.
+        ''' </summary>
+        Friend Function TakmaAdlar(sql As String) As Dictionary(Of String, String)
+            SyncLock AdCache
+                Dim sonuc As Dictionary(Of String, String) = Nothing
+                If AdCache.TryGetValue(sql, sonuc) Then Return sonuc
+                sonuc = New Dictionary(Of String, String)(StringComparer.Ordinal)
+                Dim t = Tokenize(sql)
+                For i = 0 To t.Count - 1
+                    If t(i).Kind <> K.Word OrElse t(i).Text.StartsWith("@") OrElse t(i).Text.StartsWith("""") Then Continue For
+                    Dim p = Onceki(t, i), n = Sonraki(t, i)
+                    Dim takma = If(Is_(t, p, "AS"), Not Is_(t, n, "("),
+                                   p >= 0 AndAlso (n >= t.Count OrElse Is_(t, n, ",", "FROM", ")")) AndAlso
+                                   (t(p).Kind = K.Str OrElse Is_(t, p, ")", "END") OrElse
+                                    (t(p).Kind = K.Num AndAlso Not Is_(t, Onceki(t, p), "TOP")) OrElse
+                                    (t(p).Kind = K.Word AndAlso Not AnahtarKelimeler.Contains(t(p).Text))))
+                    If takma Then sonuc(t(i).Text.ToLowerInvariant()) = t(i).Text
+                Next
+                AdCache(sql) = sonuc
+                Return sonuc
+            End SyncLock
         End Function
 
         '--- tokens -------------------------------------------------------------------------------

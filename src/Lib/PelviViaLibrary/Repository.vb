@@ -35,7 +35,7 @@ Namespace Global.PelviVia.Library
 
 #Region "Tablolar"
         Private Shared Function PersonelTablosu(cn As SqlConnection, db As String) As DataTable
-            Return Tablo(cn, "SELECT PERID AS ID,LTRIM(RTRIM(ISNULL(PERADI,'')+' '+ISNULL(PERSOYAD,''))) AS NAME FROM " & Vt(db) & "..TIK_PERSONEL ORDER BY PERADI,PERSOYAD")
+            Return Tablo(cn, "SELECT PERID AS id,LTRIM(RTRIM(ISNULL(PERADI,'')+' '+ISNULL(PERSOYAD,''))) AS name FROM " & Vt(db) & "..TIK_PERSONEL ORDER BY PERADI,PERSOYAD")
         End Function
 
         Private Shared Function DepartmanTablosu(cn As SqlConnection, db As String) As DataTable
@@ -227,7 +227,7 @@ Namespace Global.PelviVia.Library
 
         Private Shared Sub Bagla(editor As RepositoryItemLookUpEdit, dt As DataTable)
             editor.DataSource = dt
-            editor.ValueMember = "ID"
+            editor.ValueMember = dt.Columns(0).ColumnName
             editor.DisplayMember = dt.Columns(1).ColumnName
             editor.NullText = ""
         End Sub
