@@ -2,6 +2,15 @@ Imports ObredexCommon
 
 Public Class YetkiTests
 
+    ''' <summary>Shows the screen, waits for any close it deferred, and tells whether it stayed open.</summary>
+    Private Shared Function AcikKalir(frm As Form) As Boolean
+        Using frm
+            frm.Show()
+            For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(50) : Next
+            Return frm.Visible
+        End Using
+    End Function
+
     <Fact>
     Public Sub EkranIzniOlmayanKullaniciyaKapanir_IzinVerilinceAcilir()
         Oturum.Hazirla()
@@ -10,29 +19,17 @@ Public Class YetkiTests
         Islemler.KulInfo.KULYETKIKOD = "DENEME"
         Try
             Diyalog.Cevapla(DialogResult.OK)
-            Using frm As New PelviVia.Definition.FrmTanimIzin
-                frm.Show()
-                For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(50) : Next
-                Assert.False(frm.Visible)
-            End Using
+            Assert.False(AcikKalir(New PelviVia.Definition.FrmTanimIzin))
             Assert.Contains(Diyalog.Gosterilenler, Function(m) m.Contains("yetkiniz"))
 
             ' The visitor log closes on refusal with the refusal as its only message.
             Diyalog.Cevapla(DialogResult.OK)
-            Using frm = PelviVia.Definition.FrmAnaPencere.EkranOlustur("FrmMisafirGirisCikis")
-                frm.Show()
-                For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(50) : Next
-                Assert.False(frm.Visible)
-            End Using
+            Assert.False(AcikKalir(PelviVia.Definition.FrmAnaPencere.EkranOlustur("FrmMisafirGirisCikis")))
             Assert.Single(Diyalog.Gosterilenler)
 
             Veri.Sorgu("INSERT INTO MASTER..TKULYETKI (YETKIKOD, MODUL, YETKI) VALUES ('DENEME', 'Personel', @p0)", CInt(Obredex.Yetki.Personel.PersonelTanimlari_01))
             Diyalog.Cevapla()
-            Using frm As New PelviVia.Definition.FrmTanimIzin
-                frm.Show()
-                For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(50) : Next
-                Assert.True(frm.Visible)
-            End Using
+            Assert.True(AcikKalir(New PelviVia.Definition.FrmTanimIzin))
             Assert.Empty(Diyalog.Gosterilenler)
         Finally
             Islemler.KulInfo.KULYETKIKOD = asil
