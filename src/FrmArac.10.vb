@@ -255,9 +255,9 @@ Partial Public Class FrmArac
 
     Private Sub AltListeYazdir(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCezaYazdir.ItemClick, btnMuayeneYazdir.ItemClick, btnBakimYazdir.ItemClick, btnSeferYazdir.ItemClick
 
-        ' The trip print button keeps AracImza, because it is the only button not mapped
+        ' The trip print button keeps AracSeferdenYazdir, because it is the only button not mapped
         ' below.
-        Dim izin As Obredex.Yetki.Arac = Obredex.Yetki.Arac.AracImza
+        Dim izin As Obredex.Yetki.Arac = Obredex.Yetki.Arac.AracSeferdenYazdir
         If e.Item Is btnCezaYazdir Then izin = Obredex.Yetki.Arac.AracCezaYazdir
         If e.Item Is btnMuayeneYazdir Then izin = Obredex.Yetki.Arac.AracMuayeneYazdir
         If e.Item Is btnBakimYazdir Then izin = Obredex.Yetki.Arac.AracBakimYazdir
