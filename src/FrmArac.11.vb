@@ -64,21 +64,21 @@ Partial Public Class FrmArac
             BarButtonItem39.Enabled = Not yeniKayit AndAlso Yetkili(YetkiArac.MtvEkle, False)
             BarButtonItem40.Enabled = Not yeniKayit AndAlso txtmtvid.Text.Trim() <> "" AndAlso txtmtvid.Text.Trim() <> "0" AndAlso Yetkili(YetkiArac.MtvSil, False)
 
-            sayfa_ceza.PageVisible = Yetkili(YetkiArac.CezaGoruntule, False) OrElse Yetkili(YetkiArac.CezaGoruntule, False) OrElse Yetkili(YetkiArac.CezaEkle, False)
+            sayfa_ceza.PageVisible = Yetkili(YetkiArac.CezaGoruntule, False) OrElse Yetkili(YetkiArac.CezaListele, False) OrElse Yetkili(YetkiArac.CezaEkle, False)
             cezaYetkili = Yetkili(If(txtcezaid.Text.Trim() = "" OrElse txtcezaid.Text.Trim() = "0", YetkiArac.CezaEkle, YetkiArac.CezaGuncelle), False)
             AlanlariYetkilendir(sayfa_ceza, cezaYetkili, SaltOkunurAlanlar)
             btnCezaKaydet.Enabled = Not yeniKayit AndAlso cezaYetkili
             btnCezaYeni.Enabled = Not yeniKayit AndAlso Yetkili(YetkiArac.CezaEkle, False)
             btnCezaSil.Enabled = Not yeniKayit AndAlso txtcezaid.Text.Trim() <> "" AndAlso txtcezaid.Text.Trim() <> "0" AndAlso Yetkili(YetkiArac.CezaSil, False)
 
-            sayfa_tuv.PageVisible = Yetkili(YetkiArac.MuayeneGoruntule, False) OrElse Yetkili(YetkiArac.MuayeneGoruntule, False) OrElse Yetkili(YetkiArac.MuayeneEkle, False)
+            sayfa_tuv.PageVisible = Yetkili(YetkiArac.MuayeneGoruntule, False) OrElse Yetkili(YetkiArac.MuayeneListele, False) OrElse Yetkili(YetkiArac.MuayeneEkle, False)
             muayeneYetkili = Yetkili(If(txttuvid.Text.Trim() = "" OrElse txttuvid.Text.Trim() = "0", YetkiArac.MuayeneEkle, YetkiArac.MuayeneGuncelle), False)
             AlanlariYetkilendir(sayfa_tuv, muayeneYetkili, SaltOkunurAlanlar)
             btnMuayeneKaydet.Enabled = Not yeniKayit AndAlso muayeneYetkili
             btnMuayeneYeni.Enabled = Not yeniKayit AndAlso Yetkili(YetkiArac.MuayeneEkle, False)
             btnMuayeneSil.Enabled = Not yeniKayit AndAlso txttuvid.Text.Trim() <> "" AndAlso txttuvid.Text.Trim() <> "0" AndAlso Yetkili(YetkiArac.MuayeneSil, False)
 
-            sayfa_bakim.PageVisible = Yetkili(YetkiArac.BakimGoruntule, False) OrElse Yetkili(YetkiArac.BakimGoruntule, False) OrElse Yetkili(YetkiArac.BakimEkle, False)
+            sayfa_bakim.PageVisible = Yetkili(YetkiArac.BakimGoruntule, False) OrElse Yetkili(YetkiArac.BakimListele, False) OrElse Yetkili(YetkiArac.BakimEkle, False)
             bakimYetkili = Yetkili(If(txtbakimid.Text.Trim() = "" OrElse txtbakimid.Text.Trim() = "0", YetkiArac.BakimEkle, YetkiArac.BakimGuncelle), False)
             AlanlariYetkilendir(sayfa_bakim, bakimYetkili, SaltOkunurAlanlar)
             btnBakimKaydet.Enabled = Not yeniKayit AndAlso bakimYetkili

@@ -36,4 +36,25 @@ Public Class YetkiTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AracKarti_ListeIzniSekmeyiGosterir()
+        Oturum.Hazirla()
+        Dim asil = Islemler.KulInfo.KULYETKIKOD
+        Veri.Sorgu("DELETE FROM MASTER..TKULYETKI WHERE YETKIKOD = 'LISTE'")
+        For Each izin In {Obredex.Yetki.Arac.AracModulu, Obredex.Yetki.Arac.Goruntuleme, Obredex.Yetki.Arac.CezaListele, Obredex.Yetki.Arac.MuayeneListele, Obredex.Yetki.Arac.BakimListele}
+            Veri.Sorgu("INSERT INTO MASTER..TKULYETKI (YETKIKOD, MODUL, YETKI) VALUES ('LISTE', 'Arac', @p0)", CInt(izin))
+        Next
+        Islemler.KulInfo.KULYETKIKOD = "LISTE"
+        Try
+            Diyalog.Cevapla()
+            Using g = Goster(New PelviVia.Definition.FrmArac)
+                Assert.True(g.sayfa_ceza.PageVisible) : Assert.True(g.sayfa_tuv.PageVisible) : Assert.True(g.sayfa_bakim.PageVisible)
+                Assert.False(g.sayfa_mtv.PageVisible)
+                g.Close()
+            End Using
+        Finally
+            Islemler.KulInfo.KULYETKIKOD = asil
+        End Try
+    End Sub
+
 End Class

@@ -261,6 +261,10 @@ Namespace Global.ObredexCommon.Obredex.Yetki
         SoforDuzenleme = 1140
         SoforTanimlama = 1141
         SoforDisaAktarma = 1142
+        ' FrmArac.11
+        CezaListele = 1143
+        MuayeneListele = 1144
+        BakimListele = 1145
     End Enum
 
     ''' <summary>İnsan kaynakları yetkileri (TKULYETKI.MODUL = 'Personel').</summary>
