@@ -47,7 +47,7 @@ Partial Public Class FrmArac
                 PersonelleriGetir()
             End If
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -270,7 +270,7 @@ Partial Public Class FrmArac
             txtaraccinsi.Focus()
             txtbekle.Text = "0"
         Catch ex As Exception
-
+            Msg.Hata(ex)
         Finally
             Baglan.Close()
         End Try
