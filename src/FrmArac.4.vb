@@ -103,6 +103,8 @@ Partial Public Class FrmArac
                         da.Fill(dt)
                         GridControl2.DataSource = dt
                     Catch ex As Exception
+                        GridControl2.DataSource = Nothing
+                        Msg.Hata(ex)
                     End Try
                     txtsigortaaciklama.Text = ""
                     txtsigortabaslangic.Text = ""
@@ -210,7 +212,8 @@ Partial Public Class FrmArac
                         _da1.Fill(_dt1)
                         GridControl7.DataSource = _dt1
                     Catch ex As Exception
-
+                        GridControl7.DataSource = Nothing
+                        Msg.Hata(ex)
                     End Try
                     Try
                         ' Every expense type ever recorded fills the choice list, once each and in
@@ -278,6 +281,7 @@ GROUP BY BAKHARMASRAF ORDER BY BAKHARMASRAF"
             End If
 
         Catch ex As Exception
+            Msg.Hata(ex)
         Finally
             Baglan.Close()
         End Try
@@ -484,6 +488,7 @@ GROUP BY BAKHARMASRAF ORDER BY BAKHARMASRAF"
             End If
 
         Catch ex As Exception
+            Msg.Hata(ex)
         Finally
             ' Finally also runs on the not-found Return, so permissions are applied on every path.
             YetkileriUygula()
