@@ -776,7 +776,7 @@ Partial Class FrmArac
         Me.GridColumn41.Caption = "Bakım Tarihi"
         Me.GridColumn41.FieldName = "BAKFISTAR"
         Me.GridColumn41.Name = "GridColumn41"
-        Me.GridColumn41.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "BAKTAR", "{0}")})
+        Me.GridColumn41.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "BAKFISTAR", "{0}")})
         Me.GridColumn41.Visible = True
         Me.GridColumn41.VisibleIndex = 0
         Me.GridColumn41.Width = 94
