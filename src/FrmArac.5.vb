@@ -31,14 +31,13 @@ Partial Public Class FrmArac
                 Else
                     txtmtvodemetip.SelectedItem = dr("ODEMETURU").ToString.ToString
                 End If
-                ' TIPI, TUTAR, DONEM and ODENDI must be non-null numbers. Otherwise the conversion
-                ' throws, the empty Catch ends the load, and only the fields set so far show the
-                ' new record.
-                txtmtvtipi.EditValue = CInt(dr("TIPI").ToString)
-                txtmtvtutar.EditValue = CDec(dr("TUTAR").ToString)
-                txtmtvyil.SelectedItem = CInt(dr("DONEM").ToString)
+                ' A NULL TIPI, TUTAR or DONEM clears its field, and a NULL ODENDI leaves the box
+                ' unchecked. Any other conversion failure is reported by the Catch.
+                txtmtvtipi.EditValue = If(IsDBNull(dr("TIPI")), Nothing, CObj(CInt(dr("TIPI").ToString)))
+                txtmtvtutar.EditValue = If(IsDBNull(dr("TUTAR")), Nothing, CObj(CDec(dr("TUTAR").ToString)))
+                txtmtvyil.SelectedItem = If(IsDBNull(dr("DONEM")), Nothing, CObj(CInt(dr("DONEM").ToString)))
                 txtmtvaciklama.Text = dr("ACIKLAMA").ToString
-                chkmtvodendi.Checked = CBool(dr("ODENDI").ToString)
+                chkmtvodendi.Checked = Not IsDBNull(dr("ODENDI")) AndAlso CBool(dr("ODENDI").ToString)
                 dr.Close()
             Else
                 dr.Close()
@@ -46,6 +45,7 @@ Partial Public Class FrmArac
             End If
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
+            Msg.Mesaj(ex.Message, True)
         Finally
             ' This runs whatever the outcome, including when the record was not found or a
             ' conversion failed.
@@ -439,8 +439,9 @@ CEZA_ODEMETUTAR=@pFleet12 where CEZA_ID=@pFleet13 AND ARAC_ID=@KayitArac"
             If dosyayac.ShowDialog = DialogResult.OK Then
                 ' Encoding.Default is the system ANSI code page on .NET Framework, the same
                 ' encoding the export writes with.
-                Dim oku As StreamReader = New StreamReader(dosyayac.FileName, System.Text.Encoding.Default)
-                txtnot.Text = oku.ReadToEnd
+                Using oku As StreamReader = New StreamReader(dosyayac.FileName, System.Text.Encoding.Default)
+                    txtnot.Text = oku.ReadToEnd
+                End Using
             End If
         Catch ex As Exception
 
@@ -456,8 +457,8 @@ CEZA_ODEMETUTAR=@pFleet12 where CEZA_ID=@pFleet13 AND ARAC_ID=@KayitArac"
             cikart.Filter = "Metin Dosyaları (*.txt)|*.txt"
             cikart.DefaultExt = "txt"
             If cikart.ShowDialog = DialogResult.OK Then
-                ' Passing True appends to an existing file instead of replacing it.
-                My.Computer.FileSystem.WriteAllText(cikart.FileName, txtnot.Text.Trim, True, System.Text.Encoding.Default)
+                ' Passing False replaces an existing file instead of appending to it.
+                My.Computer.FileSystem.WriteAllText(cikart.FileName, txtnot.Text.Trim, False, System.Text.Encoding.Default)
                 ' This opens the written file with the application Windows associates with .txt.
                 Process.Start(cikart.FileName)
             End If
