@@ -260,6 +260,9 @@ VALUES(@pFleet1,@pFleet2,@pFleet3,@pFleet4)"
                 Exit Sub
             End If
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            yenibakim()
+            Msg.Hata(ex)
         Finally
             YetkileriUygula()
             Baglan.Close()
@@ -291,6 +294,8 @@ VALUES(@pFleet1,@pFleet2,@pFleet3,@pFleet4)"
             GridControl6.DataSource = Tablo
             GridView6.FocusedRowHandle = 0
         Catch ex As Exception
+            GridControl6.DataSource = New DataTable
+            Msg.Hata(ex)
         Finally
             Baglan.Close()
         End Try
