@@ -172,7 +172,7 @@ Partial Public Class FrmArac
             Dim frm As New ObredexForms.FrmExport(GridView3, GroupControl12.Text)
             frm.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
     Private Sub GroupControl13_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl13.CustomButtonClick
@@ -182,7 +182,7 @@ Partial Public Class FrmArac
             Dim frm As New ObredexForms.FrmExport(GridView5, GroupControl13.Text)
             frm.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -193,7 +193,7 @@ Partial Public Class FrmArac
             Dim frm As New ObredexForms.FrmExport(GridView7, GroupControl14.Text)
             frm.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
