@@ -109,6 +109,9 @@ Partial Public Class FrmArac
             Next
 
         Catch ex As Exception
+            Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
     End Sub
 
