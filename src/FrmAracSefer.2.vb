@@ -175,7 +175,7 @@ Partial Public Class FrmAracSefer
         view.OptionsView.RowAutoHeight = True
         view.OptionsView.ColumnAutoWidth = False
         view.Appearance.HeaderPanel.Options.UseTextOptions = True
-        view.Appearance.HeaderPanel.TextOptions.WordWrap = WordWrap.NoWrap
+        view.Appearance.HeaderPanel.TextOptions.WordWrap = WordWrap.Wrap
         ' Removing before adding keeps the shared handlers from being attached twice when this
         ' runs again on the same view.
         RemoveHandler view.RowStyle, AddressOf SeferSatiriniBoya
