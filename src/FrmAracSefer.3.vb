@@ -94,7 +94,7 @@ Partial Public Class FrmAracSefer
                             End Using
                             If dt.Rows.Count <> 1 Then Throw New InvalidOperationException("Sefer kaydı bulunamadı.")
                             Dim row As DataRow = dt.Rows(0)
-                            Dim donus As DateTime? = If(Not IsDBNull(row("DONUSTAR")), DakikayaIndir(CDate(row("DONUSTAR"))), CType(Nothing, DateTime?))
+                            Dim donus As DateTime? = If(Not IsDBNull(row("DONUSTAR")) AndAlso CDate(row("DONUSTAR")) > New Date(1900, 1, 1), DakikayaIndir(CDate(row("DONUSTAR"))), CType(Nothing, DateTime?))
                             ' Without the return permission, the return time must match the stored
                             ' value. When a return is set, the return km must match too, and a
                             ' stored NULL km counts as 0.
