@@ -202,7 +202,7 @@ Public Class FrmDokuman
                 System.Diagnostics.Process.Start(DosAd)
             End If
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
 
     End Sub
