@@ -66,7 +66,7 @@ Public Class FrmIcraOdemeler
         Try
             If txtOdemeTar.EditValue = Nothing Then Msg.Mesaj("Lütfen Ödeme Tarihi Giriniz..", True) : txtOdemeTar.Focus() : Exit Sub
             If txtEvrTar.EditValue = Nothing Then Msg.Mesaj("Lütfen Evrak Tarihi Giriniz...", True) : txtEvrTar.Focus() : Exit Sub
-            If txtTutar.EditValue = Nothing Then Msg.Mesaj("Lütfen Tutar Giriniz..", True) : txtTutar.Focus() : Exit Sub
+            If txtTutar.EditValue Is Nothing OrElse txtTutar.Text = "" Then Msg.Mesaj("Lütfen Tutar Giriniz..", True) : txtTutar.Focus() : Exit Sub
             ' Zero is accepted; only negative amounts are rejected.
             If CDec(txtTutar.EditValue) < 0 Then Msg.Mesaj("Geçersiz Tutar Girişi...", True) : Exit Sub
             If Msg.Sor(Msg.AskSave, False) = DialogResult.OK Then Else Exit Sub
@@ -210,6 +210,8 @@ Public Class FrmIcraOdemeler
             End If
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
 
