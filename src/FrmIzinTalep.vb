@@ -144,7 +144,10 @@ Public Class FrmIzinTalep
             txtIzinTipi.SelectedIndex = 0
             txtBaslangic.EditValue = DateTime.Today
             txtDonus.EditValue = DateTime.Today.AddDays(1)
+            Dim eskiIslemSuruyor = IslemSuruyor
+            IslemSuruyor = False
             SureHesapla()
+            IslemSuruyor = eskiIslemSuruyor
 
             txtDepartman.EditValue = Nothing
             txtGorev.Text = ""

@@ -185,6 +185,8 @@ Public Class IzinMasrafTests
             Tikla(frm, frm.btnSil, DialogResult.OK, DialogResult.OK)
             Assert.Equal(0, Sorgu("SELECT 1 FROM IK..TIK_PERIZIN WHERE PERIZINID=@p0", ikinci).Rows.Count)
             Assert.Equal(0, Sorgu("SELECT 1 FROM IK..TIK_PERIZINAKT WHERE AKTPERIZINID=@p0", ikinci).Rows.Count)
+            ' the cleared form shows the durations of its own dates, not those of the deleted request
+            Assert.Equal(1D, frm.txtSureGun.Value) : Assert.Equal(0D, frm.txtSureSaat.Value)
             frm.Close()
         End Using
     End Sub
