@@ -34,6 +34,7 @@ Public Class FrmListEgitim
             Islemler.Command.CommandText = "SELECT * FROM " & Islemler.IKName & "..TIK_PEREGITIM WITH(NOLOCK) ORDER BY PEREGTID"
             Obredex.Data.DataFill.View(Islemler.Command, GridControl1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
@@ -56,7 +57,7 @@ Public Class FrmListEgitim
                     ' The picked row must carry PEREGTID, PEREGTAD, PEREGTNO, PEREGTTUR and PERID.
                     ' PEREGTNO comes from SELECT * although no grid column shows it. Each pick
                     ' appends, so callers read Result after DialogResult OK.
-                    Result.Add(New IResult With {.EgitimId = row.Item("PEREGTID"), .EgitimAd = row.Item("PEREGTAD"), .EgitimNo = row.Item("PEREGTNO"), .EgitimTur = row.Item("PEREGTTUR"), .PerId = row.Item("PERID")})
+                    Result.Add(New IResult With {.EgitimId = row.Item("PEREGTID"), .EgitimAd = row.Item("PEREGTAD").ToString(), .EgitimNo = row.Item("PEREGTNO").ToString(), .EgitimTur = row.Item("PEREGTTUR").ToString(), .PerId = row.Item("PERID")})
                     Me.DialogResult = DialogResult.OK
                 Else
 
