@@ -93,8 +93,9 @@ Public Class FrmListGirisCikis
 
     Private Sub btnDisaVer_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnDisaVer.ItemClick
         Try
-            Dim frm As New ObredexForms.FrmExport(GridControlGirisCikis, Text)
-            frm.ShowDialog()
+            Using frm As New ObredexForms.FrmExport(GridControlGirisCikis, Text)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
