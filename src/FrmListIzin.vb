@@ -61,6 +61,7 @@ Public Class FrmListIzin
 
             Obredex.Data.DataFill.View(Islemler.Command, GridControl1)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
