@@ -36,8 +36,14 @@ Public Class FrmListKaza
             Islemler.Command.CommandText = "SELECT * FROM " & Islemler.IKName & "..TIK_ISKAZASI WITH(NOLOCK) ORDER BY KAZAID"
             Call Obredex.Data.DataFill.View(Islemler.Command, GridControl1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
+
+    Private Function NullTo(ByVal Value As Object, ByVal DefaultValue As Object) As Object
+        If IsDBNull(Value) Then Return DefaultValue
+        Return Value
+    End Function
 
 
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
@@ -59,17 +65,17 @@ Public Class FrmListKaza
                 ' Only picker mode returns a row; in plain list mode a double-click does nothing.
                 If FormDialog Then
                     Result.Add(New IResult() With {
-                               .PerId = R("KAZAPERID"),
-                               .KazaAdres = R("KAZAADRES"),
-                               .KazaAniSaat = R("KAZAYAPANSAAT"),
-                               .KazaAniTar = R("KAZAYAPANTAR"),
-                               .KazaGorev = R("KAZAYAPANGOREVI"),
+                               .PerId = NullTo(R("KAZAPERID"), 0),
+                               .KazaAdres = NullTo(R("KAZAADRES"), ""),
+                               .KazaAniSaat = NullTo(R("KAZAYAPANSAAT"), ""),
+                               .KazaAniTar = NullTo(R("KAZAYAPANTAR"), New Date(1900, 1, 1)),
+                               .KazaGorev = NullTo(R("KAZAYAPANGOREVI"), ""),
                                .KazaId = R("KAZAID"),
-                               .KazaIsyeri = R("KAZAYAPANISYERI"),
-                               .KazaTar = R("KAZATAR"),
-                               .KazaTc = R("KAZAYAPANTC"),
-                               .KazaAciklama = R("KAZAACIKLAMA"),
-                               .KazaYaraYeri = R("KAZAYARAYERI")})
+                               .KazaIsyeri = NullTo(R("KAZAYAPANISYERI"), 0),
+                               .KazaTar = NullTo(R("KAZATAR"), New Date(1900, 1, 1)),
+                               .KazaTc = NullTo(R("KAZAYAPANTC"), ""),
+                               .KazaAciklama = NullTo(R("KAZAACIKLAMA"), ""),
+                               .KazaYaraYeri = NullTo(R("KAZAYARAYERI"), "")})
                     ' On a form opened with ShowDialog this closes it, and the caller then reads
                     ' the new entry from Result.
                     Me.DialogResult = Windows.Forms.DialogResult.OK
