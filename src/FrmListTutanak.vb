@@ -68,14 +68,15 @@ Public Class FrmListTutanak
             ObredexCommon.Islemler.Command.CommandText = "SELECT * FROM " & ObredexCommon.Islemler.IKName & "..TIK_TUTANAK WITH(NOLOCK) ORDER BY TUTID"
             ObredexCommon.Obredex.Data.DataFill.View(ObredexCommon.Islemler.Command, Me.GridControl1)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
-            Dim Frm As New ObredexForms.FrmExport(Me.GridView1, Me.Text)
-            Frm.ShowDialog()
+            Using Frm As New ObredexForms.FrmExport(Me.GridView1, Me.Text)
+                Frm.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try
