@@ -34,6 +34,7 @@ Public Class FrmListZimmet
             Islemler.Command.CommandText = "SELECT * FROM " & Islemler.IKName & "..TIK_TDEMZIMMET WITH(NOLOCK) ORDER BY DEMZIMID"
             ObredexCommon.Obredex.Data.DataFill.View(Islemler.Command, GridControl1)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
@@ -52,13 +53,12 @@ Public Class FrmListZimmet
             If GridView1.FocusedRowHandle >= 0 Then 'Boş Çift tıklamaları eliyoruz
                 Dim CurrentItem As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
                 If FormDialog Then
-                    ' A null field in the row makes its conversion throw; the catch swallows it,
-                    ' so nothing is added and the dialog stays open.
-                    Result.Add(New IResult With {.ZimId = CurrentItem("DEMZIMID"),
-                                                .EnvanterId = CurrentItem("DEMZIMDEMID"),
-                                                .PerId = CurrentItem("DEMZIMPERID"),
-                                                 .ZimTar = CurrentItem("DEMZIMTAR"),
-                                                 .ZimAcik = CurrentItem("DEMZIMACIKLAMA")
+                    ' A null field in the row is returned as the property's default value.
+                    Result.Add(New IResult With {.ZimId = If(CurrentItem.IsNull("DEMZIMID"), 0, CurrentItem("DEMZIMID")),
+                                                .EnvanterId = If(CurrentItem.IsNull("DEMZIMDEMID"), 0, CurrentItem("DEMZIMDEMID")),
+                                                .PerId = If(CurrentItem.IsNull("DEMZIMPERID"), 0, CurrentItem("DEMZIMPERID")),
+                                                 .ZimTar = If(CurrentItem.IsNull("DEMZIMTAR"), New Date(1900, 1, 1), CurrentItem("DEMZIMTAR")),
+                                                 .ZimAcik = If(CurrentItem.IsNull("DEMZIMACIKLAMA"), "", CurrentItem("DEMZIMACIKLAMA"))
                                                  })
                     ' In a modal dialog this closes the form, and the caller reads the pick from
                     ' Result.
