@@ -50,7 +50,7 @@ Partial Public Class FrmMasrafTalep
         Dim IliskiliId As Integer
         Integer.TryParse(Convert.ToString(secim), IliskiliId)
 
-        If TalepId = 0 AndAlso DtTurler.AsEnumerable.Any(Function(v) v.Field(Of Integer)("MTTURID") = IliskiliId) Then
+        If TalepId = 0 AndAlso Not DtTurler.AsEnumerable.Any(Function(v) v.Field(Of Integer)("MTTURID") = IliskiliId) Then
             IliskiliId = 0 : secim = Nothing
         End If
 

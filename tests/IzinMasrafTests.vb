@@ -312,6 +312,9 @@ Public Class IzinMasrafTests
             frm.txtPersonel.EditValue = per
             Assert.Equal("DEP" & Deger("SELECT PERADI FROM IK..TIK_PERSONEL WHERE PERID=@p0", per).ToString, frm.txtDepartman.Text)
             frm.txtTur.EditValue = harc
+            ' a type added meanwhile leaves the chosen one in place
+            TurTanimla(frm, "Yol " & Benzersiz(), False)
+            Assert.Equal(harc, CInt(frm.txtTur.EditValue))
             frm.txtSehir.Text = "Ankara" : frm.txtGidis.EditValue = New Date(2025, 3, 3) : frm.txtDonus.EditValue = New Date(2025, 3, 5)
             frm.txtGunlukTutar.EditValue = 150.5D
             Assert.Equal(3, CInt(frm.txtGun.EditValue)) : Assert.Equal(451.5D, frm.txtTutar.Value)
