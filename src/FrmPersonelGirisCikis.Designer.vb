@@ -125,7 +125,7 @@ Partial Class FrmPersonelGirisCikis
         '
         'lblBilgi
         '
-        Me.lblBilgi.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.lblBilgi.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         Me.lblBilgi.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
         Me.lblBilgi.Appearance.Options.UseTextOptions = True
         Me.lblBilgi.Location = New System.Drawing.Point(16, 190)
