@@ -131,9 +131,11 @@ Public Class FrmPersonelList
     Private Sub btnYeni_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnYeni.ItemClick
         If FormDialog Then Exit Sub
         Try
-            Dim FrmIK As New FrmInsanKaynaklari
-            FrmIK.ShowDialog()
+            Using FrmIK As New FrmInsanKaynaklari
+                FrmIK.ShowDialog()
+            End Using
         Catch ex As Exception
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -150,8 +152,9 @@ Public Class FrmPersonelList
         If PersonelUcretArayuzGuvenligi.FinansalAlanVar(UserPersonelList1.GridView1) AndAlso
       Not PersonelUcretGuvenligi.Yetkili(PersonelUcretGuvenligi.Erisim.IstenilenVeri, True) Then Exit Sub
         Try
-            Dim FrmExp As New ObredexForms.FrmExport(UserPersonelList1.GridView1, UserPersonelList1.GrdCntrlKayitliPersonel.Text)
-            FrmExp.ShowDialog()
+            Using FrmExp As New ObredexForms.FrmExport(UserPersonelList1.GridView1, UserPersonelList1.GrdCntrlKayitliPersonel.Text)
+                FrmExp.ShowDialog()
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
