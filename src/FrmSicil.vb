@@ -55,7 +55,9 @@ Public Class FrmSicil
             CMD.Parameters.AddWithValue("@pPERCALISTIGISUBE", SicilId)
             Dim da As New SqlDataAdapter(CMD)
             Dim Dt As New DataTable : da.Fill(Dt) : Return Dt
-        Catch ex As Exception : Msg.Hata(ex) : End Try
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+        End Try
     End Function
 
     Private Sub txtIl_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtIl.EditValueChanged
@@ -94,6 +96,8 @@ Public Class FrmSicil
             GridControl1.DataSource = dt
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
     Private Sub btnKaydet_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKaydet.ItemClick, btnKaydetYeni.ItemClick
@@ -148,8 +152,8 @@ VALUES(@pSIRID,@pSICILDURUM,@pSICILUNVAN,@pSICILISAD,
                 CMD.Parameters.AddWithValue("@pSICILUNVAN", txtUnvan.Text)
                 CMD.Parameters.AddWithValue("@pSICILISAD", txtIsAdi.Text)
                 CMD.Parameters.AddWithValue("@pSICILISADRES", txtIsAdres.Text)
-                CMD.Parameters.AddWithValue("@pSICILIL", txtIl.SelectedItem)
-                CMD.Parameters.AddWithValue("@pSICILILCE", txtIlce.SelectedItem)
+                CMD.Parameters.AddWithValue("@pSICILIL", If(txtIl.SelectedItem, ""))
+                CMD.Parameters.AddWithValue("@pSICILILCE", If(txtIlce.SelectedItem, ""))
                 CMD.Parameters.AddWithValue("@pSICILYETKILI", txtYetkili.Text)
                 CMD.Parameters.AddWithValue("@pSICILGOREV", txtGorev.Text)
                 CMD.Parameters.AddWithValue("@pSICILISBEDEL", IConvert.Rakam(txtIsBedel))
@@ -208,8 +212,8 @@ WHERE SICILID=@pSICILID"
                 CMD.Parameters.AddWithValue("@pSICILUNVAN", txtUnvan.Text)
                 CMD.Parameters.AddWithValue("@pSICILISAD", txtIsAdi.Text)
                 CMD.Parameters.AddWithValue("@pSICILISADRES", txtIsAdres.Text)
-                CMD.Parameters.AddWithValue("@pSICILIL", txtIl.SelectedItem)
-                CMD.Parameters.AddWithValue("@pSICILILCE", txtIlce.SelectedItem)
+                CMD.Parameters.AddWithValue("@pSICILIL", If(txtIl.SelectedItem, ""))
+                CMD.Parameters.AddWithValue("@pSICILILCE", If(txtIlce.SelectedItem, ""))
                 CMD.Parameters.AddWithValue("@pSICILYETKILI", txtYetkili.Text)
                 CMD.Parameters.AddWithValue("@pSICILGOREV", txtGorev.Text)
                 CMD.Parameters.AddWithValue("@pSICILISBEDEL", IConvert.Rakam(txtIsBedel))
@@ -396,7 +400,6 @@ WHERE SICILID=@pSICILID"
     Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSil.ItemClick
         Try
             Sil()
-            Yeni()
         Catch
         End Try
     End Sub
@@ -450,6 +453,7 @@ WHERE SICILID=@pSICILID"
                     CMD.ExecuteNonQuery()
                     Msg.Mesaj(Msg.Deleted, False)
                     Liste("")
+                    Yeni()
                 Else
                     Msg.Hata("Silmek İstediğiniz İşyerinde Kayıtlı Personel Bulunmaktadır..") : Exit Sub
                 End If

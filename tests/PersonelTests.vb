@@ -214,6 +214,7 @@ Public Class PersonelTests
             Diyalog.Cevapla(DialogResult.OK)
             Tikla(s, s.btnSil)
             Assert.Contains("Kayıtlı Personel Bulunmaktadır", Mesajlar())
+            Assert.Equal(dolu.ToString, s.txtId.Text)
             ' the SGK login page gets the workplace's credentials
             Diyalog.Cevapla(Sub(f)
                                 Dim w = DirectCast(f, FrmWebBrovser)
@@ -226,6 +227,11 @@ Public Class PersonelTests
             Tikla(s, s.btnSil)
             Assert.Equal(0, Sorgu("SELECT SICILID FROM IK..TIK_SICIL WHERE SICILID=@p0", bos).Rows.Count)
             Assert.Equal(1, Sorgu("SELECT SICILID FROM IK..TIK_SICIL WHERE SICILID=@p0", dolu).Rows.Count)
+            ' a workplace saved without a province is stored and listed
+            s.txtSicilDurum.SelectedItem = "Aktif" : s.txtFirma.EditValue = firma : s.txtUnvan.Text = ad & "C" : s.txtIsAdi.Text = "IS" : s.txtBasTar.EditValue = Date.Today
+            Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
+            Tikla(s, s.btnKaydet)
+            Assert.True(Satir(s.GridView1, "SICILID", CInt(s.txtId.Text)) >= 0)
             Diyalog.Cevapla(Sub(f)
                                 Assert.IsType(Of ObredexForms.FrmExport)(f)
                                 f.Close()
