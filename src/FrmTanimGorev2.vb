@@ -20,7 +20,7 @@ Public Class FrmTanimGorev2
 
             If txtGorev.Text <> "" Then
 
-                ' Baglan is shared by the whole form and never closed after use; opening an
+                ' Baglan is shared by the whole form and may still be open from another use; opening an
                 ' already open SqlConnection throws, so it is closed first.
                 If Baglan.State = ConnectionState.Open Then
                     Baglan.Close()
@@ -48,6 +48,8 @@ Public Class FrmTanimGorev2
             Liste()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
     End Sub
 
