@@ -132,6 +132,8 @@ WHERE IZINTANID=@pIZINTANID"
             End If
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
 
