@@ -43,6 +43,7 @@ Public Class FrmTanimOnDeger
     End Sub
 
     Private Sub FrmTanimOnDeger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim Okuyucu As SqlDataReader = Nothing
         Try
             Dim Repo As New Repository
             ' LookSicil is passed txtFirma.EditValue as LookFirma left it, before the saved firm
@@ -61,7 +62,7 @@ Public Class FrmTanimOnDeger
             ' NOLOCK reads without taking shared locks, so uncommitted changes from other sessions
             ' can appear.
             Komut.CommandText = "select * from " & ObredexCommon.Islemler.IKName & "..TIK_TANONDEGER WITH(NOLOCK)"
-            Dim Okuyucu As SqlDataReader = Komut.ExecuteReader()
+            Okuyucu = Komut.ExecuteReader()
             If Okuyucu.Read Then
                 txtId.Text = Okuyucu("ONDEGERID").ToString
                 ' The column holds the saved SelectedIndex, and VB converts the text to Boolean,
@@ -97,6 +98,8 @@ Public Class FrmTanimOnDeger
             Bekle = False
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Okuyucu IsNot Nothing Then Okuyucu.Close()
         End Try
     End Sub
 
@@ -237,6 +240,14 @@ ONDEGEROZKOD5=@pONDEGEROZKOD5"
             Else
                 e.Cancel = False
             End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub FrmTanimOnDeger_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Try
+            If (Baglan.State = ConnectionState.Open) Then Baglan.Close()
         Catch ex As Exception
 
         End Try
