@@ -124,6 +124,7 @@ Public Class FrmTanimTutanakDegerlendirme
             Bekle = False
 
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Hata(ex)
         End Try
     End Sub
@@ -192,10 +193,10 @@ Public Class FrmTanimTutanakDegerlendirme
 
 
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
+                ' Loading the text above fired TextChanged. Resetting here keeps a freshly loaded
+                ' entry from counting as unsaved.
+                Bekle = False
             End If
-            ' Loading the text above fired TextChanged. Resetting here keeps a freshly loaded
-            ' entry from counting as unsaved.
-            Bekle = False
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
