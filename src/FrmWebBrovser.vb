@@ -30,7 +30,7 @@ Public Class FrmWebBrovser
 
             Call InitializeComponent()
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
