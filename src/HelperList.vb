@@ -84,7 +84,7 @@ Module HelperList
                                     ' Any other type, including nullable types not listed above,
                                     ' goes through Convert.ChangeType; a failure keeps the
                                     ' default.
-                                    pers_propertyInfo.SetValue(obj, Convert.ChangeType(row(propertyInfo.Name), pers_propertyInfo.PropertyType), Nothing)
+                                    pers_propertyInfo.SetValue(obj, Convert.ChangeType(row(propertyInfo.Name), strType), Nothing)
 
                                 End If
 
@@ -118,7 +118,12 @@ Module HelperList
                 For Each propertyInfo As PropertyInfo In properties
                     Try
                         Dim pers_propertyInfo As PropertyInfo = ClassList.GetType().GetProperty(propertyInfo.Name)
-                        pers_propertyInfo.SetValue(ClassList, Convert.ChangeType(row(propertyInfo.Name), pers_propertyInfo.PropertyType), Nothing)
+                        Dim underlyingType As Type = Nullable.GetUnderlyingType(pers_propertyInfo.PropertyType)
+                        If underlyingType IsNot Nothing AndAlso IsDBNull(row(propertyInfo.Name)) Then
+                            pers_propertyInfo.SetValue(ClassList, Nothing, Nothing)
+                        Else
+                            pers_propertyInfo.SetValue(ClassList, Convert.ChangeType(row(propertyInfo.Name), If(underlyingType, pers_propertyInfo.PropertyType)), Nothing)
+                        End If
                     Catch
                     End Try
                 Next
