@@ -114,15 +114,17 @@ Public Class userPersonelList
         If Not PersonelKartiniOtomatikAc Then Exit Sub
         Try
             If GridView1.FocusedRowHandle >= 0 Then
-                Dim fmInsanKaynaklari As New Definition.FrmInsanKaynaklari
-                ' A missing or non-numeric PERID throws here, and the catch below silently drops
-                ' it.
-                Dim PERID As Integer = CType(GridView1.GetFocusedRowCellValue("PERID").ToString.Trim, Integer)
-                fmInsanKaynaklari.EskiPersonel(PERID)
-                fmInsanKaynaklari.TabControl.SelectedTabPage = fmInsanKaynaklari.TabPersonel
-                fmInsanKaynaklari.ShowDialog()
+                Using fmInsanKaynaklari As New Definition.FrmInsanKaynaklari
+                    ' A missing or non-numeric PERID throws here, and the catch below shows its message
+                    ' to the user.
+                    Dim PERID As Integer = CType(GridView1.GetFocusedRowCellValue("PERID").ToString.Trim, Integer)
+                    fmInsanKaynaklari.EskiPersonel(PERID)
+                    fmInsanKaynaklari.TabControl.SelectedTabPage = fmInsanKaynaklari.TabPersonel
+                    fmInsanKaynaklari.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, Islemler.ApplicationName, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
