@@ -149,8 +149,9 @@ Partial Public Class FrmArac
         If Not Yetkili(Yetki.Arac.ExportAdmin, True) Then Exit Sub
         Try
 
-            Dim frm As New ObredexForms.FrmExport(GridView2, GroupControl10.Text)
-            frm.ShowDialog()
+            Using frm As New ObredexForms.FrmExport(GridView2, GroupControl10.Text)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -159,8 +160,9 @@ Partial Public Class FrmArac
         If Not Yetkili(Yetki.Arac.ExportPolice, True) Then Exit Sub
         Try
 
-            Dim frm As New ObredexForms.FrmExport(GridView1, GroupControl11.Text)
-            frm.ShowDialog()
+            Using frm As New ObredexForms.FrmExport(GridView1, GroupControl11.Text)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -169,8 +171,9 @@ Partial Public Class FrmArac
         If Not Yetkili(Yetki.Arac.ExportMTV, True) Then Exit Sub
         Try
 
-            Dim frm As New ObredexForms.FrmExport(GridView3, GroupControl12.Text)
-            frm.ShowDialog()
+            Using frm As New ObredexForms.FrmExport(GridView3, GroupControl12.Text)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -179,8 +182,9 @@ Partial Public Class FrmArac
         If Not Yetkili(Yetki.Arac.ExportFoto, True) Then Exit Sub
         Try
 
-            Dim frm As New ObredexForms.FrmExport(GridView5, GroupControl13.Text)
-            frm.ShowDialog()
+            Using frm As New ObredexForms.FrmExport(GridView5, GroupControl13.Text)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -190,8 +194,9 @@ Partial Public Class FrmArac
         If Not Yetkili(Yetki.Arac.ExportEkip, True) Then Exit Sub
         Try
 
-            Dim frm As New ObredexForms.FrmExport(GridView7, GroupControl14.Text)
-            frm.ShowDialog()
+            Using frm As New ObredexForms.FrmExport(GridView7, GroupControl14.Text)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try

@@ -229,8 +229,9 @@ Public Class FrmDokuman
         Try
             ' The export header button carries Tag "0" in the designer.
             If e.Button.Properties.Tag = 0 Then
-                Dim x As New FrmExport(GridView2, Me.Text)
-                x.ShowDialog()
+                Using x As New FrmExport(GridView2, Me.Text)
+                    x.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
             Msg.Hata(ex)

@@ -228,8 +228,9 @@ Public Class FrmIcraOdemeler
             ' The export header button is created in the designer with Tag "0"; other header
             ' buttons do nothing here.
             If e.Button.Properties.Tag = 0 Then
-                Dim NewFrm As New ObredexForms.FrmExport(GridView1, Me.Text)
-                NewFrm.ShowDialog()
+                Using NewFrm As New ObredexForms.FrmExport(GridView1, Me.Text)
+                    NewFrm.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
             Msg.Hata(ex)

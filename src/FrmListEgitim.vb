@@ -39,8 +39,9 @@ Public Class FrmListEgitim
     End Sub
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
-            Dim _FrmExport As New ObredexForms.FrmExport(GridView1, Me.Text)
-            _FrmExport.ShowDialog()
+            Using _FrmExport As New ObredexForms.FrmExport(GridView1, Me.Text)
+                _FrmExport.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try

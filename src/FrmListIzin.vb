@@ -67,8 +67,9 @@ Public Class FrmListIzin
 
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
-            Dim Frm As New ObredexForms.FrmExport(GridView1, Text)
-            Frm.ShowDialog()
+            Using Frm As New ObredexForms.FrmExport(GridView1, Text)
+                Frm.ShowDialog()
+            End Using
         Catch ex As Exception
         End Try
     End Sub

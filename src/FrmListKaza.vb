@@ -48,8 +48,9 @@ Public Class FrmListKaza
 
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
-            Dim _FrmExport = New FrmExport(GridView1, Me.Text)
-            _FrmExport.ShowDialog()
+            Using _FrmExport = New FrmExport(GridView1, Me.Text)
+                _FrmExport.ShowDialog()
+            End Using
         Catch ex As Exception
         End Try
     End Sub

@@ -39,8 +39,9 @@ Public Class FrmListZimmet
     End Sub
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
-            Dim Form As New ObredexForms.FrmExport(GridView1, Me.Text)
-            Form.ShowDialog()
+            Using Form As New ObredexForms.FrmExport(GridView1, Me.Text)
+                Form.ShowDialog()
+            End Using
 
         Catch ex As Exception
 

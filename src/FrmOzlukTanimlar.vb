@@ -283,8 +283,9 @@ Public Class FrmOzlukTanimlar
             ' The "Dışa Ver" header button is given tag "0" in the designer, and this comparison
             ' matches that tag.
             If e.Button.Properties.Tag = 0 Then
-                Dim fr As New ObredexForms.FrmExport(GridView1, Me.Text)
-                fr.ShowDialog()
+                Using fr As New ObredexForms.FrmExport(GridView1, Me.Text)
+                    fr.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
             Msg.Hata(ex)

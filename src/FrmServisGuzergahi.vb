@@ -204,8 +204,9 @@ WHERE GUZERGAHID=@pGUZERGAHID"
 
     Private Sub GroupControl1_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl1.CustomButtonClick
         Try
-            Dim FrmExport As New ObredexForms.FrmExport(GridView1, Text)
-            FrmExport.ShowDialog()
+            Using FrmExport As New ObredexForms.FrmExport(GridView1, Text)
+                FrmExport.ShowDialog()
+            End Using
         Catch ex As Exception
         End Try
     End Sub

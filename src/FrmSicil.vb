@@ -473,8 +473,9 @@ WHERE SICILID=@pSICILID"
     Private Sub GroupControl5_CustomButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl5.CustomButtonClick
         Try
             If e.Button.Properties.Tag = 0 Then
-                Dim frmExport As New FrmExport(GridView1, Me.Text)
-                frmExport.ShowDialog()
+                Using frmExport As New FrmExport(GridView1, Me.Text)
+                    frmExport.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
             Msg.Hata(ex)

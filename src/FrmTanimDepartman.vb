@@ -292,8 +292,9 @@ select SCOPE_IDENTITY()"
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
             If e.Button.Properties.Tag = 0 Then
-                Dim frmExp As New ObredexForms.FrmExport(GridView1, Text)
-                frmExp.ShowDialog()
+                Using frmExp As New ObredexForms.FrmExport(GridView1, Text)
+                    frmExp.ShowDialog()
+                End Using
             End If
 
         Catch ex As Exception

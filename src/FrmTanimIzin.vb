@@ -197,8 +197,9 @@ WHERE IZINTANID=@pIZINTANID"
         Try
             ' Matches the "0" tag given to the export header button in the designer.
             If e.Button.Properties.Tag = 0 Then
-                Dim Frm As New ObredexForms.FrmExport(GridView1, Me.Text)
-                Frm.ShowDialog()
+                Using Frm As New ObredexForms.FrmExport(GridView1, Me.Text)
+                    Frm.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
             Msg.Hata(ex)

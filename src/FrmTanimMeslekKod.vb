@@ -234,8 +234,9 @@ TANMESACIKLAMA=@pTANMESACIKLAMA WHERE TANMESID=@pTANMESID"
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
             If e.Button.Properties.Tag = 0 Then
-                Dim FrmExport As New ObredexForms.FrmExport(GridView1, Me.Text)
-                FrmExport.ShowDialog()
+                Using FrmExport As New ObredexForms.FrmExport(GridView1, Me.Text)
+                    FrmExport.ShowDialog()
+                End Using
             End If
 
         Catch ex As Exception

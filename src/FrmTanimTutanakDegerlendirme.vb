@@ -232,8 +232,9 @@ Public Class FrmTanimTutanakDegerlendirme
     Private Sub GroupControl2_CustomButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
             If e.Button.Properties.Tag = 0 Then
-                Dim Frm As New ObredexForms.FrmExport(GridView1, Text)
-                Frm.ShowDialog()
+                Using Frm As New ObredexForms.FrmExport(GridView1, Text)
+                    Frm.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
             Msg.Hata(ex)
