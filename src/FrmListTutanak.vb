@@ -91,22 +91,21 @@ Public Class FrmListTutanak
 
 
                 If Me.FormDialog = True Then
-                    ' A DBNull column makes its conversion throw before Add runs. The catch then
-                    ' leaves Result unchanged and the form open.
+                    ' A null field in the row is returned as the property's default value.
                     Result.Add(New IResult() With {
-                        .PerId = Rw("TUTPERID"),
+                        .PerId = If(Rw.IsNull("TUTPERID"), 0, Rw("TUTPERID")),
                         .TutId = Rw("TUTID"),
-                        .TutTar = Rw("TUTTAR"),
-                        .TutSaat = Rw("TUTSAAT"),
-                        .TutTip = Rw("TUTTIP"),
-                        .TutSahit1 = Rw("TUTSAHIT1"),
-                        .TutSahit2 = Rw("TUTSAHIT2"),
-                        .TutSahit3 = Rw("TUTSAHIT3"),
-                        .TutSahit4 = Rw("TUTSAHIT4"),
-                        .TutKararTip = Rw("TUTKARARTIP"),
-                        .TutAcik1 = Rw("TUTACIKLAMA1"),
-                        .TutAcik2 = Rw("TUTACIKLAMA2"),
-                        .TutAcik3 = Rw("TUTACIKLAMA3")
+                        .TutTar = If(Rw.IsNull("TUTTAR"), New Date(1900, 1, 1), Rw("TUTTAR")),
+                        .TutSaat = If(Rw.IsNull("TUTSAAT"), "", Rw("TUTSAAT")),
+                        .TutTip = If(Rw.IsNull("TUTTIP"), 0, Rw("TUTTIP")),
+                        .TutSahit1 = If(Rw.IsNull("TUTSAHIT1"), 0, Rw("TUTSAHIT1")),
+                        .TutSahit2 = If(Rw.IsNull("TUTSAHIT2"), 0, Rw("TUTSAHIT2")),
+                        .TutSahit3 = If(Rw.IsNull("TUTSAHIT3"), 0, Rw("TUTSAHIT3")),
+                        .TutSahit4 = If(Rw.IsNull("TUTSAHIT4"), 0, Rw("TUTSAHIT4")),
+                        .TutKararTip = If(Rw.IsNull("TUTKARARTIP"), "", Rw("TUTKARARTIP")),
+                        .TutAcik1 = If(Rw.IsNull("TUTACIKLAMA1"), "", Rw("TUTACIKLAMA1")),
+                        .TutAcik2 = If(Rw.IsNull("TUTACIKLAMA2"), "", Rw("TUTACIKLAMA2")),
+                        .TutAcik3 = If(Rw.IsNull("TUTACIKLAMA3"), "", Rw("TUTACIKLAMA3"))
                         })
                     ' On a form shown with ShowDialog, this closes it. The caller then reads
                     ' Result.
