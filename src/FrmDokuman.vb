@@ -229,8 +229,8 @@ Public Class FrmDokuman
         Try
             ' The export header button carries Tag "0" in the designer.
             If e.Button.Properties.Tag = 0 Then
-                Using x As New FrmExport(GridView2, Me.Text)
-                    x.ShowDialog()
+                Using frm As New FrmExport(GridView2, Me.Text)
+                    frm.ShowDialog()
                 End Using
             End If
         Catch ex As Exception
