@@ -22,16 +22,12 @@ Public Class FrmWebBrovser
     ''' they are in place before any page can finish loading.
     ''' </summary>
     Public Sub New(ByVal _KulAdi As String, ByVal _IsyeriSif As String, ByVal _SistemSif As String, ByVal _BaglantiKodu As String)
-        Try
-            KulAdi = _KulAdi
-            IsyeriSif = _IsyeriSif
-            SistemSif = _SistemSif
-            BaglantiKodu = _BaglantiKodu
+        KulAdi = _KulAdi
+        IsyeriSif = _IsyeriSif
+        SistemSif = _SistemSif
+        BaglantiKodu = _BaglantiKodu
 
-            Call InitializeComponent()
-        Catch ex As Exception
-            Throw
-        End Try
+        Call InitializeComponent()
 
     End Sub
 
