@@ -240,7 +240,7 @@ GROUP BY BAKHARMASRAF ORDER BY BAKHARMASRAF"
                 komut.Parameters.Clear()
                 komut.CommandText = "select RESIMDETAY from " & SirketName & "..RESIMLER WHERE RESIMREFNO=@pFleet1 AND RESIMMODUL=@pFleet2 AND RESIMKONU = @pFleet3 AND RESIMTIP=1 ORDER BY RESIMITEMNO ASC"
                 komut.Parameters.AddWithValue("@pFleet1", id)
-                komut.Parameters.AddWithValue("@pFleet2", 120)
+                komut.Parameters.AddWithValue("@pFleet2", CInt(Obredex.Enums.Moduller.Arac))
                 komut.Parameters.AddWithValue("@pFleet3", CInt(Obredex.Enums.AracKonu.Arac))
                 Dim dtsi As New DataTable
                 Dim dasi As New SqlDataAdapter(komut)

@@ -79,7 +79,7 @@ Partial Public Class FrmArac
                     ' connection and transaction. Only images for this vehicle id with these
                     ' module, subject and type values are removed.
                     Command.CommandText = "DELETE FROM " & ObredexCommon.Islemler.SirketName & "..RESIMLER WHERE RESIMREFNO=@Id AND RESIMMODUL=@Modul AND RESIMKONU=@Konu AND RESIMTIP=1"
-                    Command.Parameters.AddWithValue("@Modul", 120)
+                    Command.Parameters.AddWithValue("@Modul", CInt(Enums.Moduller.Arac))
                     Command.Parameters.AddWithValue("@Konu", CInt(Enums.AracKonu.Arac))
                     Command.ExecuteNonQuery()
                     Command.CommandText = "DELETE FROM " & ObredexCommon.Islemler.IKName & "..TARC_BILGILERI WHERE ARACID=@Id"

@@ -320,7 +320,7 @@ Partial Public Class FrmArac
         ' set is inserted again, so the saved set replaces the stored one.
         komut.CommandText = "DELETE FROM " & SirketName & "..RESIMLER WHERE RESIMREFNO=@pID AND RESIMMODUL=@pMODUL AND RESIMKONU=@pKONU AND RESIMTIP=1"
         komut.Parameters.AddWithValue("@pID", id)
-        komut.Parameters.AddWithValue("@pMODUL", 120)
+        komut.Parameters.AddWithValue("@pMODUL", CInt(Obredex.Enums.Moduller.Arac))
         komut.Parameters.AddWithValue("@pKONU", CInt(konu))
         komut.ExecuteNonQuery()
 
@@ -335,7 +335,7 @@ Partial Public Class FrmArac
                 ' without clearing would duplicate them.
                 komut.Parameters.Clear()
                 komut.CommandText = "INSERT INTO " & SirketName & "..RESIMLER(RESIMMODUL,RESIMKONU,RESIMTIP,RESIMREFNO,RESIMITEMNO,RESIMDETAY,RESIMACIKLAMA,RESIMKOD)" & vbCrLf & "VALUES(@pMODUL,@pKONU,1,@pID,@pSIRA,@pRESIM,N'',@pID)"
-                komut.Parameters.AddWithValue("@pMODUL", 120)
+                komut.Parameters.AddWithValue("@pMODUL", CInt(Obredex.Enums.Moduller.Arac))
                 komut.Parameters.AddWithValue("@pKONU", CInt(konu))
                 komut.Parameters.AddWithValue("@pID", id)
                 komut.Parameters.AddWithValue("@pSIRA", sira)
