@@ -40,11 +40,6 @@ Public Class FrmListKaza
         End Try
     End Sub
 
-    Private Function NullTo(ByVal Value As Object, ByVal DefaultValue As Object) As Object
-        If IsDBNull(Value) Then Return DefaultValue
-        Return Value
-    End Function
-
 
     Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl2.CustomButtonClick
         Try
@@ -66,17 +61,17 @@ Public Class FrmListKaza
                 ' Only picker mode returns a row; in plain list mode a double-click does nothing.
                 If FormDialog Then
                     Result.Add(New IResult() With {
-                               .PerId = NullTo(R("KAZAPERID"), 0),
-                               .KazaAdres = NullTo(R("KAZAADRES"), ""),
-                               .KazaAniSaat = NullTo(R("KAZAYAPANSAAT"), ""),
-                               .KazaAniTar = NullTo(R("KAZAYAPANTAR"), New Date(1900, 1, 1)),
-                               .KazaGorev = NullTo(R("KAZAYAPANGOREVI"), ""),
+                               .PerId = If(R.IsNull("KAZAPERID"), 0, R("KAZAPERID")),
+                               .KazaAdres = If(R.IsNull("KAZAADRES"), "", R("KAZAADRES")),
+                               .KazaAniSaat = If(R.IsNull("KAZAYAPANSAAT"), "", R("KAZAYAPANSAAT")),
+                               .KazaAniTar = If(R.IsNull("KAZAYAPANTAR"), New Date(1900, 1, 1), R("KAZAYAPANTAR")),
+                               .KazaGorev = If(R.IsNull("KAZAYAPANGOREVI"), "", R("KAZAYAPANGOREVI")),
                                .KazaId = R("KAZAID"),
-                               .KazaIsyeri = NullTo(R("KAZAYAPANISYERI"), 0),
-                               .KazaTar = NullTo(R("KAZATAR"), New Date(1900, 1, 1)),
-                               .KazaTc = NullTo(R("KAZAYAPANTC"), ""),
-                               .KazaAciklama = NullTo(R("KAZAACIKLAMA"), ""),
-                               .KazaYaraYeri = NullTo(R("KAZAYARAYERI"), "")})
+                               .KazaIsyeri = If(R.IsNull("KAZAYAPANISYERI"), 0, R("KAZAYAPANISYERI")),
+                               .KazaTar = If(R.IsNull("KAZATAR"), New Date(1900, 1, 1), R("KAZATAR")),
+                               .KazaTc = If(R.IsNull("KAZAYAPANTC"), "", R("KAZAYAPANTC")),
+                               .KazaAciklama = If(R.IsNull("KAZAACIKLAMA"), "", R("KAZAACIKLAMA")),
+                               .KazaYaraYeri = If(R.IsNull("KAZAYARAYERI"), "", R("KAZAYARAYERI"))})
                     ' On a form opened with ShowDialog this closes it, and the caller then reads
                     ' the new entry from Result.
                     Me.DialogResult = Windows.Forms.DialogResult.OK
