@@ -95,8 +95,9 @@ VALUES(@pGUZERGAHADI,@pSOFORADI,
                 Cmd.Parameters.AddWithValue("@pGUZERGAHADI", txtGuzergahAdi.Text.Trim)
                 Cmd.Parameters.AddWithValue("@pSOFORADI", txtSoforAdi.Text.Trim)
                 Cmd.Parameters.AddWithValue("@pARACPLAKASI", txtAracPlakasi.Text.Trim)
-                ' The insert stores only hours and minutes, so 07:30 is saved as "07:30".
-                Cmd.Parameters.AddWithValue("@pGUZERGAHSAATI", CDate(txtGuzergahSaati.EditValue).ToString("HH:mm"))
+                ' The insert stores only hours and minutes, so 07:30 is saved as "07:30", and a blank
+                ' time as "".
+                Cmd.Parameters.AddWithValue("@pGUZERGAHSAATI", If(IsDate(txtGuzergahSaati.EditValue), CDate(txtGuzergahSaati.EditValue).ToString("HH:mm"), ""))
                 txtGuzergahID.Text = Cmd.ExecuteScalar
             Else
                 Cmd.Parameters.Clear()
@@ -108,7 +109,7 @@ ARACPLAKASI=@pARACPLAKASI
 WHERE GUZERGAHID=@pGUZERGAHID"
 
                 Cmd.Parameters.AddWithValue("@pGUZERGAHADI", txtGuzergahAdi.Text.Trim)
-                Cmd.Parameters.AddWithValue("@pGUZERGAHSAATI", CDate(txtGuzergahSaati.EditValue).ToString("HH:mm"))
+                Cmd.Parameters.AddWithValue("@pGUZERGAHSAATI", If(IsDate(txtGuzergahSaati.EditValue), CDate(txtGuzergahSaati.EditValue).ToString("HH:mm"), ""))
                 Cmd.Parameters.AddWithValue("@pSOFORADI", txtSoforAdi.Text.Trim)
                 Cmd.Parameters.AddWithValue("@pARACPLAKASI", txtAracPlakasi.Text.Trim)
                 Cmd.Parameters.AddWithValue("@pGUZERGAHID", txtGuzergahID.Text.Trim)

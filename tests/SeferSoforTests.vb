@@ -361,6 +361,10 @@ Public Class SeferSoforTests
             Tikla(f, f.BarButtonItem2)
             Gosterildi("Kayıt Başaarıyla Silindi ...")
             Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM IK..TIK_SERVISGUZERGAH WHERE GUZERGAHID=@p0", id)))
+            f.txtGuzergahAdi.Text = ad & " saatsiz"
+            Diyalog.Cevapla(DialogResult.OK, DialogResult.OK)
+            Tikla(f, f.BarButtonItem4)
+            Assert.Equal(Of Object)("", Deger("SELECT GUZERGAHSAATI FROM IK..TIK_SERVISGUZERGAH WHERE GUZERGAHID=@p0", CInt(f.txtGuzergahID.Text)))
 
             Assert.IsType(Of ObredexForms.FrmExport)(Acilan(Sub() f.GroupControl1.PerformCustomButtonClick(f.GroupControl1.CustomHeaderButtons(0))))
 
